@@ -23,10 +23,3 @@ Partial Public Class PipieSizeCalc
     Public Sub CalcRisers()
     End Sub
 End Class
-Public Class AdditionalRefrigOil
-    Inherits System.Windows.Forms.Form
-    Public sngTSC As Single
-End Class
-Public Class SLDiagram
-    Inherits System.Windows.Forms.Form
-End Class
