@@ -629,6 +629,7 @@ Partial Public Class Form1
         ' A new result form is made for each calculation, so no values carry over from a previous
         ' run.
         area = New PipieSizeCalc
+        area.Info = Me
         ' The wait cursor covers only the PassLineValues call.
         Me.Cursor = Cursors.WaitCursor
         Dim tmp As Integer

@@ -54,9 +54,9 @@ Partial Public Class PipieSizeCalc
     Public HgbDline As New HgbDline()
     Public RpFunc As New RpFunc()
     ''' <summary>
-    ''' Form1's constructor runs every time this form is built, even if that form is never shown.
+    ''' The Form1 that asked for the calculation; it sets this before PassLineValues.
     ''' </summary>
-    Public Info As New Form1()
+    Public Info As Form1
     Public DataLookUp As New RPCalcXmlDataSet()
 
 End Class
