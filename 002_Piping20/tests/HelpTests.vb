@@ -1,0 +1,58 @@
+Public Class HelpTests
+
+    Private Shared Function OpenForm(Of T As Form)() As T
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is T Then Return CType(f, T)
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub ViewTopicShowsTheChosenTopicsQuestionAndAnswer()
+        Dim questions As New GuidelineQuestions()
+        questions.Show()
+        Dim lst As ListBox = CType(questions.Controls("lstQuestion"), ListBox)
+        Assert.Equal(5, lst.Items.Count)
+        Assert.Equal("What is a pump down cycle?", lst.GetItemText(lst.Items(4)))
+        lst.SelectedIndex = 2
+
+        ' View Topic opens the answer with ShowDialog; a timer reads it inside that modal loop and closes it.
+        Dim question As String = Nothing, answer As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim answers As GuidelineAnswers = OpenForm(Of GuidelineAnswers)()
+                                   If answers Is Nothing Then Return
+                                   timer.Stop()
+                                   question = answers.Controls("lblQuestion").Text
+                                   answer = answers.Controls("txtAnswer").Text
+                                   answers.Close()
+                               End Sub
+        timer.Start()
+        CType(questions.Controls("btnViewTopic"), Button).PerformClick()
+        questions.Close()
+
+        Assert.Equal("When is a double suction riser needed?", question)
+        Assert.StartsWith("When the system unloads so far", answer)
+    End Sub
+
+    <Fact>
+    Public Sub EachDiagramOfTheListOpens()
+        Dim questions As New GuidelineQuestions()
+        questions.Show()
+        Dim cmb As ComboBox = CType(questions.Controls("cmbDiagrams"), ComboBox)
+        Dim opened As New List(Of Form)
+        For i As Integer = 0 To 3
+            cmb.SelectedIndex = i
+            opened.Add(Application.OpenForms(Application.OpenForms.Count - 1))
+        Next
+        Assert.IsType(Of PDDiagram)(opened(0))
+        Assert.IsType(Of SLDiagram)(opened(1))
+        Assert.IsType(Of HotGasBypassDiagram)(opened(2))
+        Assert.IsType(Of DRDiagram)(opened(3))
+        For Each f As Form In opened
+            f.Close()
+        Next
+        questions.Close()
+    End Sub
+
+End Class
