@@ -35,15 +35,20 @@ Public Class HelpTests
         Assert.StartsWith("When the system unloads so far", answer)
     End Sub
 
+    ' Print needs the stand-in printer (CUPS with the cups-pdf queue as default), which writes each page to ~/PDF.
     <Fact>
-    Public Sub EachDiagramOfTheListOpens()
+    Public Sub EachDiagramOfTheListOpensAndPrintsAPage()
+        Dim pdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim pdfsBefore As Integer = Directory.CreateDirectory(pdfFolder).GetFiles("*.pdf").Length
         Dim questions As New GuidelineQuestions()
         questions.Show()
         Dim cmb As ComboBox = CType(questions.Controls("cmbDiagrams"), ComboBox)
         Dim opened As New List(Of Form)
         For i As Integer = 0 To 3
             cmb.SelectedIndex = i
-            opened.Add(Application.OpenForms(Application.OpenForms.Count - 1))
+            Dim diagram As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+            opened.Add(diagram)
+            If diagram.Menu IsNot Nothing Then diagram.Menu.MenuItems(0).PerformClick() Else diagram.MainMenuStrip.Items(0).PerformClick()
         Next
         Assert.IsType(Of PDDiagram)(opened(0))
         Assert.IsType(Of SLDiagram)(opened(1))
@@ -53,6 +58,13 @@ Public Class HelpTests
             f.Close()
         Next
         questions.Close()
+
+        Dim waited As Integer = 0
+        Do While waited < 30000 AndAlso Directory.GetFiles(pdfFolder, "*.pdf").Length < pdfsBefore + 4
+            Threading.Thread.Sleep(250)
+            waited += 250
+        Loop
+        Assert.Equal(pdfsBefore + 4, Directory.GetFiles(pdfFolder, "*.pdf").Length)
     End Sub
 
 End Class
