@@ -93,7 +93,7 @@ Partial Class AdditionalRefrigOil
         Me.btnCalculate.ForeColor = System.Drawing.Color.MidnightBlue
         Me.btnCalculate.Location = New System.Drawing.Point(72, 120)
         Me.btnCalculate.Name = "btnCalculate"
-        Me.btnCalculate.Size = New System.Drawing.Size(96, 23)
+        Me.btnCalculate.Size = New System.Drawing.Size(96, 28)
         Me.btnCalculate.TabIndex = 1
         Me.btnCalculate.Text = "&Calculate"
         Me.btnCalculate.UseVisualStyleBackColor = False
@@ -105,7 +105,7 @@ Partial Class AdditionalRefrigOil
         Me.btnClose.ForeColor = System.Drawing.Color.MidnightBlue
         Me.btnClose.Location = New System.Drawing.Point(192, 120)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(96, 23)
+        Me.btnClose.Size = New System.Drawing.Size(96, 28)
         Me.btnClose.TabIndex = 2
         Me.btnClose.Text = "C&lose"
         Me.btnClose.UseVisualStyleBackColor = False
@@ -115,7 +115,7 @@ Partial Class AdditionalRefrigOil
         Me.AcceptButton = Me.btnCalculate
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.MidnightBlue
-        Me.ClientSize = New System.Drawing.Size(360, 160)
+        Me.ClientSize = New System.Drawing.Size(360, 164)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.lblAddOilDisplay)
