@@ -1,8 +1,8 @@
 Public Class Options
     ''' <summary>
-    ''' A fresh Form1 made with each dialog, separate from the Form1 referenced by name below.
+    ''' The Form1 that opened this dialog; it gets the hot gas bypass multiplier.
     ''' </summary>
-    Dim Info As New Form1
+    Public Info As Form1
 
     Public Sub New()
         MyBase.New()
