@@ -6,6 +6,7 @@ Public Class MainWindowTests
     Implements IDisposable
 
     Private ReadOnly window As Form1
+    Private ReadOnly timers As New List(Of Timer)
 
     Public Sub New()
         For Each book As String In {"Customer.xml", "PipingJob.xml", "Contractor.xml"}
@@ -20,6 +21,7 @@ Public Class MainWindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        timers.ForEach(Sub(timer) timer.Dispose())
         window.Dispose()
     End Sub
 
@@ -42,16 +44,15 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>
-    ''' Runs act on the next modal window that opens (a dialog or message box), from a timer that
-    ''' ticks in that window's own message loop.
+    ''' Runs act on the next modal window of type T that opens (Form for a message box), from a
+    ''' timer that ticks in that window's own message loop.
     ''' </summary>
-    Private Shared Sub OnModal(ByVal act As Action(Of Form))
+    Private Sub OnModal(Of T As Form)(ByVal act As Action(Of T))
         Dim timer As New Timer()
+        timers.Add(timer)
         timer.Interval = 50
         AddHandler timer.Tick, Sub()
-                                   Dim forms(Application.OpenForms.Count - 1) As Form
-                                   CType(Application.OpenForms, ICollection).CopyTo(forms, 0)
-                                   For Each open As Form In forms
+                                   For Each open As T In Application.OpenForms.OfType(Of T)().ToArray()
                                        If open.Modal Then
                                            timer.Dispose()
                                            act(open)
@@ -129,7 +130,7 @@ Public Class MainWindowTests
 
         Box(window, "txtCapcityTotalTons").Text = "ten"
         Dim caption As String = Nothing
-        OnModal(Sub(message)
+        OnModal(Of Form)(Sub(message)
                     caption = message.Text
                     message.Close()
                 End Sub)
@@ -139,10 +140,55 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub CalculateSavesTheJobAndReachesTheResultsForm()
+        ShowTab(window, 2)
+        Box(window, "txtJobName").Text = "Five ton"
+        Box(window, "txtCapcityTotalTons").Text = "5"
+        Box(window, "txtCapcityMinimumTons").Text = "5"
+        Box(window, "txtLiqLengthTotalFt").Text = "50"
+        Box(window, "txtSucLengthTotalFt").Text = "50"
+        Click(window, "btnAddOptionsToCalc")
+        Dim results As Form = Nothing
+        ' Yes to the save prompt; the warnings come first, then the results.
+        OnModal(Of Form)(Sub(prompt)
+                             OnModal(Of PipeCalcWarnings)(Sub(warnings)
+                                                              OnModal(Of PipieSizeCalc)(Sub(shown)
+                                                                                            results = shown
+                                                                                            shown.Close()
+                                                                                        End Sub)
+                                                              warnings.Close()
+                                                          End Sub)
+                             For Each answer As Control In prompt.Controls
+                                 If answer.Text.Contains("Yes") Then CType(answer, Button).PerformClick()
+                             Next
+                         End Sub)
+        Click(window, "btnRefrigCalc")
+        Assert.IsType(Of PipieSizeCalc)(results)
+        Assert.Equal("Five ton", window.PipingJobBook.Items(0).JobName)
+        Assert.Equal("1", window.PipingJobBook.Items(0).JobNumber)
+    End Sub
+
+    <Fact>
+    Public Sub LabelClickShowsItsTipOnlyWhileTooltipsAreEnabled()
+        ShowTab(window, 2)
+        Dim label As Control = Box(window, "lblFactoryCharge")
+        Dim onClick As Reflection.MethodInfo = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        onClick.Invoke(label, New Object() {EventArgs.Empty})
+        Dim tip As CustomToolTip.TT = Application.OpenForms.OfType(Of CustomToolTip.TT)().Single()
+        Assert.True(tip.Visible)
+
+        Dim enabled As MenuItem = window.Menu.MenuItems(1).MenuItems(1)
+        enabled.PerformClick()
+        onClick.Invoke(label, New Object() {EventArgs.Empty})
+        Assert.False(enabled.Checked)
+        Assert.False(tip.Visible)
+    End Sub
+
+    <Fact>
     Public Sub DefaultsAreEditedInOptionsAndRefreshedIntoTheJob()
         ShowTab(window, 2)
         Dim shown As String = Nothing
-        OnModal(Sub(options)
+        OnModal(Of Options)(Sub(options)
                     shown = Box(options, "txtR22CondTempDegF").Text
                     Box(options, "txtR22CondTempDegF").Text = "120"
                     Box(options, "txtHGBMult").Text = "1.5"
