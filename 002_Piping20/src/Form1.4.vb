@@ -35,6 +35,8 @@ Partial Public Class Form1
             chkHeatPump.Checked = (job.HeatPump = "True")
             chkUnderground.Checked = (job.UnderGroundPipie = "True")
             ShowRecord(job, tabPiping, "")
+            ' A job never saved takes the default temperatures: their boxes are read-only.
+            If job.CondensingTemp Is Nothing Then lstRefrig_SelectedIndexChanged(Me, EventArgs.Empty)
             lblPipingJobCount.Text = job.JobNumber
             HgbLinTotFt = Convert.ToSingle(job.HgbLengthTotalFt)
             HgbLinElb90LongDeg = Convert.ToSingle(job.HgbElbow90Long)

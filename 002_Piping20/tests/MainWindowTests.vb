@@ -147,7 +147,6 @@ Public Class MainWindowTests
         Box(window, "txtCapcityMinimumTons").Text = "5"
         Box(window, "txtLiqLengthTotalFt").Text = "50"
         Box(window, "txtSucLengthTotalFt").Text = "50"
-        Click(window, "btnAddOptionsToCalc")
         Dim results As Form = Nothing
         ' Yes to the save prompt; the warnings come first, then the results.
         OnModal(Of Form)(Sub(prompt)
