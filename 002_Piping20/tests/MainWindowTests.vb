@@ -131,9 +131,9 @@ Public Class MainWindowTests
         Box(window, "txtCapcityTotalTons").Text = "ten"
         Dim caption As String = Nothing
         OnModal(Of Form)(Sub(message)
-                    caption = message.Text
-                    message.Close()
-                End Sub)
+                             caption = message.Text
+                             message.Close()
+                         End Sub)
         Click(window, "btnRefrigCalc")
         Assert.Equal("Warning", caption)
         Assert.Equal(0!, window.sn2)
@@ -188,11 +188,11 @@ Public Class MainWindowTests
         ShowTab(window, 2)
         Dim shown As String = Nothing
         OnModal(Of Options)(Sub(options)
-                    shown = Box(options, "txtR22CondTempDegF").Text
-                    Box(options, "txtR22CondTempDegF").Text = "120"
-                    Box(options, "txtHGBMult").Text = "1.5"
-                    Click(options, "btnOptionsClose")
-                End Sub)
+                                shown = Box(options, "txtR22CondTempDegF").Text
+                                Box(options, "txtR22CondTempDegF").Text = "120"
+                                Box(options, "txtHGBMult").Text = "1.5"
+                                Click(options, "btnOptionsClose")
+                            End Sub)
         Click(window, "btnRefrigOptions")
         Click(window, "btnAddOptionsToCalc")
         Assert.Equal("115", shown)
