@@ -12,19 +12,9 @@ Public Class R22Sub
     Public eflag As Byte
     Public LCP407, VCP407, LCP410, VCP410 As Single
 
-    ' One copy of each table for all instances, as RPCalcXmlDataSet keeps its own.
-    Private Shared ReadOnly tables As New Dictionary(Of String, DataTable)
-
+    ' The tables come from RPCalcXmlDataSet's Shared cache, so each file is read once.
     Private Shared Function Table(ByVal strFile As String) As DataTable
-        SyncLock tables
-            If Not tables.ContainsKey(strFile) Then
-                Dim ds As New DataSet()
-                ds.ReadXmlSchema(System.Environment.CurrentDirectory & "\" & strFile & ".xsd")
-                ds.ReadXml(System.Environment.CurrentDirectory & "\" & strFile & ".xml")
-                tables(strFile) = ds.Tables(0)
-            End If
-            Return tables(strFile)
-        End SyncLock
+        Return RPCalcXmlDataSet.GetDataSet(strFile & ".xml", strFile & ".xsd").Tables(0)
     End Function
 
     ' The row index i with column strKey rising from row i to row i + 1 across sngKey, both rows

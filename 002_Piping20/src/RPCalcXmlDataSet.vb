@@ -8,7 +8,8 @@ Public Class RPCalcXmlDataSet
     Private Shared ReadOnly cache As New Dictionary(Of String, DataSet)
     Private Shared ReadOnly cacheTimes As New Dictionary(Of String, Date)
 
-    Private Function GetTable(ByVal strTableName As String, ByVal strXmlFileName As String, ByVal strXsdFileName As String) As DataTable
+    ''' <summary>The DataSet of an XML file read with its schema, from the cache.</summary>
+    Friend Shared Function GetDataSet(ByVal strXmlFileName As String, ByVal strXsdFileName As String) As DataSet
         Dim appDirectory As String = System.Environment.CurrentDirectory
         Dim xmlPath As String = appDirectory & "\" & strXmlFileName
         Dim xsdPath As String = appDirectory & "\" & strXsdFileName
@@ -21,8 +22,12 @@ Public Class RPCalcXmlDataSet
                 cache(xmlPath) = ds
                 cacheTimes(xmlPath) = written
             End If
-            Return cache(xmlPath).Tables(strTableName)
+            Return cache(xmlPath)
         End SyncLock
+    End Function
+
+    Private Function GetTable(ByVal strTableName As String, ByVal strXmlFileName As String, ByVal strXsdFileName As String) As DataTable
+        Return GetDataSet(strXmlFileName, strXsdFileName).Tables(strTableName)
     End Function
 
     Private Shared Function Text(ByVal value As Object) As String
@@ -65,7 +70,7 @@ Public Class RPCalcXmlDataSet
     End Function
 
     Public Function RefrigCalcAdd(ByVal strCompare As String, ByVal strKeyField As String, ByVal strKeyValue As String, ByVal strReturnField As String, ByVal strTableName As String, ByVal strXmlFileName As String, ByVal strXsdFileName As String) As String
-        Return RefrigTestCalc(strCompare, strKeyField, strKeyValue, strReturnField, strTableName, strXmlFileName, strXsdFileName, 0)
+        Return RefrigCalc(strCompare, strKeyField, strKeyValue, strReturnField, strTableName, strXmlFileName, strXsdFileName)
     End Function
 
     ''' <summary>
