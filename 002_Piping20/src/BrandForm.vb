@@ -8,8 +8,8 @@ Public Class BrandForm
         Dim fileString As String = GetFileName()
         If Not System.IO.File.Exists(fileString) Then
             Dim brandForm As New BrandForm
-            ' Modal. It returns once OK hides the form or the user closes it, and no file may have
-            ' been written.
+            ' Modal. It returns once OK or the user closes the form, and no file may have been
+            ' written.
             brandForm.ShowDialog()
         End If
         ' If the file is missing or unreadable, the exception is swallowed and Nothing is
@@ -33,8 +33,8 @@ Public Class BrandForm
 
         End Try
 
-        ' Hiding ends ShowDialog in GetBrand.
-        Me.Hide()
+        ' Closing ends ShowDialog in GetBrand.
+        Me.Close()
     End Sub
 
     Private Sub BrandForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -64,6 +64,24 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub FirstRunAsksForTheBrandAndLeavesTheWindowUsable()
+        Dim saved As String = File.ReadAllText(BrandForm.GetFileName())
+        File.Delete(BrandForm.GetFileName())
+        Try
+            OnModal(Of BrandForm)(Sub(choice)
+                                      CType(Box(choice, "mBrandCombo"), ComboBox).SelectedItem = "Coleman"
+                                      Click(choice, "mOkButton")
+                                  End Sub)
+            Using first As Form1 = Start()
+                Assert.Equal("Coleman Comfort Cooling Piping Program", first.Text)
+                Assert.True(first.Enabled)
+            End Using
+        Finally
+            File.WriteAllText(BrandForm.GetFileName(), saved)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SavedCustomerIsListedOnThePipingTabAfterRestart()
         ShowTab(window, 1)
         Click(window, "btnNew")
