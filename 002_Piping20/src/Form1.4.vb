@@ -285,12 +285,12 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
+    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click, mnuGuideLines.Click
         Dim help As New GuidelineQuestions
         help.Show()
     End Sub
 
-    Private Sub btnRefrigOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefrigOptions.Click
+    Private Sub btnRefrigOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefrigOptions.Click, menuAppParameters.Click
         ' Options shows the current defaults; its Close stores them back.
         Dim defaults As New Options
         defaults.Info = Me
@@ -315,6 +315,10 @@ Partial Public Class Form1
         Dim choice As New BrandForm
         choice.ShowDialog()
         ShowBrand()
+    End Sub
+
+    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
+        MessageBox.Show(Me.Text)
     End Sub
 
     Private Sub mnuTooltipsEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTooltipsEnabled.Click

@@ -412,7 +412,11 @@ Partial Public Class PipieSizeCalc
 
 #Region " Handlers "
     Private Sub PipieSizeCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        mToolTip = New CustomToolTip.CustomToolTip(Me)
+        mToolTip.SetToolTip(lblSuctionLine, My.Resources.tooltip_SuctionLineSize)
+        mToolTip.SetToolTip(lblDischargeLine, My.Resources.tooltip_DischargeLineSize)
+        mToolTip.SetToolTip(lblTotalSystemCharge, My.Resources.tooltip_TotalSystemRefrigerantCharge)
+        mToolTip.SetToolTip(btnAOR, My.Resources.tooltip_CalculateAdditionalOil)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
