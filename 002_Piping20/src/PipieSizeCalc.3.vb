@@ -81,18 +81,44 @@ Partial Public Class PipieSizeCalc
     End Sub
 
     ''' <summary>
-    ''' Adds the message for SelectSucMsg to strSuctionWarningMessage, after any earlier one.
+    ''' Adds the message for SelectSucMsg to strSuctionWarningMessage, after any earlier one;
+    ''' strVelocity is the velocity that codes 3 and 4 flag.
     ''' </summary>
-    Public Sub SelectSuctionWarning()
+    Public Sub SelectSuctionWarning(Optional ByVal strVelocity As String = "")
         Dim strText As String = ""
         If SelectSucMsg = 22 Then
             strText = "Suction line: the velocity is too low to return oil to the compressor. Select a smaller size."
         ElseIf SelectSucMsg = 23 Then
             strText = "Suction line: the total pressure drop of" & txtTotalPDFullCapacity.Text & " psi is over the " & max_pressure_drop & " psi limit. Select a larger size."
+        ElseIf SelectSucMsg = 3 Or SelectSucMsg = 4 Then
+            strText = VelocityWarning("Suction", SelectSucMsg = 3, strVelocity, 1000)
+        ElseIf SelectSucMsg = 8 Then
+            strText = "Suction line: the gross capacity loss of" & txtSucTotGrossCapcityLoss.Text & " Btuh is over 10% of the capacity, " & sngSn2 * 1200 & " Btuh. Select a larger size."
         End If
         If strSuctionWarningMessage <> "" Then strSuctionWarningMessage = strSuctionWarningMessage & vbCrLf
         strSuctionWarningMessage = strSuctionWarningMessage & strText
     End Sub
+
+    ''' <summary>
+    ''' Sets strDischargeWarningMessage for SelectDisMsg: 5 over 3000 fpm, 6 under intMinimum.
+    ''' </summary>
+    Public Sub SelectDischargeWarning(ByVal strVelocity As String, Optional ByVal intMinimum As Integer = 1000)
+        strDischargeWarningMessage = VelocityWarning("Discharge", SelectDisMsg = 5, strVelocity, intMinimum)
+    End Sub
+
+    ''' <summary>
+    ''' Sets strHotGasBypassWarningMessage for SelectHgbMsg: 5 over 3000 fpm, 6 under intMinimum.
+    ''' </summary>
+    Public Sub SelectHgbWarning(ByVal strVelocity As String, Optional ByVal intMinimum As Integer = 1000)
+        strHotGasBypassWarningMessage = VelocityWarning("Hot gas bypass", SelectHgbMsg = 5, strVelocity, intMinimum)
+    End Sub
+
+    Private Function VelocityWarning(ByVal strLine As String, ByVal blnHigh As Boolean, ByVal strVelocity As String, ByVal intMinimum As Integer) As String
+        If blnHigh Then
+            Return strLine & " line: the velocity of" & strVelocity & " fpm is over the 3000 fpm limit. Select a larger size."
+        End If
+        Return strLine & " line: the velocity of" & strVelocity & " fpm is under the " & intMinimum & " fpm needed to carry oil. Select a smaller size."
+    End Function
 
 #Region " Liquid sizes "
     Sub IncrLiqSize()
@@ -192,10 +218,13 @@ Partial Public Class PipieSizeCalc
             If PointerNew <> SLTSel Then
                 If Val(txtSucTotVelocityFpm.Text) > 3000 Then
                     SelectSucMsg = 3
+                    SelectSuctionWarning(txtSucTotVelocityFpm.Text)
                 ElseIf Val(txtSucTotVelocityFpm.Text) < 1000 Then
                     SelectSucMsg = 4
+                    SelectSuctionWarning(txtSucTotVelocityFpm.Text)
                 ElseIf Val(txtSucTotGrossCapcityLoss.Text) > sngSn2 * 12000 * 0.1 Then
                     SelectSucMsg = 8
+                    SelectSuctionWarning()
                 End If
             End If
 
@@ -332,8 +361,10 @@ Partial Public Class PipieSizeCalc
             'Inform the user about the velocity
             If Val(txtHgbMinVelocityFpm.Text) > 3000 Then
                 SelectHgbMsg = 5
+                SelectHgbWarning(txtHgbMinVelocityFpm.Text)
             ElseIf Val(txtHgbMinVelocityFpm.Text) < 900 Then
                 SelectHgbMsg = 6
+                SelectHgbWarning(txtHgbMinVelocityFpm.Text, 900)
             End If
         End If
 

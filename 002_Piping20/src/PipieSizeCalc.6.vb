@@ -67,10 +67,13 @@ Partial Public Class PipieSizeCalc
             If PointerNew <> SLTSel Then
                 If Val(txtSucTotVelocityFpm.Text) > 3000 Then
                     SelectSucMsg = 3
+                    SelectSuctionWarning(txtSucTotVelocityFpm.Text)
                 ElseIf Val(txtSucTotVelocityFpm.Text) < 1000 Then
                     SelectSucMsg = 4
+                    SelectSuctionWarning(txtSucTotVelocityFpm.Text)
                 ElseIf Val(txtSucTotGrossCapcityLoss.Text) > sngSn2 * 12000 * 0.1 Then
                     SelectSucMsg = 8
+                    SelectSuctionWarning()
                 End If
             End If
 
@@ -227,8 +230,10 @@ Partial Public Class PipieSizeCalc
             If PointerNew <> SLMSel Then
                 If Val(txtSucMinVelocityFpm.Text) > 3000 Then
                     SelectSucMsg = 3
+                    SelectSuctionWarning(txtSucMinVelocityFpm.Text)
                 ElseIf Val(txtSucMinVelocityFpm.Text) < 1000 Then
                     SelectSucMsg = 4
+                    SelectSuctionWarning(txtSucMinVelocityFpm.Text)
                 End If
             End If
 
@@ -385,8 +390,10 @@ Partial Public Class PipieSizeCalc
             If PointerNew <> SLMSel Then
                 If Val(txtSucMinVelocityFpm.Text) > 3000 Then
                     SelectSucMsg = 3
+                    SelectSuctionWarning(txtSucMinVelocityFpm.Text)
                 ElseIf Val(txtSucMinVelocityFpm.Text) < 1000 Then
                     SelectSucMsg = 4
+                    SelectSuctionWarning(txtSucMinVelocityFpm.Text)
                 End If
 
                 Dim VelocityS, VelocityF As String
@@ -524,8 +531,10 @@ Partial Public Class PipieSizeCalc
             If PointerNew <> DLTSel Then
                 If Val(txtDisTotVelocityFpm.Text) > 3000 Then
                     SelectDisMsg = 5
+                    SelectDischargeWarning(txtDisTotVelocityFpm.Text)
                 ElseIf Val(txtDisTotVelocityFpm.Text) < 1000 Then
                     SelectDisMsg = 6
+                    SelectDischargeWarning(txtDisTotVelocityFpm.Text)
                 End If
             End If
 

@@ -67,8 +67,10 @@ Partial Public Class PipieSizeCalc
             'Inform the user about the velocity
             If Val(txtDisTotVelocityFpm.Text) > 3000 Then
                 SelectDisMsg = 5
+                SelectDischargeWarning(txtDisTotVelocityFpm.Text)
             ElseIf Val(txtDisTotVelocityFpm.Text) < 1000 Then 'was 1600
                 SelectDisMsg = 6
+                SelectDischargeWarning(txtDisTotVelocityFpm.Text)
             End If
         End If
 
@@ -190,8 +192,10 @@ Partial Public Class PipieSizeCalc
             'Inform the user about the velocity
             If Val(txtDisMinVelocityFpm.Text) > 3000 Then
                 SelectDisMsg = 5
+                SelectDischargeWarning(txtDisMinVelocityFpm.Text)
             ElseIf Val(txtDisMinVelocityFpm.Text) < 900 Then 'was 1600
                 SelectDisMsg = 6
+                SelectDischargeWarning(txtDisMinVelocityFpm.Text, 900)
             End If
         End If
         TST = txtDisMinVelocityFpm.Text
@@ -320,8 +324,10 @@ Partial Public Class PipieSizeCalc
             'Inform the user about the velocity
             If Val(txtDisMinVelocityFpm.Text) > 3000 Then
                 SelectDisMsg = 5
+                SelectDischargeWarning(txtDisMinVelocityFpm.Text)
             ElseIf Val(txtDisMinVelocityFpm.Text) < 900 Then 'was 1600
                 SelectDisMsg = 6
+                SelectDischargeWarning(txtDisMinVelocityFpm.Text, 900)
             End If
         End If
         TST = txtDisMinVelocityFpm.Text
@@ -443,8 +449,10 @@ Partial Public Class PipieSizeCalc
             'Inform the user about the velocity
             If Val(txtHgbTotVelocityFpm.Text) > 3000 Then
                 SelectHgbMsg = 5
+                SelectHgbWarning(txtHgbTotVelocityFpm.Text)
             ElseIf Val(txtHgbTotVelocityFpm.Text) < 1000 Then 'was 1600
                 SelectHgbMsg = 6
+                SelectHgbWarning(txtHgbTotVelocityFpm.Text)
             End If
         End If
 
@@ -549,8 +557,10 @@ CheckHgbMinSize:
             'Inform the user about the velocity
             If Val(txtHgbTotVelocityFpm.Text) > 3000 Then
                 SelectHgbMsg = 5
+                SelectHgbWarning(txtHgbTotVelocityFpm.Text)
             ElseIf Val(txtHgbTotVelocityFpm.Text) < 1000 Then 'was 1600
                 SelectHgbMsg = 6
+                SelectHgbWarning(txtHgbTotVelocityFpm.Text)
             End If
         End If
 
