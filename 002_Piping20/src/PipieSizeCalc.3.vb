@@ -113,6 +113,9 @@ Partial Public Class PipieSizeCalc
         strHotGasBypassWarningMessage = VelocityWarning("Hot gas bypass", SelectHgbMsg = 5, strVelocity, intMinimum)
     End Sub
 
+    ''' <summary>
+    ''' The velocity warning of a line: over 3000 fpm when blnHigh, else under intMinimum.
+    ''' </summary>
     Private Function VelocityWarning(ByVal strLine As String, ByVal blnHigh As Boolean, ByVal strVelocity As String, ByVal intMinimum As Integer) As String
         If blnHigh Then
             Return strLine & " line: the velocity of" & strVelocity & " fpm is over the 3000 fpm limit. Select a larger size."
