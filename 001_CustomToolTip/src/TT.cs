@@ -212,12 +212,14 @@ namespace CustomToolTip
 				strArea.Y += CALLOUT_SIZE;
 
 			// Next specify how to align the text.
-			StringFormat sFormat = new StringFormat();
-			sFormat.Alignment = StringAlignment.Near;
-			sFormat.LineAlignment = StringAlignment.Center;
+			using (StringFormat sFormat = new StringFormat())
+			{
+				sFormat.Alignment = StringAlignment.Near;
+				sFormat.LineAlignment = StringAlignment.Center;
 
-			// Finally draw the string.
-			g.DrawString(mString, Font, Brushes.Black, strArea, sFormat);
+				// Finally draw the string.
+				g.DrawString(mString, Font, Brushes.Black, strArea, sFormat);
+			}
 		}
 		#endregion
 		#region Methods
@@ -226,6 +228,8 @@ namespace CustomToolTip
 		/// </summary>
 		public void Reshape()
 		{
+			if (mPath != null)
+				mPath.Dispose();
 			mPath = new GraphicsPath();
 
 			// These are just to improve readability. 

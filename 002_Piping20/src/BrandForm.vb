@@ -24,6 +24,8 @@ Public Class BrandForm
     End Function
 
     Private Sub mOkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mOkButton.Click
+        ' With no brand picked, OK writes nothing and the dialog stays open.
+        If mBrandCombo.SelectedItem Is Nothing Then Exit Sub
         Dim fileString As String = GetFileName()
         Try
             Dim stringWriter As New System.IO.StreamWriter(fileString)

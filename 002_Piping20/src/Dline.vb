@@ -170,7 +170,7 @@ Public Class Dline
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                Call R22Calc.CALCVEL(LbTot, LBMin) 'Calculate Rro.velftm, Rro.lbmin, Rro.eflag and Rro.Lbref
+                Call R22Calc.CALCVEL(LbTot, R22Calc.LbMin) 'Calculate Rro.velftm, Rro.lbmin, Rro.eflag and Rro.Lbref
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else 'eflag = 0

@@ -1412,7 +1412,7 @@ Partial Public Class Form1
         Me.txtSuctionSuperheat.ReadOnly = True
         Me.txtSuctionSuperheat.Size = New System.Drawing.Size(48, 22)
         Me.txtSuctionSuperheat.TabIndex = 170
-        Me.txtSuctionSuperheat.Text = "115"
+        Me.txtSuctionSuperheat.Text = "15"
         '
         'txtSaturatedSuctionTemp
         '

@@ -185,8 +185,9 @@ Partial Public Class Form1
         xsdFileName = appDirectory & "\Customer.xsd"
         ' Both file paths are relative to the process working directory, which can differ from the
         ' program folder when the tool is started from a shortcut or another program.
-        customerDS.ReadXml(xmlFileName)
+        ' The schema is read before the data so that ReadXml fills the columns it defines.
         customerDS.ReadXmlSchema(xsdFileName)
+        customerDS.ReadXml(xmlFileName)
 
         Dim dt As DataTable = customerDS.Tables("Address")
         Dim dv As New DataView(dt)
@@ -240,8 +241,8 @@ Partial Public Class Form1
 
         Dim CapTotTons As String 'Temporary string variable used to test null and remove K if any
         Dim sngCapTotTons As Single
-        ' The K is stripped only for the empty and numeric checks. The conversion below reads the
-        ' textbox text itself.
+        ' The K is stripped before the empty and numeric checks, and the conversions read the
+        ' stripped text.
         CapTotTons = Replace(txtCapcityTotalTons.Text, "K", "") 'Remove K if any on number
         ' An empty box gets "????", a red label and focus, and the calculation stops. On the next
         ' click, "????" fails the numeric test and shows the message box.
@@ -259,7 +260,7 @@ Partial Public Class Form1
             End If
         End If
         'Total tons
-        sngCapTotTons = Convert.ToSingle(txtCapcityTotalTons.Text)
+        sngCapTotTons = Convert.ToSingle(CapTotTons)
 
         Dim CapMinTons As String
         Dim sngCapMinTons As Single
@@ -278,7 +279,7 @@ Partial Public Class Form1
             End If
         End If
         'Min tons
-        sngCapMinTons = Convert.ToSingle(txtCapcityMinimumTons.Text)
+        sngCapMinTons = Convert.ToSingle(CapMinTons)
 
         Dim CondTemp As String
         Dim sngCondTemp As Single
@@ -297,7 +298,7 @@ Partial Public Class Form1
             End If
         End If
         'Condensing temp
-        sngCondTemp = Convert.ToSingle(txtCondensingTemp.Text)
+        sngCondTemp = Convert.ToSingle(CondTemp)
 
         Dim LiqSubCl As String
         Dim sngLiqSubCl As Single
@@ -315,7 +316,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
         End If
-        sngLiqSubCl = Convert.ToSingle(txtCapcityTotalTons.Text)
+        sngLiqSubCl = Convert.ToSingle(LiqSubCl)
 
         Dim SatSucTemp As String
         Dim sngSatSucTemp As Single
@@ -333,7 +334,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
         End If
-        sngSatSucTemp = Convert.ToSingle(txtCapcityTotalTons.Text)
+        sngSatSucTemp = Convert.ToSingle(SatSucTemp)
 
         Dim SucSuperHt As String
         Dim sngSucSuperHt As Single
@@ -352,7 +353,7 @@ Partial Public Class Form1
             End If
         End If
         'Suction superheat
-        sngSucSuperHt = Convert.ToSingle(txtSuctionSuperheat.Text)
+        sngSucSuperHt = Convert.ToSingle(SucSuperHt)
 
         Dim mesbox As String
         'save new entry to notice the user not to have future incorrect data from the previous project
@@ -385,22 +386,22 @@ Partial Public Class Form1
         End If
 
         'Rest of the variables
-        sn2 = Convert.ToSingle(txtCapcityTotalTons.Text)
+        sn2 = Convert.ToSingle(CapTotTons)
         'sn2 total tons
 
-        sn3 = Convert.ToSingle(txtCapcityMinimumTons.Text)
+        sn3 = Convert.ToSingle(CapMinTons)
         'sn3 min tons
 
-        sn4 = Convert.ToSingle(txtCondensingTemp.Text)
+        sn4 = Convert.ToSingle(CondTemp)
         'sn4 condensing temp
 
-        sn5 = Convert.ToSingle(txtLiquidSubcooling.Text)
+        sn5 = Convert.ToSingle(LiqSubCl)
         'sn5 liquid subcooling value
 
-        sn6 = Convert.ToSingle(txtSaturatedSuctionTemp.Text)
+        sn6 = Convert.ToSingle(SatSucTemp)
         'sn6 saturated suction temp
 
-        sn7 = Convert.ToSingle(txtSuctionSuperheat.Text)
+        sn7 = Convert.ToSingle(SucSuperHt)
         'sn7 suction superheat
 
         'strings
@@ -421,7 +422,7 @@ Partial Public Class Form1
         If txtLiqLengthTotalFt.Text.Trim = "" Then
             sn8 = 0
         Else
-            sn8 = Convert.ToSingle(txtLiqLengthTotalFt.Text)
+            sn8 = Convert.ToSingle(LiqLineLen)
         End If
         'sn8 liquid total feet
 
@@ -587,16 +588,19 @@ Partial Public Class Form1
         'sn34 psi loss
 
         'change the condensing temp, liquid subcooling, suction saturated, and suction superheat variables according to Refrig 
-        If lstRefrig.SelectedIndex = 0 Then
-            txtCondensingTemp.Text = Cond22
-            txtLiquidSubcooling.Text = SubCl22
-            txtSaturatedSuctionTemp.Text = Suct22
-            txtSuctionSuperheat.Text = SH22
-        ElseIf lstRefrig.SelectedIndex = 1 Then
-            txtCondensingTemp.Text = Cond22
-            txtLiquidSubcooling.Text = SubCl22
-            txtSaturatedSuctionTemp.Text = Suct22
-            txtSuctionSuperheat.Text = SH22
+        ' As on loading, only a job never saved takes the defaults; a saved job keeps its own.
+        If PipingJobBook.Items.Item(CurrentAddressIndex - 1).CondensingTemp Is Nothing Then
+            If lstRefrig.SelectedIndex = 0 Then
+                txtCondensingTemp.Text = Cond22
+                txtLiquidSubcooling.Text = SubCl22
+                txtSaturatedSuctionTemp.Text = Suct22
+                txtSuctionSuperheat.Text = SH22
+            ElseIf lstRefrig.SelectedIndex = 1 Then
+                txtCondensingTemp.Text = Cond22
+                txtLiquidSubcooling.Text = SubCl22
+                txtSaturatedSuctionTemp.Text = Suct22
+                txtSuctionSuperheat.Text = SH22
+            End If
         End If
 
         Dim sngFactoryChargeOz As Single
@@ -643,7 +647,7 @@ Partial Public Class Form1
         ' Arguments are positional and several share the Single type, so a swapped pair still
         ' compiles. Any change here must follow the parameter order of PassLineValues exactly.
         ' CInt of a CheckState gives 0 for unchecked, 1 for checked and 2 for indeterminate.
-        area.PassLineValues(lstCompressorType.SelectedIndex, CInt(lstCustomerName.SelectedValue), tmp, sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, sn2, sn3, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, sn5, sn6, sn7, CInt(chkHeatPump.CheckState), CInt(chkUnderground.CheckState), sngOil78, sngOil118, sngFactoryChargeOz, sngFactoryChargeLbs, sngIncludedLineFt, sngCoilAddedOz, sngPer, sngFt, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, HgbOthertxt, sngHgbMult, ContractorCompanyName, ContractorName, Address1, Address2, City, StateCountry, PostalCode, PhoneNumber, FaxNumber, EmailAddress, txtLiqOtherDescription.Text, txtSucOtherDescription.Text, txtDisOtherDescription.Text)
+        area.PassLineValues(lstCompressorType.SelectedIndex, CInt(lstCustomerName.SelectedValue), tmp, sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, sn2, sn3, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, sn5, sn6, sn7, CInt(chkHeatPump.CheckState), CInt(chkUnderground.CheckState), sngOil78, sngOil118, sngFactoryChargeOz, sngFactoryChargeLbs, sngIncludedLineFt, sngCoilAddedOz, sngFt, sngPer, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, HgbOthertxt, sngHgbMult, ContractorCompanyName, ContractorName, Address1, Address2, City, StateCountry, PostalCode, PhoneNumber, FaxNumber, EmailAddress, txtLiqOtherDescription.Text, txtSucOtherDescription.Text, txtDisOtherDescription.Text)
         Me.Cursor = Cursors.Default
         ' Warnings are produced before the result dialog opens, so they appear on top of the
         ' dialog.

@@ -34,10 +34,11 @@ Public Class GuidelineAnswers
         xmlFileName = machineName + "\RefrigPipingGuidelines.xml"
         xsdFileName = machineName + "\RefrigPipingGuidelines.xsd"
 
-        '// Reading the Xml File
-        guidelinesDS.ReadXml(xmlFileName)
+        ' The schema is read before the data so that ReadXml fills the columns it defines.
         '// Read the XML Schema
         guidelinesDS.ReadXmlSchema(xsdFileName)
+        '// Reading the Xml File
+        guidelinesDS.ReadXml(xmlFileName)
 
         '// Get the Table object
         bookTable = guidelinesDS.Tables("Topic")

@@ -66,6 +66,7 @@ Public Class GuidelineQuestions
     ''' </summary>
     Public Function QuestionNumberValue() As Integer
 
+        QuestionNumberValue = -1
         If lstQuestion.SelectedIndex <> -1 Then
             QuestionNumberValue = lstQuestion.SelectedIndex
         End If
@@ -78,6 +79,7 @@ Public Class GuidelineQuestions
         guidelineAnswer.StrQuestion = QuestionNumberValue()
         Cursor.Current = Cursors.Default
         guidelineAnswer.ShowDialog()
+        guidelineAnswer.Dispose()
     End Sub
     Private Sub btnViewTopic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewTopic.Click
         If QuestionNumberValue() = -1 Then
@@ -90,6 +92,7 @@ Public Class GuidelineQuestions
         guidelineAnswer.StrQuestion = QuestionNumberValue()
         Cursor.Current = Cursors.Default
         guidelineAnswer.ShowDialog()
+        guidelineAnswer.Dispose()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -45,7 +45,13 @@ Private Sub btnClose_Click(ByVal sender As System.Object, _
                            ByVal e As System.EventArgs) Handles btnClose.Click
 
     ' Each box must hold a number in the current culture's format. An empty or non-numeric box
-    ' throws here, leaving earlier Form1 values already assigned and the form open.
+    ' shows a message and keeps the form open, with no Form1 value assigned.
+    For Each box As TextBox In New TextBox() {txtHgbLengthTotalFt, txtHgbElbow90Long, txtHgbElbow90Short, txtHgbElbow45, txtHgbValveCheck, txtHgbValveSolenoid, txtHgbVertRiserFt, txtHgbPsiLoss}
+        If Not IsNumeric(box.Text) Then
+            MessageBox.Show("You must enter a number in each hot gas bypass textbox.", "Warning")
+            Exit Sub
+        End If
+    Next
     Form1.HgbLinTotFt = Convert.ToSingle(txtHgbLengthTotalFt.Text) 'assign input data from form for export to FORM1
     Form1.HgbLinElb90LongDeg = Convert.ToSingle(txtHgbElbow90Long.Text)
     Form1.HgbLinElb90ShortDeg = Convert.ToSingle(txtHgbElbow90Short.Text)

@@ -53,8 +53,8 @@ Partial Public Class PipieSizeCalc
         intRefrigerant = intRefrig
         intCustomerNumber = intCustLastName
 
-        sngOil78 = Oil78
-        sngOil118 = Oil118
+        Oil78 = sngOil78
+        Oil118 = sngOil118
         sngFactoryChargeIbs = FactoryChargeIbs
         sngFactoryChargeOz = FactoryChargeOz
         ' Factory charge in ounces, at 16 oz per lb. For example, 5 lb and 4 oz gives 5 * 16 +
@@ -469,8 +469,8 @@ Partial Public Class PipieSizeCalc
                 lblDischargeLine.Visible = False
                 lblDisSuggestedLine.Visible = False
             End If
-            ' Same 1 ft threshold as the R-22 path. The reduced-load pass reuses Lline, Sline
-            ' and Dline rather than the Hgb objects.
+            ' Same 1 ft threshold as the R-22 path. The reduced-load pass fills the Hgb objects,
+            ' so the full-capacity results stay in Lline, Sline and Dline.
             If HgbLinTotFt >= 1 Then
                 R22Calc.eflag = 0
                 R22Sub.eflag = 0
@@ -480,7 +480,7 @@ Partial Public Class PipieSizeCalc
                 R22Pad19Loc = R22Sub.Spad1
                 R22Calc.CALCLIQPDB(sngHGBMin, sn4, sn5, sn6, sn7, R22Pad19Loc)
                 If sn8 > 0 Then
-                    Lline.LiquidLineB(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
+                    HgbLline.LiquidLineB(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
                 End If
                 If R22Calc.eflag = 1 Then
                     MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
@@ -489,7 +489,7 @@ Partial Public Class PipieSizeCalc
                 End If
                 R22Calc.CALCSUCPDB(sngHGBMin, sn6, sn7)
                 If sn17 > 0 Then
-                    Sline.SuctionLineB(sngHGBMin, sngHGBMin, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, R22Calc.SVol, R22Calc.LbMin, R22Calc.SDens, R22Calc.SVis, R22Calc.SucPsia, R22Calc.HV, R22Calc.HL)
+                    HgbSline.SuctionLineB(sngHGBMin, sngHGBMin, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, R22Calc.SVol, R22Calc.LbMin, R22Calc.SDens, R22Calc.SVis, R22Calc.SucPsia, R22Calc.HV, R22Calc.HL)
                     If R22Calc.eflag = 1 Then
                         MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                     ElseIf R22Sub.eflag = 1 Then
@@ -505,7 +505,7 @@ Partial Public Class PipieSizeCalc
                     End If
                 End If
                 If sn26 > 0 Then
-                    Dline.DischargeLineB(sngHGBMin, sngHGBMin, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                    HgbDline.DischargeLineB(sngHGBMin, sngHGBMin, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
                     If R22Calc.eflag = 1 Then
                         MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                     ElseIf R22Sub.eflag = 1 Then
@@ -516,7 +516,7 @@ Partial Public Class PipieSizeCalc
                 End If
                 ' This sizes the bypass run for 407C from its own length and fittings, using
                 ' the discharge properties last computed at sngHGBMin.
-                Dline.DischargeLineB(sngHGBMin, sngHGBMin, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                HgbDline.DischargeLineB(sngHGBMin, sngHGBMin, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
                 If R22Calc.eflag = 1 Then
                     MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                 ElseIf R22Sub.eflag = 1 Then
@@ -653,8 +653,7 @@ Partial Public Class PipieSizeCalc
                 lblDischargeLine.Visible = False
                 lblDisSuggestedLine.Visible = False
             End If
-            ' Same 1 ft threshold. The 134A reduced-load pass also reuses Lline, Sline and
-            ' Dline.
+            ' Same 1 ft threshold. The 134A reduced-load pass also fills the Hgb objects.
             If HgbLinTotFt >= 1 Then
                 R22Calc.eflag = 0
                 R22Sub.eflag = 0
@@ -664,7 +663,7 @@ Partial Public Class PipieSizeCalc
                 R22Pad15Loc = R22Sub.Spad1
                 R22Calc.CALCLIQPDA(sngHGBMin, sn4, sn5, sn6, sn7, R22Pad15Loc)
                 If sn8 > 0 Then
-                    Lline.LiquidLineA(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
+                    HgbLline.LiquidLineA(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
                 End If
                 If R22Calc.eflag = 1 Then
                     MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
@@ -673,7 +672,7 @@ Partial Public Class PipieSizeCalc
                 End If
                 R22Calc.CALCSUCPDA(sngHGBMin, sn6, sn7)
                 If sn17 > 0 Then
-                    Sline.SuctionLineA(sngHGBMin, sngHGBMin, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, R22Calc.SVol, R22Calc.LbMin, R22Calc.SDens, R22Calc.SVis, R22Calc.SucPsia, R22Calc.HV, R22Calc.HL)
+                    HgbSline.SuctionLineA(sngHGBMin, sngHGBMin, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, R22Calc.SVol, R22Calc.LbMin, R22Calc.SDens, R22Calc.SVis, R22Calc.SucPsia, R22Calc.HV, R22Calc.HL)
                     If R22Calc.eflag = 1 Then
                         MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                     ElseIf R22Sub.eflag = 1 Then
@@ -689,7 +688,7 @@ Partial Public Class PipieSizeCalc
                     End If
                 End If
                 If sn26 > 0 Then
-                    Dline.DischargeLineA(sngHGBMin, sngHGBMin, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                    HgbDline.DischargeLineA(sngHGBMin, sngHGBMin, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
                     If R22Calc.eflag = 1 Then
                         MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                     ElseIf R22Sub.eflag = 1 Then
@@ -700,7 +699,7 @@ Partial Public Class PipieSizeCalc
                 End If
                 ' This sizes the bypass run for 134A from its own length and fittings, using
                 ' the discharge properties last computed at sngHGBMin.
-                Dline.DischargeLineA(sngHGBMin, sngHGBMin, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                HgbDline.DischargeLineA(sngHGBMin, sngHGBMin, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
                 If R22Calc.eflag = 1 Then
                     MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                 ElseIf R22Sub.eflag = 1 Then
@@ -723,9 +722,8 @@ Partial Public Class PipieSizeCalc
             If sn8 > 0 Then
                 Lline.LiquidLineC(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
             End If
-            ' In the R410A path, a flag raised by CALCSUCPDC, CALCDISPDC or the full-capacity
-            ' DischargeLineC is first reported here or at a later check, since no check
-            ' follows those calls directly.
+            ' In the R410A path, a flag raised by CALCSUCPDC is first reported at a later
+            ' check, since no check follows that call directly.
             If R22Calc.eflag = 1 Then
                 MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
             ElseIf R22Sub.eflag = 1 Then
@@ -781,6 +779,11 @@ Partial Public Class PipieSizeCalc
             ' Discharge properties for R410A run whether or not a discharge line is sized. The
             ' copies below come from this call.
             R22Calc.CALCDISPDC(sn2, sn6, sn7)
+            If R22Calc.eflag = 1 Then
+                MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
+            ElseIf R22Sub.eflag = 1 Then
+                MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Sub)", MsgBoxStyle.Exclamation)
+            End If
             R22CalcDVol = R22Calc.DVol
             R22CalcLbMin = R22Calc.LbMin
             R22CalcDDens = R22Calc.DDens
@@ -790,6 +793,11 @@ Partial Public Class PipieSizeCalc
             R22CalcDisPsia = R22Calc.DisPsia
             If sn26 > 0 Then
                 Dline.DischargeLineC(sn2, sn3, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                If R22Calc.eflag = 1 Then
+                    MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
+                ElseIf R22Sub.eflag = 1 Then
+                    MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Sub)", MsgBoxStyle.Exclamation)
+                End If
                 lblGrossCapLossBtuh.Visible = False
             Else
                 Me.Controls.Add(lblSucGross)
@@ -816,7 +824,7 @@ Partial Public Class PipieSizeCalc
                 lblDischargeLine.Visible = False
                 lblDisSuggestedLine.Visible = False
             End If
-            ' Same 1 ft threshold. The R410A reduced-load pass reuses Lline, Sline and Dline.
+            ' Same 1 ft threshold. The R410A reduced-load pass also fills the Hgb objects.
             If HgbLinTotFt >= 1 Then
                 R22Calc.eflag = 0
                 R22Sub.eflag = 0
@@ -826,7 +834,7 @@ Partial Public Class PipieSizeCalc
                 R22Pad143Loc = R22Sub.Spad1
                 R22Calc.CALCLIQPDC(sngHGBMin, sn4, sn5, sn6, sn7, R22Pad143Loc)
                 If sn8 > 0 Then
-                    Lline.LiquidLineC(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
+                    HgbLline.LiquidLineC(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
                 End If
                 If R22Calc.eflag = 1 Then
                     MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
@@ -835,7 +843,7 @@ Partial Public Class PipieSizeCalc
                 End If
                 R22Calc.CALCSUCPDC(sngHGBMin, sn6, sn7)
                 If sn17 > 0 Then
-                    Sline.SuctionLineC(sngHGBMin, sngHGBMin, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, R22Calc.SVol, R22Calc.LbMin, R22Calc.SDens, R22Calc.SVis, R22Calc.SucPsia, R22Calc.HV, R22Calc.HL)
+                    HgbSline.SuctionLineC(sngHGBMin, sngHGBMin, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, R22Calc.SVol, R22Calc.LbMin, R22Calc.SDens, R22Calc.SVis, R22Calc.SucPsia, R22Calc.HV, R22Calc.HL)
                     If R22Calc.eflag = 1 Then
                         MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                     ElseIf R22Sub.eflag = 1 Then
@@ -851,7 +859,7 @@ Partial Public Class PipieSizeCalc
                     End If
                 End If
                 If sn26 > 0 Then
-                    Dline.DischargeLineC(sngHGBMin, sngHGBMin, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                    HgbDline.DischargeLineC(sngHGBMin, sngHGBMin, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
                     If R22Calc.eflag = 1 Then
                         MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                     ElseIf R22Sub.eflag = 1 Then
@@ -862,7 +870,7 @@ Partial Public Class PipieSizeCalc
                 End If
                 ' This sizes the bypass run for R410A from its own length and fittings, using
                 ' the discharge properties last computed at sngHGBMin.
-                Dline.DischargeLineC(sngHGBMin, sngHGBMin, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
+                HgbDline.DischargeLineC(sngHGBMin, sngHGBMin, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, R22Calc.DVol, R22Calc.LbMin, R22Calc.DDens, R22Calc.DVis, R22Calc.HV, R22Calc.HL, R22Calc.DisPsia)
                 If R22Calc.eflag = 1 Then
                     MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
                 ElseIf R22Sub.eflag = 1 Then

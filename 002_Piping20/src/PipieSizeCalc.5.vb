@@ -87,9 +87,10 @@ LL400:
         End If
 LL450:
         X = X + 1
-        ' Rows 3 up to LLMax - 1 are tested, and the first that meets both limits wins. For LLMax
-        ' above 3, a failed search leaves X equal to LLMax, the row LLSel was preset to.
+        ' Rows 3 up to LLMax - 1 are tested, and the first that meets both limits wins. A failed
+        ' search shows row LLMax, the row LLSel was preset to.
         If X < LLMax Then GoTo LL400
+        X = .LLSel
 LL475:
         .txtLiqNominalTons.Text = Str(sn2)
         .txtLiqSizeOD.Text = .Fraction(.Lline.LIQAR(X, 0))
@@ -372,7 +373,7 @@ sl960:
                 GoTo 28152
             End If
 
-            If .Sline.SUCAR(SLTPointer, 1) > 7 / 8 Then
+            If .Sline.SUCAR(SLTPointer, 0) > 7 / 8 Then
 sl1040:
                 SucOil = ((Info.sn17 - Ft) / Per) * Oil118
                 .txtSucTotAddOil.Text = Str(.RpFunc.RNDNBR(SucOil))
@@ -407,7 +408,7 @@ sl1040:
             GoTo 28152
         End If
 
-        If .Sline.SUCAR(SLMPointer, 1) > 7 / 8 Then
+        If .Sline.SUCAR(SLMPointer, 0) > 7 / 8 Then
 
             SucOil = (SucOilLineLength / Per) * Oil118
 
@@ -552,7 +553,7 @@ dl194:
                         If .RpFunc.RNDNBR(.Dline.DISAR(Size, 8)) > 3000 Then
                             DLMSel = Size
                             DLMPointer = Size
-                            DLTRiserSize = 1
+                            DLTRiserSize = Size
                             GoTo dl375
                         Else
                         End If
@@ -620,7 +621,7 @@ dl490:
             GoTo dl495
         End If
         If sn3 = sn2 Then
-            If .Dline.DISAR(DLTPointer, 1) <= 7 / 8 Then
+            If .Dline.DISAR(DLTPointer, 0) <= 7 / 8 Then
 
                 DisOil = ((sn26 - Ft) / Per) * Oil78
 
@@ -656,7 +657,7 @@ dl490:
         SucOilLineLength = sn32 + (ChargeDiff - sn32)
         'FOLLOWING CALCULATION OK FOR BOTH CONDENSING UNTI OR COMPRESSOR BELOW CASE
 dl505:
-        If .Dline.DISAR(DLMPointer, 1) <= 7 / 8 Then
+        If .Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
 
             'DETERMINE ADDITIONAL OIL REQUIREMENT FOR RISER LINE
             DisOil = (SucOilLineLength / Per) * Oil78

@@ -204,9 +204,8 @@ Partial Public Class PipieSizeCalc
             txtSucVertLbsLine.Text = Str$(RpFunc.RNDNBR(Sline.SUCAR(SLMPointer, 16), 1))
 
 
-            ' Tests column 4 against 1000 and requires sngSn23 > 0, while the decrement tests
-            ' column 8 against 700.
-            If sngSn23 > 0 And Sline.SUCAR(PointerNew, 4) < 1000 Then
+            ' Same low-velocity test as the decrement, column 8 against 700, when sngSn23 > 0.
+            If sngSn23 > 0 And Sline.SUCAR(PointerNew, 8) < 700 Then
                 SelectSucMsg = 22
                 SelectSuctionWarning()
             End If

@@ -80,7 +80,7 @@ Partial Public Class PipieSizeCalc
             Exit Sub
         ElseIf sngSn32 = 0 Then
             ' Sizes up to 7/8 in OD use the Oil78 rate per Per feet; larger sizes use Oil118.
-            If Dline.DISAR(DLTPointer, 1) <= 7 / 8 Then
+            If Dline.DISAR(DLTPointer, 0) <= 7 / 8 Then
                 DisOil = (sngSn26 - Ft) / Per * Oil78
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 Exit Sub
@@ -457,8 +457,12 @@ Partial Public Class PipieSizeCalc
         End If
 
         ' The oil result is written to the discharge added-oil box and DisOil, replacing whatever
-        ' the discharge routines put there.
-        If sngSn3 = sngSn2 Or sngSn32 = 0 Then
+        ' the discharge routines put there. No oil is added within Ft, and Per = 0 guards the
+        ' divisions below.
+        If sngSn26 <= Ft Or Per = 0.0# Then
+            txtDisTotAddOil.Text = "0"
+            GoTo CheckHgbMinSize
+        ElseIf sngSn3 = sngSn2 Or sngSn32 = 0 Then
             If HgbDline.DISAR(DLTPointer, 0) <= 7 / 8 Then
                 DisOil = (sngSn26 - Ft) / Per * Oil78
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
@@ -564,13 +568,13 @@ CheckHgbMinSize:
             End If
         End If
 
-        ' This is the only HGB step that returns 0 added oil when sngSn26 <= Ft or Per is 0. That
-        ' exit skips the minimum-size step.
+        ' When sngSn26 <= Ft or Per is 0 this step returns 0 added oil, and that exit skips the
+        ' minimum-size step.
         If sngSn26 <= Ft Or Per = 0.0# Then ' If Suction line should contain all ail in circuit no oil traps
             txtDisTotAddOil.Text = "0"
             Exit Sub
         ElseIf sngSn3 = sngSn2 Or sngSn32 = 0 Then
-            If HgbDline.DISAR(DLTPointer, 1) <= 7 / 8 Then
+            If HgbDline.DISAR(DLTPointer, 0) <= 7 / 8 Then
                 DisOil = (sngSn26 - Ft) / Per * Oil78
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 GoTo CheckHgbMinSize

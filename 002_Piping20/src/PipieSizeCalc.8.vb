@@ -103,7 +103,7 @@ Partial Public Class PipieSizeCalc
         Dim LiquidLineStaticPressureDropLength As String
         Dim LiquidLineVelocityLength As String
         Dim RefrigerantLineWeightLength As String
-        Dim ts As String
+        Dim ts As String = ""
         Dim StrDeviceTwoName As String
         Dim max As Integer
         Dim LiqOtherDescriptionLength As String
@@ -137,18 +137,20 @@ Partial Public Class PipieSizeCalc
         Dim strWarningMessage As String
         Dim outPutFileName As String
 
-        Dim ts1 As String
-        Dim ts2 As String
+        Dim ts1 As String = ""
+        Dim ts2 As String = ""
         Dim ts3 As String
-        Dim ts4 As String
-        Dim s3 As String
-        Dim s4 As String
+        Dim ts4 As String = ""
+        ' The right-hand column values start empty, for a job with neither a suction nor a
+        ' discharge line.
+        Dim s3 As String = ""
+        Dim s4 As String = ""
         Dim s5 As String
 
-        Dim ts5 As String
+        Dim ts5 As String = ""
         Dim ts6 As String
         Dim ts7 As String
-        Dim ts8 As String
+        Dim ts8 As String = ""
         Dim ts9 As String
         Dim ts10 As String
         Dim ts11 As String
@@ -379,8 +381,8 @@ Partial Public Class PipieSizeCalc
         End If
 
         ' Suction takes precedence. When sngSn17 is positive, the discharge figures are not used
-        ' even if sngSn26 is also positive. If neither is positive, neither branch runs and
-        ' strSectionOne, strText and the right-hand column values stay unassigned.
+        ' even if sngSn26 is also positive. If neither is positive, neither branch runs,
+        ' strSectionOne and strText stay unassigned and the right-hand column values stay empty.
         If sngSn17 > 0 Then
             strSectionOne = "SUCTION LINE:"
             ' s4, ts1, ts2, ts4, ts5, ts and ts8 become the right-hand column of the input table.
@@ -532,12 +534,11 @@ Partial Public Class PipieSizeCalc
                 MinSuggestedSize = lblSucMinSuggestedSize.Text
             End If
 
-            ' The gap after the horizontal size is 34 minus the length of the vertical label, not
-            ' the horizontal one. When the vertical label is hidden, MinSuggestedSize is "" and
-            ' the gap is 34 spaces.
+            ' The gap after the horizontal label is 34 minus its length, so the vertical section
+            ' heading starts in the same column whatever the horizontal label says.
             strText = "SUCTION LINE:         " _
             & vbCrLf & "*Total Capacity/Tons =  " & TotCapTonsLength & "Minimum Capacity/Tons =  " & TotalMinCapacityTons & vbCrLf _
-            & vbCrLf & "Horizontal Section : " & lblSucSuggestedLine.Text & InsertPrintSpace(34 - MinSuggestedSize.Length) & "Vertical Section: " & MinSuggestedSize & vbCrLf
+            & vbCrLf & "Horizontal Section : " & lblSucSuggestedLine.Text & InsertPrintSpace(34 - lblSucSuggestedLine.Text.Length) & "Vertical Section: " & MinSuggestedSize & vbCrLf
 
             strText = strText & vbCrLf & "Full Capacity: " & vbCrLf _
             & "Size       Equiv.      P/D        Vel.      Lbs.-       Size       Riser      P/D        Vel." & vbCrLf _
@@ -747,7 +748,7 @@ Partial Public Class PipieSizeCalc
         End If
         Sn2Length = sngHgbLinTotFt.ToString
         If Sn2Length.Length < 3 Then
-            Dim sn2LengthPrintSpace As Integer = 3 - s4.Length
+            Dim sn2LengthPrintSpace As Integer = 3 - Sn2Length.Length
             strTemp1 = InsertPrintSpace(sn2LengthPrintSpace)
             Sn2Length = strTemp1 & Sn2Length
         End If
@@ -966,16 +967,16 @@ Partial Public Class PipieSizeCalc
             ts = strTemp1 & ts
         End If
         ' SucOtherDescription is not a local either, so the leading spaces added here stay on it
-        ' after this method returns. It is right-aligned in 15 characters.
+        ' after this method returns. It and s3 are right-aligned in 15 characters.
         If SucOtherDescription.Length < 15 Then
             Dim SucOtherDescriptionPrintSpace As Integer = 15 - SucOtherDescription.Length
             strTemp1 = InsertPrintSpace(SucOtherDescriptionPrintSpace)
             SucOtherDescription = strTemp1 & SucOtherDescription
         End If
-        If SucOtherDescription.Length < 15 Then
-            Dim SucOtherDescriptionPrintSpace As Integer = 15 - SucOtherDescription.Length
-            strTemp1 = InsertPrintSpace(SucOtherDescriptionPrintSpace)
-            SucOtherDescription = strTemp1 & SucOtherDescription
+        If s3.Length < 15 Then
+            Dim s3PrintSpace As Integer = 15 - s3.Length
+            strTemp1 = InsertPrintSpace(s3PrintSpace)
+            s3 = strTemp1 & s3
         End If
 
 
@@ -1249,7 +1250,7 @@ Partial Public Class PipieSizeCalc
         & "                                           " & strSectionOne & vbCrLf
 
         ' Each row pairs a left-hand input with the matching suction or discharge value. "Type Of
-        ' Pipe" is always Copper, and "Other" always prints SucOtherDescription.
+        ' Pipe" is always Copper, and "Other" prints that line's own description, s3.
         strFileText = strFileText & "Refrigerant ................... " _
         & RefrigerantType & "Length - Total ft. .......  " _
         & s4 & vbCrLf _
@@ -1267,7 +1268,7 @@ Partial Public Class PipieSizeCalc
         & "Liquid Subcooling deg. F ......... " & Sn10Length _
         & "Vertical Riser ft. .......  " & ts & vbCrLf _
         & "Saturated Suction Temp deg. F ...." _
-        & Sn11Length & "Other.............. " & SucOtherDescription & vbCrLf _
+        & Sn11Length & "Other.............. " & s3 & vbCrLf _
         & "Suction Superheat-deg. F ........." _
         & Sn13Length & "psi loss ................. " & ts8 & vbCrLf
 

@@ -177,7 +177,7 @@ Public Class R22Calc
         Dim Visc As Single
         Dim Kine1 As Single
         x = R22Sub.GETVISC(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         ' x is the key returned by GETVISC. An exact TempF row is used when one matches; otherwise
         ' the row picked by the LessThan lookup is used.
         If RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "TempF", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") = x Then
@@ -202,7 +202,7 @@ Public Class R22Calc
         Dim Visc As Single
         Dim Kine1 As Single
         x = R22Sub.GETVISC(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         If RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "TempF", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") = x Then
             Visc = RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "ViscosityV", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
         Else
@@ -457,7 +457,7 @@ err:    eflag = 1
         Dim x As String
         Dim Visc, Kine1 As Single
         x = R22Sub.GETVISCA(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         ' Here a zero density is rejected before the table lookup.
         If Dens = 0 Then
             eflag = 1
@@ -475,7 +475,7 @@ err:    eflag = 1
         Dim x As String
         Dim Visc, Kine1 As Single
         x = R22Sub.GETVISCA(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         If RPCalcXmlDataSet.RefrigCalc("TempF", x, "TempF", "Prop134A", "Prop134A.xml", "Prop134A.xsd") = x Then
             Visc = RPCalcXmlDataSet.RefrigCalc("TempF", x, "ViscosV", "Prop134A", "Prop134A.xml", "Prop134A.xsd") * 0.41338
         Else
@@ -879,22 +879,22 @@ err:    eflag = 1
     ''' </summary>
     Public Sub CALCVISB(ByVal T As Single, ByVal Dens As Single)
         R22Sub.GETVISCB(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         Kine = R22Sub.LCP407 * (0.00067197 / Dens)
     End Sub
     Public Sub CALCVIS1B(ByVal T As Single, ByVal Dens As Single)
         R22Sub.GETVISCB(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         Kine = R22Sub.VCP407 * (0.00067197 / Dens)
     End Sub
     Public Sub CALCVIS1C(ByVal T As Single, ByVal Dens As Single)
         R22Sub.GETVISCC(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         Kine = R22Sub.VCP410 * (0.00067197 / Dens)
     End Sub
     Public Sub CALCVISC(ByVal T As Single, ByVal Dens As Single)
         R22Sub.GETVISCC(T)
-        If R22Sub.eflag = 1 Then Exit Sub
+        If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         Kine = R22Sub.LCP410 * (0.00067197 / Dens)
     End Sub
     Public Sub GETSHSB(ByVal H1 As Single, ByVal S1 As Single)

@@ -66,7 +66,7 @@ SUCTIONLOOP:
         ' method receives it in that slot.
         CLen = SUCAR(zind, 1)
         S1 = sn17 - Math.Abs(sn23)
-3:      R22Calc.CALCLBC(CLen, S1, Vol)
+3:      R22Calc.CALCLB(CLen, S1, Vol)
         ' Any eflag of 1 ends the call at once. Cells written before the failure keep their new
         ' values, and the rest keep the previous call's values.
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -546,6 +546,7 @@ SUCTIONLOOP2:
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 3) = R22Calc.FrcLoss + sn25
 8:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, Math.Abs(sn23), Dg)
+        If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 15) = R22Calc.FrcLoss
 9:      zind = zind + 1
         If zind < 17 Then GoTo SUCTIONLOOP2

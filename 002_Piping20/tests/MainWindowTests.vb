@@ -68,11 +68,18 @@ Public Class MainWindowTests
         Dim saved As String = File.ReadAllText(BrandForm.GetFileName())
         File.Delete(BrandForm.GetFileName())
         Try
+            Dim keptOpen As Boolean, written As Boolean
             OnModal(Of BrandForm)(Sub(choice)
+                                      ' OK with no brand picked writes nothing and keeps asking.
+                                      Click(choice, "mOkButton")
+                                      keptOpen = choice.Visible
+                                      written = File.Exists(BrandForm.GetFileName())
                                       CType(Box(choice, "mBrandCombo"), ComboBox).SelectedItem = "Coleman"
                                       Click(choice, "mOkButton")
                                   End Sub)
             Using first As Form1 = Start()
+                Assert.True(keptOpen)
+                Assert.False(written)
                 Assert.Equal("Coleman Comfort Cooling Piping Program", first.Text)
                 Assert.True(first.Enabled)
             End Using
@@ -161,10 +168,17 @@ Public Class MainWindowTests
     Public Sub CalculateSavesTheJobAndReachesTheResultsForm()
         ShowTab(window, 2)
         Box(window, "txtJobName").Text = "Five ton"
-        Box(window, "txtCapcityTotalTons").Text = "5"
+        ' A K after the number is allowed.
+        Box(window, "txtCapcityTotalTons").Text = "5K"
         Box(window, "txtCapcityMinimumTons").Text = "5"
         Box(window, "txtLiqLengthTotalFt").Text = "50"
         Box(window, "txtSucLengthTotalFt").Text = "50"
+        ' A new default condensing temperature, not refreshed into the job.
+        OnModal(Of Options)(Sub(options)
+                                Box(options, "txtR22CondTempDegF").Text = "120"
+                                Click(options, "btnOptionsClose")
+                            End Sub)
+        Click(window, "btnRefrigOptions")
         Dim results As Form = Nothing
         ' Yes to the save prompt; the warnings come first, then the results.
         OnModal(Of Form)(Sub(prompt)
@@ -181,6 +195,9 @@ Public Class MainWindowTests
                          End Sub)
         Click(window, "btnRefrigCalc")
         Assert.IsType(Of PipieSizeCalc)(results)
+        Assert.Equal(5!, window.sn2)
+        ' The saved job keeps the temperature it was calculated with.
+        Assert.Equal("115", Box(window, "txtCondensingTemp").Text)
         Assert.Equal("Five ton", window.PipingJobBook.Items(0).JobName)
         Assert.Equal("1", window.PipingJobBook.Items(0).JobNumber)
     End Sub
