@@ -141,8 +141,6 @@ Partial Public Class PipieSizeCalc
         Dim ts2 As String = ""
         Dim ts3 As String
         Dim ts4 As String = ""
-        ' The right-hand column values start empty, for a job with neither a suction nor a
-        ' discharge line.
         Dim s3 As String = ""
         Dim s4 As String = ""
         Dim s5 As String
