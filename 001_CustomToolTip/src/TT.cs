@@ -98,8 +98,8 @@ namespace CustomToolTip
 		/// <summary>
 		/// Creates a new TT window with the callout tip at the provided X location.
 		/// </summary>
-		/// <param name="xx">The X location of the callout tip.</param>
-		public TT(int xx)
+		/// <param name="pointX">The X location of the callout tip.</param>
+		public TT(int pointX)
 		{
             //
             // Required for Windows Form Designer support
@@ -109,7 +109,7 @@ namespace CustomToolTip
 			mCallout = CalloutPosition.Bottom;
 			// Starts empty so OnPaint has a string to draw before String is set.
 			mString = "";
-			mPointX = xx;
+			mPointX = pointX;
 		}
 		#endregion
 		#region Properties
@@ -272,22 +272,22 @@ namespace CustomToolTip
 					rRight - MARGIN, rBottom);
 
 				// Calculate these values ahead of time to simplify future lines
-				int tip = mPointX - MARGIN;
+				int baseLeft = mPointX - MARGIN;
 				// The arrow base spans mPointX - MARGIN to mPointX + MARGIN with its apex at
 				// mPointX. For example, PointX 50 gives a base from 40 to 60 with the tip at 50.
 				// The arrow stays on the straight edge only while PointX lies between 2 * MARGIN
 				// and Width - 2 * MARGIN.
-				int left = tip + MARGIN;
-				int right = left + MARGIN;
+				int apex = baseLeft + MARGIN;
+				int baseRight = apex + MARGIN;
 
 				// Bottom edge with callout
 				mPath.AddLine(rRight - MARGIN, rBottom,
-					right, rBottom);
-				mPath.AddLine(right, rBottom, 
-					left, rHeight);
-				mPath.AddLine(left, rHeight, 
-					tip, rBottom);
-				mPath.AddLine(tip, rBottom, 
+					baseRight, rBottom);
+				mPath.AddLine(baseRight, rBottom, 
+					apex, rHeight);
+				mPath.AddLine(apex, rHeight, 
+					baseLeft, rBottom);
+				mPath.AddLine(baseLeft, rBottom, 
 					rLeft + MARGIN, rBottom);
 
 				// Bottom left corner
@@ -305,29 +305,29 @@ namespace CustomToolTip
 			}
 			else
 			{
-				// The top-arrow shape is the bottom-arrow shape moved down by CALLOUT_SIZE; 18
-				// here is CALLOUT_SIZE plus the corner depth.
-				int rOff = CALLOUT_SIZE + 10;
+				// The top-arrow shape is the bottom-arrow shape moved down by CALLOUT_SIZE; rOff
+				// is CALLOUT_SIZE plus the corner depth.
+				int rOff = CALLOUT_SIZE + MARGIN;
 				mPath.AddBezier(rLeft, rTop + rOff,
 					rLeft, rTop + rOff - 5,
 					rLeft + MARGIN - 5, rTop + CALLOUT_SIZE,
 					rLeft + MARGIN, rTop + CALLOUT_SIZE);
 				
 				// Calculate these values ahead of time to simplify future lines
-				int tip = mPointX - MARGIN;
-				int left = tip + MARGIN;
-				int right = left + MARGIN;
+				int baseLeft = mPointX - MARGIN;
+				int apex = baseLeft + MARGIN;
+				int baseRight = apex + MARGIN;
 
 				// Top edge with callout
 				mPath.AddLine(rLeft + MARGIN, rTop + CALLOUT_SIZE, 
-					tip, rTop + CALLOUT_SIZE);
+					baseLeft, rTop + CALLOUT_SIZE);
 
-				mPath.AddLine(tip, rTop + CALLOUT_SIZE, 
-					left, rTop);
-				mPath.AddLine(left, rTop, 
-					right, rTop + CALLOUT_SIZE);
+				mPath.AddLine(baseLeft, rTop + CALLOUT_SIZE, 
+					apex, rTop);
+				mPath.AddLine(apex, rTop, 
+					baseRight, rTop + CALLOUT_SIZE);
 
-				mPath.AddLine(right, rTop + CALLOUT_SIZE, 
+				mPath.AddLine(baseRight, rTop + CALLOUT_SIZE, 
 					rRight - MARGIN, rTop + CALLOUT_SIZE);
 
 				// Top right corner
