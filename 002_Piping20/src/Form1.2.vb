@@ -15,7 +15,7 @@ Partial Public Class Form1 : Inherits System.Windows.Forms.Form
 
         ' Tabs are matched by their Name string, so renaming a tab page stops this branch from
         ' matching.
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             If Me.AddressBook.Items.Count > 1 Then
                 ' Reads the item before the last one, so the last item's number is ignored. With 5
                 ' items it reads index 3 and returns that item's CustomerNumber + 1.
@@ -26,7 +26,7 @@ Partial Public Class Form1 : Inherits System.Windows.Forms.Form
                 Return 1
             End If
 
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             If Me.PipingJobBook.Items.Count > 1 Then
                 ' Same rule as the customer list. With 3 jobs it reads index 1 and returns that
                 ' JobNumber + 1.

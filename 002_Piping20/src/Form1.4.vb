@@ -20,11 +20,11 @@ Partial Public Class Form1
     ''' record, which also fills the contractor values passed to the calculation.
     ''' </summary>
     Public Sub UpdateCurrentAddress()
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             Dim customer As Address = Me.AddressBook.Items.Item(Me.CurrentAddressIndex - 1)
             ShowRecord(customer, tabCustomer, "")
             lblAddressNumber.Text = customer.CustomerNumber
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             Dim job As PipingJob = Me.PipingJobBook.Items.Item(Me.CurrentAddressIndex - 1)
             ' The lists go first: their change handlers rewrite the temperature and minimum boxes.
             lstRefrig.SelectedIndex = Convert.ToInt32(job.RefrigerantType)
@@ -47,7 +47,7 @@ Partial Public Class Form1
             HgbLinNetVertRiserFt = Convert.ToSingle(job.HgbVertRiserFt)
             HgbLinPsiLoss = Convert.ToSingle(job.HgbPsiLoss)
             HgbOthertxt = job.HgbOtherDescription
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabContractor" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabContractor" Then
             Dim contractor As Contractor = Me.ContractorBook.Items.Item(0)
             ShowRecord(contractor, tabContractor, "Contractor")
             txtComapnyContactName.Text = contractor.ContractorName
@@ -69,13 +69,13 @@ Partial Public Class Form1
     ''' writes the books and shows the record again.
     ''' </summary>
     Private Sub StoreCurrentAddress()
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             Dim customer As Address = Me.AddressBook.Items.Item(Me.CurrentAddressIndex - 1)
             If customer.CustomerNumber Is Nothing Then
                 customer.CustomerNumber = AddConuntPlusOne().ToString
             End If
             StoreRecord(customer, tabCustomer, "")
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             Dim job As PipingJob = Me.PipingJobBook.Items.Item(Me.CurrentAddressIndex - 1)
             If job.JobNumber Is Nothing Then
                 job.JobNumber = AddConuntPlusOne().ToString
@@ -95,7 +95,7 @@ Partial Public Class Form1
             job.HgbVertRiserFt = HgbLinNetVertRiserFt.ToString
             job.HgbPsiLoss = HgbLinPsiLoss.ToString
             job.HgbOtherDescription = HgbOthertxt
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabContractor" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabContractor" Then
             Dim contractor As Contractor = Me.ContractorBook.Items.Item(0)
             StoreRecord(contractor, tabContractor, "Contractor")
             contractor.ContractorName = txtComapnyContactName.Text
@@ -222,7 +222,7 @@ Partial Public Class Form1
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' The record buttons serve the Customer and Piping tabs, so they move to the one selected;
         ' each handler then acts on that tab's book, from its first record.
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Or TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Or TabControl1.SelectedTab.Name = "tabPiping" Then
             For Each recordButton As Button In New Button() {btnPrevious, btnNext, btnNew, btnDelete, btnUpdate, btnSave, btnCancel}
                 recordButton.Parent = TabControl1.SelectedTab
             Next
@@ -238,12 +238,12 @@ Partial Public Class Form1
         caption.Alignment = StringAlignment.Center
         caption.LineAlignment = StringAlignment.Center
         e.Graphics.FillRectangle(New SolidBrush(BrandColor), e.Bounds)
-        e.Graphics.DrawString(TabControl1.TabPages(e.Index).Text, e.Font, Brushes.White, RectangleF.op_Implicit(e.Bounds), caption)
+        e.Graphics.DrawString(TabControl1.TabPages(e.Index).Text, e.Font, Brushes.White, e.Bounds, caption)
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         StoreCurrentAddress()
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             RefreshCustomerList()
         End If
         ' Back from a new record to the browse buttons, as Cancel leaves them.
@@ -258,14 +258,14 @@ Partial Public Class Form1
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         StoreCurrentAddress()
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             RefreshCustomerList()
         End If
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         DeleteAddress(Me.CurrentAddressIndex)
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             RefreshCustomerList()
         End If
     End Sub

@@ -12,7 +12,7 @@ Partial Public Class Form1
 
 #Region "Methods"
     Public Sub DeleteAddress(ByVal index As Integer)
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             ' The index is 1-based, hence the -1. When the list becomes empty, a blank entry is
             ' added so there is always a current entry to show. Otherwise the index is clamped, so
             ' deleting the last entry moves to the new last one. For example, deleting 5 of 5
@@ -25,7 +25,7 @@ Partial Public Class Form1
                     index = Me.AddressBook.Items.Count
                 End If
             End If
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             Me.PipingJobBook.Items.RemoveAt(index - 1)
             If Me.PipingJobBook.Items.Count = 0 Then
                 Me.PipingJobBook.AddPipingJob()
@@ -50,7 +50,7 @@ Partial Public Class Form1
 
         Me.btnUpdate.Visible = True
 
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             ' The check runs before the delete below. An index of 3 or more becomes at least 2
             ' afterwards, so there is still an earlier entry to go back to.
             If CurrentAddressIndex >= 3 Then
@@ -58,7 +58,7 @@ Partial Public Class Form1
             ElseIf CurrentAddressIndex < 3 Then
                 Me.btnPrevious.Visible = False
             End If
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             If CurrentAddressIndex >= 3 Then
                 Me.btnPrevious.Visible = True
             ElseIf CurrentAddressIndex < 3 Then
@@ -89,10 +89,10 @@ Partial Public Class Form1
         Me.btnSave.Visible = True
         Me.btnCancel.Visible = True
 
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             AddNewAddress()
             Me.btnPrevious.Visible = False
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             AddNewPipingJob()
 
             ' Defaults are written after the job is added, so a new piping job starts with these
@@ -138,9 +138,9 @@ Partial Public Class Form1
         ' Going back from the first entry wraps to the last. For example, with 4 entries, index 1
         ' becomes 4.
         If index = 0 Then
-            If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+            If TabControl1.SelectedTab.Name = "tabCustomer" Then
                 index = Me.AddressBook.Items.Count
-            ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+            ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
                 index = Me.PipingJobBook.Items.Count
             End If
         End If
@@ -155,12 +155,12 @@ Partial Public Class Form1
     Public Sub MoveNext()
         Dim index As Integer = Me.CurrentAddressIndex + 1
 
-        If TabControl1.SelectedTab.Name.ToString = "tabCustomer" Then
+        If TabControl1.SelectedTab.Name = "tabCustomer" Then
             ' Going forward past the last entry wraps to the first.
             If index > Me.AddressBook.Items.Count Then
                 index = 1
             End If
-        ElseIf TabControl1.SelectedTab.Name.ToString = "tabPiping" Then
+        ElseIf TabControl1.SelectedTab.Name = "tabPiping" Then
             If index > Me.PipingJobBook.Items.Count Then
                 index = 1
             End If
@@ -237,7 +237,7 @@ Partial Public Class Form1
 
     Private Sub btnRefrigCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefrigCalc.Click
         'Initialize the variable to pass
-        Dim area As PipieSizeCalc
+        Dim results As PipieSizeCalc
 
         Dim CapTotTons As String 'Temporary string variable used to test null and remove K if any
         Dim sngCapTotTons As Single
@@ -355,16 +355,16 @@ Partial Public Class Form1
         'Suction superheat
         sngSucSuperHt = Convert.ToSingle(SucSuperHt)
 
-        Dim mesbox As String
+        Dim strAction As String
         'save new entry to notice the user not to have future incorrect data from the previous project
-        If IntSaveUpdate = 0 Then ' if the user save or updated then will not ask him to do it again
+        If intSaveUpdate = 0 Then ' if the user save or updated then will not ask him to do it again
             If btnSave.Visible = True Then
-                mesbox = "save"
+                strAction = "save"
             ElseIf btnUpdate.Visible = True Then
-                mesbox = "update"
+                strAction = "update"
             End If
 
-            If MessageBox.Show("Before the program calculates do you want to " & mesbox & " this piping job ?", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Before the program calculates do you want to " & strAction & " this piping job ?", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 save_job()
             End If
         End If
@@ -411,11 +411,11 @@ Partial Public Class Form1
         'Values to pass to the shared module
         'total system tons is greater than 30 or less than 1, this system is out of the range of this program
         If sn2 < 1 Or sn2 > 30 Then
-            Dim somte As String
-            somte = "This application is outside the range of the design criteria for this program."
-            somte = somte & System.Environment.NewLine
-            somte = somte & "It is not recommended to install this application. Please contact factory support for more information."
-            MessageBox.Show(somte, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            Dim strWarning As String
+            strWarning = "This application is outside the range of the design criteria for this program."
+            strWarning = strWarning & System.Environment.NewLine
+            strWarning = strWarning & "It is not recommended to install this application. Please contact factory support for more information."
+            MessageBox.Show(strWarning, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End If
 
         ' Optional length, fitting and pressure-loss boxes left blank count as 0.
@@ -632,28 +632,28 @@ Partial Public Class Form1
 
         ' A new result form is made for each calculation, so no values carry over from a previous
         ' run.
-        area = New PipieSizeCalc
-        area.Info = Me
+        results = New PipieSizeCalc
+        results.Info = Me
         ' The wait cursor covers only the PassLineValues call.
         Me.Cursor = Cursors.WaitCursor
-        Dim tmp As Integer
-        tmp = lstRefrig.SelectedIndex
+        Dim intRefrig As Integer
+        intRefrig = lstRefrig.SelectedIndex
         ' Refrigerant index 0 is passed as 0, and every later index is passed as 3. An unselected
         ' list (-1) is passed through unchanged.
-        If tmp > 0 Then
-            tmp = 3
+        If intRefrig > 0 Then
+            intRefrig = 3
         End If
 
         ' Arguments are positional and several share the Single type, so a swapped pair still
         ' compiles. Any change here must follow the parameter order of PassLineValues exactly.
         ' CInt of a CheckState gives 0 for unchecked, 1 for checked and 2 for indeterminate.
-        area.PassLineValues(lstCompressorType.SelectedIndex, CInt(lstCustomerName.SelectedValue), tmp, sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, sn2, sn3, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, sn5, sn6, sn7, CInt(chkHeatPump.CheckState), CInt(chkUnderground.CheckState), sngOil78, sngOil118, sngFactoryChargeOz, sngFactoryChargeLbs, sngIncludedLineFt, sngCoilAddedOz, sngFt, sngPer, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, HgbOthertxt, sngHgbMult, ContractorCompanyName, ContractorName, Address1, Address2, City, StateCountry, PostalCode, PhoneNumber, FaxNumber, EmailAddress, txtLiqOtherDescription.Text, txtSucOtherDescription.Text, txtDisOtherDescription.Text)
+        results.PassLineValues(lstCompressorType.SelectedIndex, CInt(lstCustomerName.SelectedValue), intRefrig, sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, sn2, sn3, sn17, sn18, sn19, sn20, sn21, sn22, sn23, sn25, sn26, sn27, sn28, sn29, sn30, sn31, sn32, sn34, sn5, sn6, sn7, CInt(chkHeatPump.CheckState), CInt(chkUnderground.CheckState), sngOil78, sngOil118, sngFactoryChargeOz, sngFactoryChargeLbs, sngIncludedLineFt, sngCoilAddedOz, sngFt, sngPer, HgbLinTotFt, HgbLinElb90LongDeg, HgbLinElb90ShortDeg, HgbLinElb45Deg, HgbLinValveChkEa, HgbLinValveSolGlobEa, HgbLinNetVertRiserFt, HgbLinPsiLoss, HgbOthertxt, sngHgbMult, ContractorCompanyName, ContractorName, Address1, Address2, City, StateCountry, PostalCode, PhoneNumber, FaxNumber, EmailAddress, txtLiqOtherDescription.Text, txtSucOtherDescription.Text, txtDisOtherDescription.Text)
         Me.Cursor = Cursors.Default
         ' Warnings are produced before the result dialog opens, so they appear on top of the
         ' dialog.
-        area.btnWarnings_Click(Me, Nothing)
+        results.btnWarnings_Click(Me, Nothing)
         ' The dialog is modal, so this handler does not return until the user closes the results.
-        area.ShowDialog()
+        results.ShowDialog()
 
     End Sub
 
@@ -703,7 +703,7 @@ Partial Public Class Form1
 
         ' Changing the compressor type clears the saved flag, so the next calculation asks again
         ' whether to save the job.
-        IntSaveUpdate = 0
+        intSaveUpdate = 0
 
         ' MinCapTons converts the total with Convert.ToSingle, so it is only called when the text
         ' is numeric. This avoids a format exception while the box is empty or holds "????".

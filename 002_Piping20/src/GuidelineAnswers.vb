@@ -8,7 +8,7 @@ Public Class GuidelineAnswers
     ''' Zero-based position of the topic in the Topic table, taken from the list's selected index
     ''' rather than its QuestionNumber.
     ''' </summary>
-    Public StrQuestion As Integer
+    Public QuestionIndex As Integer
 
     Public Sub New()
         MyBase.New()
@@ -23,7 +23,7 @@ Public Class GuidelineAnswers
         Dim xmlFileName, xsdFileName As String
 
         ' Intializing the Xml and Schema File.
-        Dim machineName As String = Environment.CurrentDirectory
+        Dim appDirectory As String = Environment.CurrentDirectory
         guidelinesDS = New DataSet
         Dim bookTable As DataTable
         Dim selectedRows() As DataRow
@@ -31,8 +31,8 @@ Public Class GuidelineAnswers
 
         ' Both files are looked up in the current working directory, which need not be the program
         ' folder.
-        xmlFileName = machineName + "\RefrigPipingGuidelines.xml"
-        xsdFileName = machineName + "\RefrigPipingGuidelines.xsd"
+        xmlFileName = appDirectory + "\RefrigPipingGuidelines.xml"
+        xsdFileName = appDirectory + "\RefrigPipingGuidelines.xsd"
 
         ' The schema is read before the data so that ReadXml fills the columns it defines.
         '// Read the XML Schema
@@ -47,9 +47,8 @@ Public Class GuidelineAnswers
         selectedRows = bookTable.Select(filter)
 
         Dim mthRow As DataRow
-        ' The position must be below the row count; the string is converted back to an Integer
-        ' index.
-        mthRow = selectedRows(StrQuestion.ToString)
+        ' The position must be below the row count.
+        mthRow = selectedRows(QuestionIndex)
 
         txtAnswer.Text = ""
         lblQuestion.Text = ""

@@ -23,13 +23,13 @@ Public Class GuidelineQuestions
     Private Sub bindXmlLstQuestions()
         ' Intializing the Xml and Schema File.
 
-        Dim machineName As String = Environment.CurrentDirectory
+        Dim appDirectory As String = Environment.CurrentDirectory
         guidelinesDS = New DataSet
         Dim bookTable As DataTable
         ' These are the same files GuidelineAnswers reads. FileMode.Open throws if either one is
         ' missing.
-        xmlFileName = machineName + "\RefrigPipingGuidelines.xml"
-        xsdFileName = machineName + "\RefrigPipingGuidelines.xsd"
+        xmlFileName = appDirectory + "\RefrigPipingGuidelines.xml"
+        xsdFileName = appDirectory + "\RefrigPipingGuidelines.xsd"
 
         Dim fsXml As New FileStream(xmlFileName, FileMode.Open)
         Dim fsXSD As New FileStream(xsdFileName, FileMode.Open)
@@ -76,7 +76,7 @@ Public Class GuidelineQuestions
     Private Sub lstQuestion_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstQuestion.DoubleClick
         Cursor.Current = Cursors.WaitCursor
         Dim guidelineAnswer As New GuidelineAnswers
-        guidelineAnswer.StrQuestion = QuestionNumberValue()
+        guidelineAnswer.QuestionIndex = QuestionNumberValue()
         Cursor.Current = Cursors.Default
         guidelineAnswer.ShowDialog()
         guidelineAnswer.Dispose()
@@ -89,7 +89,7 @@ Public Class GuidelineQuestions
 
         Cursor.Current = Cursors.WaitCursor
         Dim guidelineAnswer As New GuidelineAnswers
-        guidelineAnswer.StrQuestion = QuestionNumberValue()
+        guidelineAnswer.QuestionIndex = QuestionNumberValue()
         Cursor.Current = Cursors.Default
         guidelineAnswer.ShowDialog()
         guidelineAnswer.Dispose()
