@@ -343,8 +343,8 @@ Partial Public Class PipieSizeCalc
     ''' the bypass total steps do.
     ''' </summary>
     Sub ShowHgbMinSize()
-        Dim LL32, SN10, SN2 As Single
-        Dim DMin As Single
+        Dim DisOilT, Cut, DisOilM As Single
+        Dim CutOilNew As Single
         Dim l As Short = DLMPointer
         txtHgbMinSizeOD.Text = Fraction(HgbDline.DISAR(l, 0))
         txtHgbMinPressureDropPsi.Text = Str(RpFunc.RNDNBR(HgbDline.DISAR(l, 7), 1))
@@ -383,32 +383,32 @@ Partial Public Class PipieSizeCalc
             txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
             Exit Sub
         End If
-        DMin = sngSn26 - Ft
+        CutOilNew = sngSn26 - Ft
 
-        If Not (DMin > Ft) Then
-            SN10 = sngSn32 + (DMin - sngSn32)
+        If Not (CutOilNew > Ft) Then
+            Cut = sngSn32 + (CutOilNew - sngSn32)
             If HgbDline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-                DisOil = (SN10 / Per * Oil78)
+                DisOil = (Cut / Per * Oil78)
             Else
-                DisOil = (SN10 / Per * Oil118)
+                DisOil = (Cut / Per * Oil118)
             End If
             txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
             Exit Sub
         End If
 
-        DMin = DMin - sngSn32
-        SN10 = sngSn32
+        CutOilNew = CutOilNew - sngSn32
+        Cut = sngSn32
         If HgbDline.DISAR(DLTPointer, 0) <= 7 / 8 Then
-            LL32 = (DMin / Per * Oil78)
+            DisOilT = (CutOilNew / Per * Oil78)
         Else
-            LL32 = (DMin / Per * Oil118)
+            DisOilT = (CutOilNew / Per * Oil118)
         End If
         If HgbDline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-            SN2 = (SN10 / Per * Oil78)
+            DisOilM = (Cut / Per * Oil78)
         Else
-            SN2 = (SN10 / Per * Oil118)
+            DisOilM = (Cut / Per * Oil118)
         End If
-        DisOil = LL32 + SN2
+        DisOil = DisOilT + DisOilM
         txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
     End Sub
 #End Region

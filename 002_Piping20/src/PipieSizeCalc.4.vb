@@ -11,7 +11,7 @@ Partial Public Class PipieSizeCalc
     ''' additional and total charge. Order matters: the later steps read values and text boxes
     ''' left by the earlier ones.
     ''' </summary>
-    Public Sub PassLineValues(ByVal intCompressorType As Integer, ByVal intCustLastName As Integer, ByVal intRefrig As Integer, ByVal sn4 As Single, ByVal sn8 As Single, ByVal sn9 As Single, ByVal sn10 As Single, _
+    Public Sub PassLineValues(ByVal intCompressorType As Integer, ByVal intCustNumber As Integer, ByVal intRefrig As Integer, ByVal sn4 As Single, ByVal sn8 As Single, ByVal sn9 As Single, ByVal sn10 As Single, _
     ByVal sn11 As Single, ByVal sn12 As Single, ByVal sn13 As Single, ByVal sn14 As Single, ByVal sn16 As Single, ByVal sn2 As Single, ByVal sn3 As Single, _
     ByVal sn17 As Single, ByVal sn18 As Single, ByVal sn19 As Single, ByVal sn20 As Single, ByVal sn21 As Single, _
     ByVal sn22 As Single, ByVal sn23 As Single, ByVal sn25 As Single, ByVal sn26 As Single, ByVal sn27 As Single, _
@@ -30,7 +30,7 @@ Partial Public Class PipieSizeCalc
         ' Holds R22Sub.Spad1 right after a GETENTRO/GETENTROB call, so the value can be passed
         ' to the matching CALCLIQPD routine.
         Dim R22PadLoc As Single
-        Dim R22Pad19Loc As Single
+        Dim R22PadLocB As Single
 
         ' An intRefrig of 0 (R-22) takes 0.01. Every other value, including any outside 0 to
         ' 3, takes 0.006.
@@ -51,7 +51,7 @@ Partial Public Class PipieSizeCalc
         End If
 
         intRefrigerant = intRefrig
-        intCustomerNumber = intCustLastName
+        intCustomerNumber = intCustNumber
 
         Oil78 = sngOil78
         Oil118 = sngOil118
@@ -346,12 +346,12 @@ Partial Public Class PipieSizeCalc
             R22Calc.eflag = 0
             R22Sub.eflag = 0
             ' This is the 407C counterpart of GETENTRO. It has to come before Spad1 is read
-            ' into R22Pad19Loc.
+            ' into R22PadLocB.
             R22Sub.GETENTROB(sn6)
-            R22Pad19Loc = R22Sub.Spad1
+            R22PadLocB = R22Sub.Spad1
             ' The 407C path checks the flags right after the liquid properties as well as
             ' after the line sizing.
-            R22Calc.CALCLIQPDB(sn2, sn4, sn5, sn6, sn7, R22Pad19Loc)
+            R22Calc.CALCLIQPDB(sn2, sn4, sn5, sn6, sn7, R22PadLocB)
             If R22Calc.eflag = 1 Then
                 MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
             ElseIf R22Sub.eflag = 1 Then
@@ -477,8 +477,8 @@ Partial Public Class PipieSizeCalc
                 ' This clears flags left by the 407C full-capacity run before the reduced-load
                 ' pass starts.
                 R22Sub.GETENTROB(sn6)
-                R22Pad19Loc = R22Sub.Spad1
-                R22Calc.CALCLIQPDB(sngHGBMin, sn4, sn5, sn6, sn7, R22Pad19Loc)
+                R22PadLocB = R22Sub.Spad1
+                R22Calc.CALCLIQPDB(sngHGBMin, sn4, sn5, sn6, sn7, R22PadLocB)
                 If sn8 > 0 Then
                     HgbLline.LiquidLineB(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
                 End If
@@ -530,12 +530,12 @@ Partial Public Class PipieSizeCalc
             RefrigerantType = "134A"
             R22Calc.eflag = 0
             R22Sub.eflag = 0
-            ' This is the 134A counterpart of GETENTRO. R22Pad15Loc is declared in this
+            ' This is the 134A counterpart of GETENTRO. R22PadLocA is declared in this
             ' branch, so it exists only on this path.
             R22Sub.GETENTROA(sn6)
-            Dim R22Pad15Loc As Single
-            R22Pad15Loc = R22Sub.Spad1
-            R22Calc.CALCLIQPDA(sn2, sn4, sn5, sn6, sn7, R22Pad15Loc)
+            Dim R22PadLocA As Single
+            R22PadLocA = R22Sub.Spad1
+            R22Calc.CALCLIQPDA(sn2, sn4, sn5, sn6, sn7, R22PadLocA)
             If R22Calc.eflag = 1 Then
                 MsgBox("The program has encountered a calculation that it cannot perform. Please check all data and re-enter. (R22Calc)", MsgBoxStyle.Exclamation)
             ElseIf R22Sub.eflag = 1 Then
@@ -660,8 +660,8 @@ Partial Public Class PipieSizeCalc
                 ' This clears flags left by the 134A full-capacity run before the reduced-load
                 ' pass starts.
                 R22Sub.GETENTROA(sn6)
-                R22Pad15Loc = R22Sub.Spad1
-                R22Calc.CALCLIQPDA(sngHGBMin, sn4, sn5, sn6, sn7, R22Pad15Loc)
+                R22PadLocA = R22Sub.Spad1
+                R22Calc.CALCLIQPDA(sngHGBMin, sn4, sn5, sn6, sn7, R22PadLocA)
                 If sn8 > 0 Then
                     HgbLline.LiquidLineA(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
                 End If
@@ -713,12 +713,12 @@ Partial Public Class PipieSizeCalc
             RefrigerantType = "R410A"
             R22Calc.eflag = 0
             R22Sub.eflag = 0
-            ' This is the R410A counterpart of GETENTRO. R22Pad143Loc is declared in this
+            ' This is the R410A counterpart of GETENTRO. R22PadLocC is declared in this
             ' branch, so it exists only on this path.
             R22Sub.GETENTROC(sn6)
-            Dim R22Pad143Loc As Single
-            R22Pad143Loc = R22Sub.Spad1
-            R22Calc.CALCLIQPDC(sn2, sn4, sn5, sn6, sn7, R22Pad143Loc)
+            Dim R22PadLocC As Single
+            R22PadLocC = R22Sub.Spad1
+            R22Calc.CALCLIQPDC(sn2, sn4, sn5, sn6, sn7, R22PadLocC)
             If sn8 > 0 Then
                 Lline.LiquidLineC(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
             End If
@@ -831,8 +831,8 @@ Partial Public Class PipieSizeCalc
                 ' This clears flags left by the R410A full-capacity run before the
                 ' reduced-load pass starts.
                 R22Sub.GETENTROC(sn6)
-                R22Pad143Loc = R22Sub.Spad1
-                R22Calc.CALCLIQPDC(sngHGBMin, sn4, sn5, sn6, sn7, R22Pad143Loc)
+                R22PadLocC = R22Sub.Spad1
+                R22Calc.CALCLIQPDC(sngHGBMin, sn4, sn5, sn6, sn7, R22PadLocC)
                 If sn8 > 0 Then
                     HgbLline.LiquidLineC(sn4, sn8, sn9, sn10, sn11, sn12, sn13, sn14, sn16, R22Calc.LVol, R22Calc.LbMin, R22Calc.LDens, R22Calc.LVis, R22Calc.SatPsia)
                 End If
@@ -891,7 +891,7 @@ Partial Public Class PipieSizeCalc
             lblTAROz.Visible = True
             lblTotalSystemCharge.Visible = True
             lblTSCOz.Visible = True
-            Dim dblTotalAdditionalLineLength As Single
+            Dim sngTotalAdditionalRefg As Single
 
             ' Starts at 0. It stays 0 when neither box holds a positive number.
             Dim TotalLinesetLbs As Single
@@ -910,16 +910,16 @@ Partial Public Class PipieSizeCalc
 
             ' This reads values from the form's text boxes, so it has to follow ShowLineSize.
             ' An empty liquid-line box makes Convert.ToSingle throw a FormatException.
-            dblTotalAdditionalLineLength = TotalAdditionalRefg(Convert.ToSingle(txtliqRefrigerantLineIbs.Text), TotalLinesetLbs, sngSn8, sngIncludedLineLengthFt, sngCoilAddedOz)
+            sngTotalAdditionalRefg = TotalAdditionalRefg(Convert.ToSingle(txtliqRefrigerantLineIbs.Text), TotalLinesetLbs, sngSn8, sngIncludedLineLengthFt, sngCoilAddedOz)
             ' A negative result is shown as 0, so the total below is never less than the
             ' factory charge. For example, -3.2 becomes 0.
-            If (dblTotalAdditionalLineLength < 0) Then
-                dblTotalAdditionalLineLength = 0
+            If (sngTotalAdditionalRefg < 0) Then
+                sngTotalAdditionalRefg = 0
             End If
-            lblTALLDisplay.Text = dblTotalAdditionalLineLength.ToString
+            lblTALLDisplay.Text = sngTotalAdditionalRefg.ToString
             ' Total system charge is the clamped additional amount plus the factory charge in
             ' ounces, passed to RpFunc.RNDNBR with 2. For example, 12.5 + 84 = 96.5.
-            lblTSCDisplay.Text = RpFunc.RNDNBR(dblTotalAdditionalLineLength + sngFactoryChargeIbsOz, 2)
+            lblTSCDisplay.Text = RpFunc.RNDNBR(sngTotalAdditionalRefg + sngFactoryChargeIbsOz, 2)
         End If
     End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class PipieSizeCalc
         Dim AdditionalRefgOzFt As Single
         Dim AdjustedLengthFt As Single
         Dim AdditionalRefgOz As Single
-        Dim AdditionalRefgLbs As Single
+        Dim AdditionalRefgOzRounded As Single
 
         ' Pounds times 16 gives ounces, spread over the sn8 feet to get ounces per foot. Example:
         ' 2 lb liquid plus 1 lb line over 50 ft is 3 * 16 / 50 = 0.96 oz/ft. With 25 ft included
@@ -18,17 +18,16 @@ Partial Public Class PipieSizeCalc
         ' below CoilAddedOz.
         AdjustedLengthFt = sn8 - IncludedLineLengthFt
         AdditionalRefgOz = AdjustedLengthFt * AdditionalRefgOzFt + CoilAddedOz
-        ' The rounded figure is still in ounces; nothing here converts back to pounds.
-        AdditionalRefgLbs = .RpFunc.RNDNBR(AdditionalRefgOz)
-        Return AdditionalRefgLbs
+        AdditionalRefgOzRounded = .RpFunc.RNDNBR(AdditionalRefgOz)
+        Return AdditionalRefgOzRounded
     End With
     End Function
 
     Public Sub SelectLLine(ByVal sn2 As Single, ByVal sn5 As Single, ByVal intRefrig As Integer)
     With Me
         LLSel = 0
-        Dim HezizontalLimit As Double
-        Dim VerticalLimit As Double
+        Dim PressureDropLimit As Double
+        Dim VelocityLimit As Double
         Dim X As Byte = 3
         Dim LLMax As Integer
 
@@ -71,15 +70,15 @@ LL400:
         ' and the others allow 60. The 400 limit is checked against column 5, which is displayed
         ' as velocity.
         If intRefrig = 0 Or intRefrig = 1 Or intRefrig = 2 Then
-            HezizontalLimit = 35
-            VerticalLimit = 400
+            PressureDropLimit = PipingConstants.R22_Max_LiquidLine_DP
+            VelocityLimit = PipingConstants.R22_Max_LiquidLine_Velocity
         Else
-            HezizontalLimit = 60
-            VerticalLimit = 400
+            PressureDropLimit = PipingConstants.R410A_Max_LiquidLine_DP
+            VelocityLimit = PipingConstants.R410A_Max_LiquidLine_Velocity
         End If
 
-        If .RpFunc.RNDNBR(.Lline.LIQAR(X, 3) + .Lline.LIQAR(X, 4), 1) < HezizontalLimit Then
-            If .RpFunc.RNDNBR(.Lline.LIQAR(X, 5)) < VerticalLimit Then
+        If .RpFunc.RNDNBR(.Lline.LIQAR(X, 3) + .Lline.LIQAR(X, 4), 1) < PressureDropLimit Then
+            If .RpFunc.RNDNBR(.Lline.LIQAR(X, 5)) < VelocityLimit Then
                 .LLSel = X
                 .LLPointer = X
                 GoTo LL475
@@ -107,10 +106,10 @@ LL475:
         ' Unlike the selection limit above, only code 0 gets 35 here, so codes 1 and 2 warn only
         ' above 60.
         If intRefrig = 0 Then
-            max_liq_pressure_drop = 35
+            max_liq_pressure_drop = PipingConstants.R22_Max_LiquidLine_DP
 
         Else
-            max_liq_pressure_drop = 60
+            max_liq_pressure_drop = PipingConstants.R410A_Max_LiquidLine_DP
         End If
         If CDbl(.txtLiqTotalPressureDropPsi.Text) > max_liq_pressure_drop Then
             .SelectLiqMsg = 99
@@ -215,9 +214,9 @@ sl150:
         'Determine size of horizontal line at total and multiple tonnage
         SLMapPointer = 0
         If intRefrig = 0 Then
-            max_pressure_drop = 3
+            max_pressure_drop = PipingConstants.R22_Max_SuctionLine_DP
         Else
-            max_pressure_drop = 5
+            max_pressure_drop = PipingConstants.R410A_Max_SuctionLine_DP
         End If
 
         '***************** BEGIN *********************************
@@ -239,18 +238,16 @@ sl150:
                     ' the result is the smallest horizontal row N that has any passing riser row,
                     ' paired with its smallest passing riser row M. M never exceeds N.
                     For M = N To 1 Step -1
-                        Dim sngTotalPressureDropSubl As Single = .Sline.SUCAR(M, 15) + .Sline.SUCAR(N, 3)
                         ' Riser drop (column 15 of M) plus horizontal drop (column 3 of N) must
                         ' stay within 3 psi for code 0 or 5 psi otherwise. Riser velocity (column
                         ' 4) must also stay below 3000.
-                        If sngTotalPressureDropSubl <= max_pressure_drop And CDbl(Str(.RpFunc.RNDNBR(.Sline.SUCAR(M, 4), 1))) < 3000 Then
+                        If .Sline.SUCAR(M, 15) + .Sline.SUCAR(N, 3) <= max_pressure_drop And CDbl(Str(.RpFunc.RNDNBR(.Sline.SUCAR(M, 4), 1))) < 3000 Then
                             SLPointer = N
                             SRSize = M
                         End If
                     Next
                 Else
-                    Dim totalPressureDrop As Single = .Sline.SUCAR(N, 3)
-                    If totalPressureDrop <= max_pressure_drop Then
+                    If .Sline.SUCAR(N, 3) <= max_pressure_drop Then
                         SLPointer = N
                         SRSize = N
                     End If

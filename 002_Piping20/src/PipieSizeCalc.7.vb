@@ -19,8 +19,8 @@ Partial Public Class PipieSizeCalc
         strDischargeWarningMessage = ""
 
 
-        Dim LL32, SN10, SN2 As Single
-        Dim DMin As Single
+        Dim DisOilT, Cut, DisOilM As Single
+        Dim CutOilNew As Single
 
         ' A DLTSel of 0 means no program selection exists yet, so there is no row to step from.
         If DLTSel = 0 Then Exit Sub
@@ -90,7 +90,7 @@ Partial Public Class PipieSizeCalc
                 Exit Sub
             End If
         ElseIf sngSn3 <> sngSn2 Then
-            DMin = sngSn26 - Ft
+            CutOilNew = sngSn26 - Ft
 
         Else ' Suction line runs all oil in circuit. i.e. sn20 = 0
             txtDisTotAddOil.Text = "0"
@@ -98,47 +98,47 @@ Partial Public Class PipieSizeCalc
         End If
 
 
-        ' DMin is sngSn26 - Ft here. When it is not above Ft, the whole excess length is rated at
+        ' CutOilNew is sngSn26 - Ft here. When it is not above Ft, the whole excess length is rated at
         ' the minimum-line size.
-        If Not (DMin > Ft) Then
+        If Not (CutOilNew > Ft) Then
             ' Suction line carriers oil traps
-            SN10 = sngSn32 + (DMin - sngSn32)
+            Cut = sngSn32 + (CutOilNew - sngSn32)
 
             If Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-                DisOil = (SN10 / Per * Oil78)
+                DisOil = (Cut / Per * Oil78)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 Exit Sub
             ElseIf Dline.DISAR(DLMPointer, 0) > 7 / 8 Then
-                DisOil = (SN10 / Per * Oil118)
+                DisOil = (Cut / Per * Oil118)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 Exit Sub
             End If
         End If
 
-        ' The excess is split: DMin - sngSn32 is rated at the total-line size and sngSn32 at the
+        ' The excess is split: CutOilNew - sngSn32 is rated at the total-line size and sngSn32 at the
         ' minimum-line size.
-        DMin = DMin - Form1.sn32
-        SN10 = Form1.sn32
+        CutOilNew = CutOilNew - Form1.sn32
+        Cut = Form1.sn32
 
         If Dline.DISAR(DLTPointer, 0) <= 7 / 8 Then
-            LL32 = (DMin / Per * Oil78)
+            DisOilT = (CutOilNew / Per * Oil78)
         ElseIf Dline.DISAR(DLTPointer, 0) > 7 / 8 Then
-            LL32 = (DMin / Per * Oil118)
+            DisOilT = (CutOilNew / Per * Oil118)
         Else
 
         End If
 
         If Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-            SN2 = (SN10 / Per * Oil78)
+            DisOilM = (Cut / Per * Oil78)
         ElseIf Dline.DISAR(DLMPointer, 0) > 7 / 8 Then
-            SN2 = (SN10 / Per * Oil118)
+            DisOilM = (Cut / Per * Oil118)
         Else
 
         End If
 
         ' For example, sngSn26=300, Ft=50, sngSn32=100, Per=100, Oil118=6, Oil78=4, total 1-1/8 in
         ' and min 7/8 in: 150/100*6 + 100/100*4 = 9 + 4 = 13.
-        DisOil = LL32 + SN2
+        DisOil = DisOilT + DisOilM
         txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
         If sngSn32 = 0 Then Exit Sub
@@ -151,10 +151,10 @@ Partial Public Class PipieSizeCalc
     ''' </summary>
     Public Sub IncrDisMinSize()
         strDischargeWarningMessage = ""
-        Dim SN10, SN2 As Single
-        Dim LL32 As Single
-        Dim DMin As Single
-        Dim TST As String, CAP As String
+        Dim Cut, DisOilM As Single
+        Dim DisOilT As Single
+        Dim CutOilNew As Single
+        Dim VelocityS As String, VelocityF As String
 
         If DLMSel = 0 Then Exit Sub
         SelectDisMsg = 0
@@ -198,23 +198,23 @@ Partial Public Class PipieSizeCalc
                 SelectDischargeWarning(txtDisMinVelocityFpm.Text, 900)
             End If
         End If
-        TST = txtDisMinVelocityFpm.Text
-        CAP = txtDisMinVelocityFullCapcityFpm.Text
+        VelocityS = txtDisMinVelocityFpm.Text
+        VelocityF = txtDisMinVelocityFullCapcityFpm.Text
 
         ' Empty text and N/A are read as 0, because Convert.ToSingle throws on either string.
-        If TST = "" Then TST = "0"
-        If CAP = "" Or CAP = "N/A" Then CAP = "0"
+        If VelocityS = "" Then VelocityS = "0"
+        If VelocityF = "" Or VelocityF = "N/A" Then VelocityF = "0"
 
         ' The riser menu is only ever hidden here, when both velocities read under 3000; otherwise
         ' its visibility is left unchanged.
-        If Convert.ToSingle(TST) < 3000 Then
-            If Convert.ToSingle(CAP) < 3000 Then
+        If Convert.ToSingle(VelocityS) < 3000 Then
+            If Convert.ToSingle(VelocityF) < 3000 Then
                 mnuCalcRisers.Visible = False
             Else
                 'Do Nothing
             End If
-        ElseIf Convert.ToSingle(CAP) < 3000 Then
-            If Convert.ToSingle(TST) < 3000 Then
+        ElseIf Convert.ToSingle(VelocityF) < 3000 Then
+            If Convert.ToSingle(VelocityS) < 3000 Then
                 mnuCalcRisers.Visible = False
             Else
                 'Do Nothing
@@ -234,45 +234,45 @@ Partial Public Class PipieSizeCalc
                 Exit Sub
             End If
         ElseIf sngSn3 <> sngSn2 Then
-            DMin = sngSn26 - Ft
+            CutOilNew = sngSn26 - Ft
         Else ' Suction line runs all oil in circuit. i.e. sn20 = 0
             txtDisTotAddOil.Text = "0"
             Exit Sub
         End If
 
-        If Not (DMin > Ft) Then
+        If Not (CutOilNew > Ft) Then
             ' Suction line carriers oil traps
-            SN10 = sngSn32 + (DMin - sngSn32)
+            Cut = sngSn32 + (CutOilNew - sngSn32)
             If Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-                DisOil = (SN10 / Per * Oil78)
+                DisOil = (Cut / Per * Oil78)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 Exit Sub
             ElseIf Dline.DISAR(DLMPointer, 0) > 7 / 8 Then
-                DisOil = (SN10 / Per * Oil118)
+                DisOil = (Cut / Per * Oil118)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 Exit Sub
             End If
         End If
 
-        DMin = DMin - sngSn32
-        SN10 = sngSn32
+        CutOilNew = CutOilNew - sngSn32
+        Cut = sngSn32
 
         If Dline.DISAR(DLTPointer, 0) <= 7 / 8 Then
-            LL32 = (DMin / Per * Oil78)
+            DisOilT = (CutOilNew / Per * Oil78)
         ElseIf Dline.DISAR(DLTPointer, 0) > 7 / 8 Then
-            LL32 = (DMin / Per * Oil118)
+            DisOilT = (CutOilNew / Per * Oil118)
         Else
 
         End If
 
         If Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-            SN2 = (SN10 / Per * Oil78)
+            DisOilM = (Cut / Per * Oil78)
         ElseIf Dline.DISAR(DLMPointer, 0) > 7 / 8 Then
-            SN2 = (SN10 / Per * Oil118)
+            DisOilM = (Cut / Per * Oil118)
         Else
 
         End If
-        DisOil = LL32 + SN2
+        DisOil = DisOilT + DisOilM
         txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
 
@@ -283,9 +283,9 @@ Partial Public Class PipieSizeCalc
     ''' </summary>
     Public Sub DecrDisMinSize()
         strDischargeWarningMessage = ""
-        Dim LL32, SN10, SN2 As Single
-        Dim DMin As Single
-        Dim TST As String, CAP As String
+        Dim DisOilT, Cut, DisOilM As Single
+        Dim CutOilNew As Single
+        Dim VelocityS As String, VelocityF As String
 
         If DLMSel = 0 Then
             Exit Sub
@@ -330,21 +330,21 @@ Partial Public Class PipieSizeCalc
                 SelectDischargeWarning(txtDisMinVelocityFpm.Text, 900)
             End If
         End If
-        TST = txtDisMinVelocityFpm.Text
-        CAP = txtDisMinVelocityFullCapcityFpm.Text
-        If TST = "" Then TST = "0"
-        If CAP = "" Or CAP = "N/A" Then CAP = "0"
+        VelocityS = txtDisMinVelocityFpm.Text
+        VelocityF = txtDisMinVelocityFullCapcityFpm.Text
+        If VelocityS = "" Then VelocityS = "0"
+        If VelocityF = "" Or VelocityF = "N/A" Then VelocityF = "0"
         ' When sngSn3 equals sngSn2, the riser menu is hidden whatever the velocities are.
         If sngSn3 = sngSn2 Then
             mnuCalcRisers.Visible = False
-        ElseIf Convert.ToSingle(TST) < 3000 Then
-            If Convert.ToSingle(CAP) < 3000 Then
+        ElseIf Convert.ToSingle(VelocityS) < 3000 Then
+            If Convert.ToSingle(VelocityF) < 3000 Then
                 mnuCalcRisers.Visible = False
             Else
                 'Do Nothing
             End If
-        ElseIf Convert.ToSingle(CAP) < 3000 Then
-            If Convert.ToSingle(TST) < 3000 Then
+        ElseIf Convert.ToSingle(VelocityF) < 3000 Then
+            If Convert.ToSingle(VelocityS) < 3000 Then
                 mnuCalcRisers.Visible = False
             Else
                 'Do Nothing
@@ -365,47 +365,47 @@ Partial Public Class PipieSizeCalc
                 Exit Sub
             End If
         ElseIf sngSn3 <> sngSn2 Then
-            DMin = sngSn26 - Ft
+            CutOilNew = sngSn26 - Ft
         Else ' Suction line runs all oil in circuit. i.e. sn20 = 0
             txtDisTotAddOil.Text = "0"
             Exit Sub
         End If
 
 
-        If Not (DMin > Ft) Then
+        If Not (CutOilNew > Ft) Then
             ' Suction line carriers oil traps
-            SN10 = sngSn32 + (DMin - sngSn32)
+            Cut = sngSn32 + (CutOilNew - sngSn32)
             If Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-                DisOil = (SN10 / Per * Oil78)
+                DisOil = (Cut / Per * Oil78)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
                 Exit Sub
             ElseIf Dline.DISAR(DLMPointer, 0) > 7 / 8 Then
-                DisOil = (SN10 / Per * Oil118)
+                DisOil = (Cut / Per * Oil118)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 Exit Sub
             End If
         End If
 
-        DMin = DMin - sngSn32
-        SN10 = sngSn32
+        CutOilNew = CutOilNew - sngSn32
+        Cut = sngSn32
 
         If Dline.DISAR(DLTPointer, 0) <= 7 / 8 Then
-            LL32 = (DMin / Per * Oil78)
+            DisOilT = (CutOilNew / Per * Oil78)
         ElseIf Dline.DISAR(DLTPointer, 0) > 7 / 8 Then
-            LL32 = (DMin / Per * Oil118)
+            DisOilT = (CutOilNew / Per * Oil118)
         Else
 
         End If
 
         If Dline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-            SN2 = (SN10 / Per * Oil78)
+            DisOilM = (Cut / Per * Oil78)
         ElseIf Dline.DISAR(DLMPointer, 0) > 7 / 8 Then
-            SN2 = (SN10 / Per * Oil118)
+            DisOilM = (Cut / Per * Oil118)
         Else
 
         End If
-        DisOil = LL32 + SN2
+        DisOil = DisOilT + DisOilM
         txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
     End Sub
@@ -417,8 +417,8 @@ Partial Public Class PipieSizeCalc
     Public Sub IncrHgbTotSize()
         strHotGasBypassWarningMessage = ""
 
-        Dim LL32, SN10, SN2 As Single
-        Dim DMin As Single
+        Dim DisOilT, Cut, DisOilM As Single
+        Dim CutOilNew As Single
 
         If DLTSel = 0 Then Exit Sub
         SelectHgbMsg = 0
@@ -475,46 +475,46 @@ Partial Public Class PipieSizeCalc
                 GoTo CheckHgbMinSize
             End If
         ElseIf sngSn3 <> sngSn2 Then
-            DMin = sngSn26 - Ft
+            CutOilNew = sngSn26 - Ft
         Else ' Suction line runs all oil in circuit. i.e. sn20 = 0
             txtDisTotAddOil.Text = "0"
             Exit Sub
         End If
 
 
-        If Not (DMin > Ft) Then
+        If Not (CutOilNew > Ft) Then
             ' Suction line carriers oil traps
-            SN10 = sngSn32 + (DMin - sngSn32)
+            Cut = sngSn32 + (CutOilNew - sngSn32)
             If HgbDline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-                DisOil = (SN10 / Per * Oil78)
+                DisOil = (Cut / Per * Oil78)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 GoTo CheckHgbMinSize
             ElseIf HgbDline.DISAR(DLMPointer, 0) > 7 / 8 Then
-                DisOil = (SN10 / Per * Oil118)
+                DisOil = (Cut / Per * Oil118)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
                 GoTo CheckHgbMinSize
             End If
         End If
 
-        DMin = DMin - sngSn32
-        SN10 = sngSn32
+        CutOilNew = CutOilNew - sngSn32
+        Cut = sngSn32
         If HgbDline.DISAR(DLTPointer, 0) <= 7 / 8 Then
-            LL32 = (DMin / Per * Oil78)
+            DisOilT = (CutOilNew / Per * Oil78)
         ElseIf HgbDline.DISAR(DLTPointer, 0) > 7 / 8 Then
-            LL32 = (DMin / Per * Oil118)
+            DisOilT = (CutOilNew / Per * Oil118)
         Else
 
         End If
 
         If HgbDline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-            SN2 = (SN10 / Per * Oil78)
+            DisOilM = (Cut / Per * Oil78)
         ElseIf HgbDline.DISAR(DLMPointer, 0) > 7 / 8 Then
-            SN2 = (SN10 / Per * Oil118)
+            DisOilM = (Cut / Per * Oil118)
         Else
 
         End If
-        DisOil = LL32 + SN2
+        DisOil = DisOilT + DisOilM
         txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
 ' A net vertical riser of 0 ft leaves the HGB minimum size alone. Otherwise the minimum size is
@@ -531,8 +531,8 @@ CheckHgbMinSize:
     ''' </summary>
     Public Sub DecrHgbTotSize()
         strHotGasBypassWarningMessage = ""
-        Dim LL32, SN10, SN2 As Single
-        Dim DMin As Single
+        Dim DisOilT, Cut, DisOilM As Single
+        Dim CutOilNew As Single
 
         If DLTSel = 0 Then Exit Sub
         SelectHgbMsg = 0
@@ -584,44 +584,44 @@ CheckHgbMinSize:
                 GoTo CheckHgbMinSize
             End If
         ElseIf sngSn3 <> sngSn2 Then
-            DMin = sngSn26 - Ft
+            CutOilNew = sngSn26 - Ft
         Else ' Suction line runs all oil in circuit. i.e. sn20 = 0
             txtDisTotAddOil.Text = "0"
             Exit Sub
         End If
-        If Not (DMin > Ft) Then
+        If Not (CutOilNew > Ft) Then
             ' Suction line carriers oil traps
-            SN10 = sngSn32 + (DMin - sngSn32)
+            Cut = sngSn32 + (CutOilNew - sngSn32)
             If HgbDline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-                DisOil = (SN10 / Per * Oil78)
+                DisOil = (Cut / Per * Oil78)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 GoTo CheckHgbMinSize
             ElseIf HgbDline.DISAR(DLMPointer, 0) > 7 / 8 Then
-                DisOil = (SN10 / Per * Oil118)
+                DisOil = (Cut / Per * Oil118)
                 txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
                 GoTo CheckHgbMinSize
             End If
         End If
 
-        DMin = DMin - sngSn32
-        SN10 = sngSn32
+        CutOilNew = CutOilNew - sngSn32
+        Cut = sngSn32
 
         If HgbDline.DISAR(DLTPointer, 0) <= 7 / 8 Then
-            LL32 = (DMin / Per * Oil78)
+            DisOilT = (CutOilNew / Per * Oil78)
         ElseIf HgbDline.DISAR(DLTPointer, 0) > 7 / 8 Then
-            LL32 = (DMin / Per * Oil118)
+            DisOilT = (CutOilNew / Per * Oil118)
         Else
 
         End If
 
         If HgbDline.DISAR(DLMPointer, 0) <= 7 / 8 Then
-            SN2 = (SN10 / Per * Oil78)
+            DisOilM = (Cut / Per * Oil78)
         ElseIf HgbDline.DISAR(DLMPointer, 0) > 7 / 8 Then
-            SN2 = (SN10 / Per * Oil118)
+            DisOilM = (Cut / Per * Oil118)
         Else
 
         End If
-        DisOil = LL32 + SN2
+        DisOil = DisOilT + DisOilM
         txtDisTotAddOil.Text = Str(RpFunc.RNDNBR(DisOil, 0))
 
 CheckHgbMinSize:

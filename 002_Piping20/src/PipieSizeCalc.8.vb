@@ -33,9 +33,9 @@ Partial Public Class PipieSizeCalc
         Dim strModelNumber As String
         Dim TempAddressLine2 As String
         Dim TempAddresLine1 As String
-        Dim TotalPhoneFaxEmailLength As String
+        Dim CustomerPhoneFaxLength As String
         Dim CustomerPhoneEmail As String
-        Dim CustomerPhoneEmail1 As String
+        Dim ContractorPhoneFax As String
 
         Dim CustomerCity As String
         Dim CustomerStateCountry As String
@@ -55,10 +55,10 @@ Partial Public Class PipieSizeCalc
         Dim TotAddRefLength As String
         Dim TotalAddOilLength As String
         Dim CompMakeModelNoLength As String
-        Dim CustAddressFound As String
+        Dim ContractorAddress2 As String
         Dim CustMessageFound As String
-        Dim CustomerEmailFound As String
-        Dim CustomerSendMessageTo As String
+        Dim ContractorEmail As String
+        Dim CustomerPhoneFax As String
         Dim CustomerPhoneEmailLength As String
         Dim CompSerialNoLength As String
         Dim Sn17Length As String
@@ -72,23 +72,23 @@ Partial Public Class PipieSizeCalc
         Dim strTemp1 As String
         Dim strTemp2 As String
         Dim strTemp3 As String
-        Dim Sn2Length As String
-        Dim Sn3Length As String
-        Dim Sn4Length As String
-        Dim Sn5Length As String
-        Dim Sn6Length As String
+        Dim HgbLinTotFtLength As String
+        Dim HgbElbow90LongLength As String
+        Dim HgbElbow90ShortLength As String
+        Dim HgbValveCheckLength As String
+        Dim HgbValveSolenoidLength As String
         Dim Sn7Length As String
         Dim Sn8Length As String
         Dim Sn9Length As String
         Dim Sn10Length As String
         Dim Sn11Length As String
-        Dim Sn12Length As String
+        Dim Sn13Count As String
         Dim Sn13Length As String
-        Dim Sn14Length As String
+        Dim Sn15Count As String
         Dim Sn15Length As String
         Dim Sn16Length As String
         Dim s1Length As String
-        Dim s8Length As String
+        Dim s1Count As String
         Dim sn9Count As String
         Dim Sn11Count As String
         Dim Sn21Count As String
@@ -125,9 +125,9 @@ Partial Public Class PipieSizeCalc
         Dim LiqEquivFtLength As String
         Dim LiqPipePressureDropPsiLength As String
         Dim LiqStaticPressureDropPsiLength As String
-        Dim LiqVelocityfpmocityfpmLength As String
+        Dim LiqVelocityFpmLength As String
         Dim LiqRefrigerantLineIbsLength As String
-        Dim TotalMinCapacityTonsLength As String
+        Dim Sn16Count As String
         Dim TotalMinCapacityTons As String
         Dim SuctionLineLength As String
         Dim strSectionOne As String
@@ -146,24 +146,24 @@ Partial Public Class PipieSizeCalc
         Dim s5 As String
 
         Dim ts5 As String = ""
-        Dim ts6 As String
-        Dim ts7 As String
+        Dim DisRiserText As String
+        Dim DisMinPressureDropPsiLength As String
         Dim ts8 As String = ""
         Dim ts9 As String
-        Dim ts10 As String
-        Dim ts11 As String
-        Dim ts12 As String
+        Dim DisMinSizeODLength As String
+        Dim DisTotVelocityFpmLength As String
+        Dim DisTotCapTonsLength As String
 
         Dim MinSuggestedSizeLength As String
         Dim MinSuggestedSize As String
         Dim mln As Integer
         Dim mln1 As String
 
-        Dim ts13 As String
-        Dim ts14 As String
-        Dim ts15 As String
-        Dim ts16 As String
-        Dim ts17 As String
+        Dim DisTotEquivFtLength As String
+        Dim DisTotLbsLineLength As String
+        Dim DisTotPressureDropPsiLength As String
+        Dim DisTotSizeODLength As String
+        Dim DisMinVelocityFpmLength As String
         Dim ts18 As String
         Dim ts19 As String
         Dim ts20 As String
@@ -305,60 +305,60 @@ Partial Public Class PipieSizeCalc
         End If
 
         If strAddress2 = "" Then
-            CustAddressFound = ""
+            ContractorAddress2 = ""
         Else
-            CustAddressFound = strAddress2
+            ContractorAddress2 = strAddress2
         End If
 
         ' The str-prefixed fields here feed the contractor (right) column of the heading.
         ' CustomerPhone, CustomerFax and CustomerEmail feed the customer (left) column.
         If strPhoneNumber = "" Then
-            CustomerPhoneEmail1 = ""
+            ContractorPhoneFax = ""
         Else
-            CustomerPhoneEmail1 = strPhoneNumber
+            ContractorPhoneFax = strPhoneNumber
         End If
         ' With only a fax number, the contractor line is indented by ten spaces. With both
         ' numbers, phone and fax are separated by two spaces and the fax gets " Fax" after it.
         ' With neither, the line stays empty.
-        If CustomerPhoneEmail1 = "" Then
+        If ContractorPhoneFax = "" Then
             If strFaxNumber = "" Then
-                CustomerPhoneEmail1 = ""
+                ContractorPhoneFax = ""
             Else
-                CustomerPhoneEmail1 = "          " & strFaxNumber & " Fax"
+                ContractorPhoneFax = "          " & strFaxNumber & " Fax"
             End If
         Else
             If strFaxNumber = "" Then
-                CustomerPhoneEmail1 = CustomerPhoneEmail1
+                ContractorPhoneFax = ContractorPhoneFax
             Else
-                CustomerPhoneEmail1 = CustomerPhoneEmail1 & "  " & strFaxNumber & " Fax"
+                ContractorPhoneFax = ContractorPhoneFax & "  " & strFaxNumber & " Fax"
             End If
         End If
         If CustomerPhone = "" Then
-            CustomerSendMessageTo = ""
+            CustomerPhoneFax = ""
         Else
-            CustomerSendMessageTo = CustomerPhone
+            CustomerPhoneFax = CustomerPhone
         End If
         ' The customer line is combined the same way, but a fax-only line is indented by nine
         ' spaces instead of ten.
-        If CustomerSendMessageTo = "" Then
+        If CustomerPhoneFax = "" Then
             If CustomerFax = "" Then
-                CustomerSendMessageTo = ""
+                CustomerPhoneFax = ""
             Else
-                CustomerSendMessageTo = "         " & CustomerFax & " Fax"
+                CustomerPhoneFax = "         " & CustomerFax & " Fax"
             End If
         Else
             If CustomerFax = "" Then
-                CustomerSendMessageTo = CustomerSendMessageTo
+                CustomerPhoneFax = CustomerPhoneFax
             Else
-                CustomerSendMessageTo = CustomerSendMessageTo & "  " & CustomerFax & " Fax"
+                CustomerPhoneFax = CustomerPhoneFax & "  " & CustomerFax & " Fax"
             End If
         End If
-        TotalPhoneFaxEmailLength = CStr(CustomerSendMessageTo.Length)
+        CustomerPhoneFaxLength = CStr(CustomerPhoneFax.Length)
         strTemp = ""
         ' The combined line is padded to 43 characters. For example, a 12-character phone, two
         ' spaces, a 12-character fax and " Fax" make 30 characters, so 13 spaces are added.
-        If TotalPhoneFaxEmailLength < 43 Then
-            Dim printspaceNumber As Integer = 43 - TotalPhoneFaxEmailLength
+        If CustomerPhoneFaxLength < 43 Then
+            Dim printspaceNumber As Integer = 43 - CustomerPhoneFaxLength
 
             For intCount As Integer = 0 To printspaceNumber - 1
                 If strTemp = "" Then
@@ -367,15 +367,15 @@ Partial Public Class PipieSizeCalc
                     strTemp = strTemp & " "
                 End If
             Next
-            CustomerSendMessageTo = CustomerSendMessageTo & strTemp
+            CustomerPhoneFax = CustomerPhoneFax & strTemp
         Else
             'Do not add any print space
         End If
 
         If strEmailAddress = "" Then
-            CustomerEmailFound = ""
+            ContractorEmail = ""
         Else
-            CustomerEmailFound = strEmailAddress & ""
+            ContractorEmail = strEmailAddress & ""
         End If
 
         ' Suction takes precedence. When sngSn17 is positive, the discharge figures are not used
@@ -602,93 +602,92 @@ Partial Public Class PipieSizeCalc
                     TotalMinCapacityTons = txtDisMinCapcityTons.Text
                 End If
 
-                ' ts6 is the riser note printed in the discharge heading.
+                ' DisRiserText is the riser note printed in the discharge heading.
                 If sngSn32 > 0 Then
-                    ts6 = "[For single discharge riser]"
+                    DisRiserText = "[For single discharge riser]"
                 Else
-                    ts6 = "Riser Data"
+                    DisRiserText = "Riser Data"
                 End If
 
                 'Gross Capacity===============================
-                ts12 = txtDisTotalCapTons.Text
-                ' This uses the same 5-then-11 layout as the suction table. The ts names here are
-                ' column cells; ts9 holds the riser-ft cell, whereas the suction branch uses ts9
-                ' for a header row.
-                If ts12.Length < 5 Then
-                    Dim ts12PrintSpace As Integer = 5 - ts12.Length
-                    strTemp1 = InsertPrintSpace(ts12PrintSpace)
-                    ts12 = strTemp1 & ts12
+                DisTotCapTonsLength = txtDisTotalCapTons.Text
+                ' This uses the same 5-then-11 layout as the suction table. ts9 holds the riser-ft
+                ' cell here, whereas the suction branch uses ts9 for a header row.
+                If DisTotCapTonsLength.Length < 5 Then
+                    Dim DisTotCapTonsLengthPrintSpace As Integer = 5 - DisTotCapTonsLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotCapTonsLengthPrintSpace)
+                    DisTotCapTonsLength = strTemp1 & DisTotCapTonsLength
                 End If
-                If ts12.Length < 11 Then
-                    Dim ts12PrintSpace As Integer = 11 - ts12.Length
-                    strTemp1 = InsertPrintSpace(ts12PrintSpace)
-                    ts12 = ts12 & strTemp1
+                If DisTotCapTonsLength.Length < 11 Then
+                    Dim DisTotCapTonsLengthPrintSpace As Integer = 11 - DisTotCapTonsLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotCapTonsLengthPrintSpace)
+                    DisTotCapTonsLength = DisTotCapTonsLength & strTemp1
                 End If
-                ts16 = txtDisTotSizeOD.Text
-                If ts16.Length < 5 Then
-                    Dim ts16PrintSpace As Integer = 5 - ts16.Length
-                    strTemp1 = InsertPrintSpace(ts16PrintSpace)
-                    ts16 = strTemp1 & ts16
+                DisTotSizeODLength = txtDisTotSizeOD.Text
+                If DisTotSizeODLength.Length < 5 Then
+                    Dim DisTotSizeODLengthPrintSpace As Integer = 5 - DisTotSizeODLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotSizeODLengthPrintSpace)
+                    DisTotSizeODLength = strTemp1 & DisTotSizeODLength
                 End If
-                If ts16.Length < 11 Then
-                    Dim ts16PrintSpace As Integer = 11 - ts16.Length
-                    strTemp1 = InsertPrintSpace(ts16PrintSpace)
-                    ts16 = ts16 & strTemp1
+                If DisTotSizeODLength.Length < 11 Then
+                    Dim DisTotSizeODLengthPrintSpace As Integer = 11 - DisTotSizeODLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotSizeODLengthPrintSpace)
+                    DisTotSizeODLength = DisTotSizeODLength & strTemp1
                 End If
-                ts13 = txtDisTotEquivFt.Text
-                If ts13.Length < 5 Then
-                    Dim ts13PrintSpace As Integer = 5 - ts13.Length
-                    strTemp1 = InsertPrintSpace(ts13PrintSpace)
-                    ts13 = strTemp1 & ts13
+                DisTotEquivFtLength = txtDisTotEquivFt.Text
+                If DisTotEquivFtLength.Length < 5 Then
+                    Dim DisTotEquivFtLengthPrintSpace As Integer = 5 - DisTotEquivFtLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotEquivFtLengthPrintSpace)
+                    DisTotEquivFtLength = strTemp1 & DisTotEquivFtLength
                 End If
-                If ts13.Length < 11 Then
-                    Dim ts13PrintSpace As Integer = 11 - ts13.Length
-                    strTemp1 = InsertPrintSpace(ts13PrintSpace)
-                    ts13 = ts13 & strTemp1
+                If DisTotEquivFtLength.Length < 11 Then
+                    Dim DisTotEquivFtLengthPrintSpace As Integer = 11 - DisTotEquivFtLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotEquivFtLengthPrintSpace)
+                    DisTotEquivFtLength = DisTotEquivFtLength & strTemp1
                 End If
-                ts15 = txtDisTotPressureDropPsi.Text
-                If ts15.Length < 5 Then
-                    Dim ts15PrintSpace As Integer = 5 - ts15.Length
-                    strTemp1 = InsertPrintSpace(ts15PrintSpace)
-                    ts15 = strTemp1 & ts15
+                DisTotPressureDropPsiLength = txtDisTotPressureDropPsi.Text
+                If DisTotPressureDropPsiLength.Length < 5 Then
+                    Dim DisTotPressureDropPsiLengthPrintSpace As Integer = 5 - DisTotPressureDropPsiLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotPressureDropPsiLengthPrintSpace)
+                    DisTotPressureDropPsiLength = strTemp1 & DisTotPressureDropPsiLength
                 End If
-                If ts15.Length < 11 Then
-                    Dim ts15PrintSpace As Integer = 11 - ts15.Length
-                    strTemp1 = InsertPrintSpace(ts15PrintSpace)
-                    ts15 = ts15 & strTemp1
+                If DisTotPressureDropPsiLength.Length < 11 Then
+                    Dim DisTotPressureDropPsiLengthPrintSpace As Integer = 11 - DisTotPressureDropPsiLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotPressureDropPsiLengthPrintSpace)
+                    DisTotPressureDropPsiLength = DisTotPressureDropPsiLength & strTemp1
                 End If
-                ts11 = txtDisTotVelocityFpm.Text
-                If ts11.Length < 5 Then
-                    Dim ts11PrintSpace As Integer = 5 - ts11.Length
-                    strTemp1 = InsertPrintSpace(ts11PrintSpace)
-                    ts11 = strTemp1 & ts11
+                DisTotVelocityFpmLength = txtDisTotVelocityFpm.Text
+                If DisTotVelocityFpmLength.Length < 5 Then
+                    Dim DisTotVelocityFpmLengthPrintSpace As Integer = 5 - DisTotVelocityFpmLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotVelocityFpmLengthPrintSpace)
+                    DisTotVelocityFpmLength = strTemp1 & DisTotVelocityFpmLength
                 End If
-                If ts11.Length < 11 Then
-                    Dim ts11PrintSpace As Integer = 11 - ts11.Length
-                    strTemp1 = InsertPrintSpace(ts11PrintSpace)
-                    ts11 = ts11 & strTemp1
+                If DisTotVelocityFpmLength.Length < 11 Then
+                    Dim DisTotVelocityFpmLengthPrintSpace As Integer = 11 - DisTotVelocityFpmLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotVelocityFpmLengthPrintSpace)
+                    DisTotVelocityFpmLength = DisTotVelocityFpmLength & strTemp1
                 End If
-                ts14 = txtDisTotLbsLine.Text
-                If ts14.Length < 5 Then
-                    Dim ts14PrintSpace As Integer = 5 - ts14.Length
-                    strTemp1 = InsertPrintSpace(ts14PrintSpace)
-                    ts14 = strTemp1 & ts14
+                DisTotLbsLineLength = txtDisTotLbsLine.Text
+                If DisTotLbsLineLength.Length < 5 Then
+                    Dim DisTotLbsLineLengthPrintSpace As Integer = 5 - DisTotLbsLineLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotLbsLineLengthPrintSpace)
+                    DisTotLbsLineLength = strTemp1 & DisTotLbsLineLength
                 End If
-                If ts14.Length < 11 Then
-                    Dim ts14PrintSpace As Integer = 11 - ts14.Length
-                    strTemp1 = InsertPrintSpace(ts14PrintSpace)
-                    ts14 = ts14 & strTemp1
+                If DisTotLbsLineLength.Length < 11 Then
+                    Dim DisTotLbsLineLengthPrintSpace As Integer = 11 - DisTotLbsLineLength.Length
+                    strTemp1 = InsertPrintSpace(DisTotLbsLineLengthPrintSpace)
+                    DisTotLbsLineLength = DisTotLbsLineLength & strTemp1
                 End If
-                ts10 = txtDisMinSizeOD.Text
-                If ts10.Length < 5 Then
-                    Dim ts10PrintSpace As Integer = 5 - ts10.Length
-                    strTemp1 = InsertPrintSpace(ts10PrintSpace)
-                    ts10 = strTemp1 & ts10
+                DisMinSizeODLength = txtDisMinSizeOD.Text
+                If DisMinSizeODLength.Length < 5 Then
+                    Dim DisMinSizeODLengthPrintSpace As Integer = 5 - DisMinSizeODLength.Length
+                    strTemp1 = InsertPrintSpace(DisMinSizeODLengthPrintSpace)
+                    DisMinSizeODLength = strTemp1 & DisMinSizeODLength
                 End If
-                If ts10.Length < 11 Then
-                    Dim ts10PrintSpace As Integer = 11 - ts10.Length
-                    strTemp1 = InsertPrintSpace(ts10PrintSpace)
-                    ts10 = ts10 & strTemp1
+                If DisMinSizeODLength.Length < 11 Then
+                    Dim DisMinSizeODLengthPrintSpace As Integer = 11 - DisMinSizeODLength.Length
+                    strTemp1 = InsertPrintSpace(DisMinSizeODLengthPrintSpace)
+                    DisMinSizeODLength = DisMinSizeODLength & strTemp1
                 End If
                 ts9 = txtDisMinRiserFt.Text
                 If ts9.Length < 5 Then
@@ -701,82 +700,82 @@ Partial Public Class PipieSizeCalc
                     strTemp1 = InsertPrintSpace(ts9PrintSpace)
                     ts9 = ts9 & strTemp1
                 End If
-                ts7 = txtDisMinPressureDropPsi.Text
-                If ts7.Length < 5 Then
-                    Dim ts7PrintSpace As Integer = 5 - ts7.Length
-                    strTemp1 = InsertPrintSpace(ts7PrintSpace)
-                    ts7 = strTemp1 & ts7
+                DisMinPressureDropPsiLength = txtDisMinPressureDropPsi.Text
+                If DisMinPressureDropPsiLength.Length < 5 Then
+                    Dim DisMinPressureDropPsiLengthPrintSpace As Integer = 5 - DisMinPressureDropPsiLength.Length
+                    strTemp1 = InsertPrintSpace(DisMinPressureDropPsiLengthPrintSpace)
+                    DisMinPressureDropPsiLength = strTemp1 & DisMinPressureDropPsiLength
                 End If
-                If ts7.Length < 11 Then
-                    Dim ts7PrintSpace As Integer = 11 - ts7.Length
-                    strTemp1 = InsertPrintSpace(ts7PrintSpace)
-                    ts7 = ts7 & strTemp1
+                If DisMinPressureDropPsiLength.Length < 11 Then
+                    Dim DisMinPressureDropPsiLengthPrintSpace As Integer = 11 - DisMinPressureDropPsiLength.Length
+                    strTemp1 = InsertPrintSpace(DisMinPressureDropPsiLengthPrintSpace)
+                    DisMinPressureDropPsiLength = DisMinPressureDropPsiLength & strTemp1
                 End If
-                ts17 = txtDisMinVelocityFpm.Text
-                If ts17.Length < 5 Then
-                    Dim ts17PrintSpace As Integer = 5 - ts17.Length
-                    strTemp1 = InsertPrintSpace(ts17PrintSpace)
-                    ts17 = strTemp1 & ts17
+                DisMinVelocityFpmLength = txtDisMinVelocityFpm.Text
+                If DisMinVelocityFpmLength.Length < 5 Then
+                    Dim DisMinVelocityFpmLengthPrintSpace As Integer = 5 - DisMinVelocityFpmLength.Length
+                    strTemp1 = InsertPrintSpace(DisMinVelocityFpmLengthPrintSpace)
+                    DisMinVelocityFpmLength = strTemp1 & DisMinVelocityFpmLength
                 End If
-                If ts17.Length < 11 Then
-                    Dim ts17PrintSpace As Integer = 11 - ts17.Length
-                    strTemp1 = InsertPrintSpace(ts17PrintSpace)
-                    ts17 = ts17 & strTemp1
+                If DisMinVelocityFpmLength.Length < 11 Then
+                    Dim DisMinVelocityFpmLengthPrintSpace As Integer = 11 - DisMinVelocityFpmLength.Length
+                    strTemp1 = InsertPrintSpace(DisMinVelocityFpmLengthPrintSpace)
+                    DisMinVelocityFpmLength = DisMinVelocityFpmLength & strTemp1
                 End If
 
                 ' The velocity on the second line is the raw box text; the padded copy is used in
                 ' the table.
-                strText = "DISCHARGE LINE:         " & ts6 _
+                strText = "DISCHARGE LINE:         " & DisRiserText _
                 & vbCrLf & "Vel. at Full Cap. - fpm: " & txtDisTotVelocityFpm.Text _
-                & vbCrLf & "*Total Capacity/Tons =  " & ts12 _
+                & vbCrLf & "*Total Capacity/Tons =  " & DisTotCapTonsLength _
                 & "              Minimum Capacity/Tons =  " & TotalMinCapacityTons & vbCrLf _
                 & vbCrLf & "Size       Equiv.      P/D        Vel.      Lbs.-       Size       Riser      P/D        Vel." & vbCrLf _
                 & "O/D          ft.       psi        fpm       Line        O/D         ft.       psi        fpm" & vbCrLf _
                 & "_____      _____      _____      _____      _____      _____      _____      _____      _____ " & vbCrLf _
-                & ts16 _
-                & ts13 _
-                & ts15 _
-                & ts11 _
-                & ts14 _
-                & ts10 _
+                & DisTotSizeODLength _
+                & DisTotEquivFtLength _
+                & DisTotPressureDropPsiLength _
+                & DisTotVelocityFpmLength _
+                & DisTotLbsLineLength _
+                & DisMinSizeODLength _
                 & ts9 _
-                & ts7 _
-                & ts17
+                & DisMinPressureDropPsiLength _
+                & DisMinVelocityFpmLength
             End If
         End If
-        Sn2Length = sngHgbLinTotFt.ToString
-        If Sn2Length.Length < 3 Then
-            Dim sn2LengthPrintSpace As Integer = 3 - Sn2Length.Length
-            strTemp1 = InsertPrintSpace(sn2LengthPrintSpace)
-            Sn2Length = strTemp1 & Sn2Length
+        HgbLinTotFtLength = sngHgbLinTotFt.ToString
+        If HgbLinTotFtLength.Length < 3 Then
+            Dim HgbLinTotFtLengthPrintSpace As Integer = 3 - HgbLinTotFtLength.Length
+            strTemp1 = InsertPrintSpace(HgbLinTotFtLengthPrintSpace)
+            HgbLinTotFtLength = strTemp1 & HgbLinTotFtLength
         End If
 
-        Sn3Length = sngHgbElbow90Long.ToString
-        If Sn3Length.Length < 3 Then
-            Dim Sn3LengthPrintSpace As Integer = 3 - Sn3Length.Length
-            strTemp1 = InsertPrintSpace(Sn3LengthPrintSpace)
-            Sn3Length = strTemp1 & Sn3Length
+        HgbElbow90LongLength = sngHgbElbow90Long.ToString
+        If HgbElbow90LongLength.Length < 3 Then
+            Dim HgbElbow90LongLengthPrintSpace As Integer = 3 - HgbElbow90LongLength.Length
+            strTemp1 = InsertPrintSpace(HgbElbow90LongLengthPrintSpace)
+            HgbElbow90LongLength = strTemp1 & HgbElbow90LongLength
         End If
 
-        Sn4Length = sngHgbElbow90Short.ToString
-        If Sn4Length.Length < 3 Then
-            Dim Sn4LengthPrintSpace As Integer = 3 - Sn4Length.Length
-            strTemp1 = InsertPrintSpace(Sn4LengthPrintSpace)
-            Sn4Length = strTemp1 & Sn4Length
+        HgbElbow90ShortLength = sngHgbElbow90Short.ToString
+        If HgbElbow90ShortLength.Length < 3 Then
+            Dim HgbElbow90ShortLengthPrintSpace As Integer = 3 - HgbElbow90ShortLength.Length
+            strTemp1 = InsertPrintSpace(HgbElbow90ShortLengthPrintSpace)
+            HgbElbow90ShortLength = strTemp1 & HgbElbow90ShortLength
         End If
 
-        Sn5Length = sngHgbValveCheck.ToString
-        If Sn5Length.Length < 3 Then
-            Dim Sn5LengthPrintSpace As Integer = 3 - Sn5Length.Length
-            strTemp1 = InsertPrintSpace(Sn5LengthPrintSpace)
-            Sn5Length = strTemp1 & Sn5Length
+        HgbValveCheckLength = sngHgbValveCheck.ToString
+        If HgbValveCheckLength.Length < 3 Then
+            Dim HgbValveCheckLengthPrintSpace As Integer = 3 - HgbValveCheckLength.Length
+            strTemp1 = InsertPrintSpace(HgbValveCheckLengthPrintSpace)
+            HgbValveCheckLength = strTemp1 & HgbValveCheckLength
         End If
 
-        Sn6Length = sngHgbValveSolenoid.ToString
-        If Sn6Length.Length < 3 Then
-            Dim Sn6LengthPrintSpace As Integer = 3 - Sn6Length.Length
-            strTemp1 = InsertPrintSpace(Sn6LengthPrintSpace)
-            Sn6Length = strTemp1 & Sn6Length
+        HgbValveSolenoidLength = sngHgbValveSolenoid.ToString
+        If HgbValveSolenoidLength.Length < 3 Then
+            Dim HgbValveSolenoidLengthPrintSpace As Integer = 3 - HgbValveSolenoidLength.Length
+            strTemp1 = InsertPrintSpace(HgbValveSolenoidLengthPrintSpace)
+            HgbValveSolenoidLength = strTemp1 & HgbValveSolenoidLength
         End If
 
         ' RefrigerantType is not declared in this method, so the padded text is written back to it
@@ -922,10 +921,10 @@ Partial Public Class PipieSizeCalc
             strTemp1 = InsertPrintSpace(sn13LengthPrintSpace)
             Sn13Length = strTemp1 & Sn13Length
         End If
-        Sn12Length = Sn13Length.Length
+        Sn13Count = Sn13Length.Length
         strTemp = ""
-        If Sn12Length < 9 Then
-            Dim printspaceNumber As Integer = 9 - Sn12Length
+        If Sn13Count < 9 Then
+            Dim printspaceNumber As Integer = 9 - Sn13Count
 
             strTemp = InsertPrintSpace(printspaceNumber)
             Sn13Length = Sn13Length & strTemp
@@ -995,10 +994,10 @@ Partial Public Class PipieSizeCalc
             strTemp1 = InsertPrintSpace(sn15LengthPrintSpace)
             Sn15Length = strTemp1 & Sn15Length
         End If
-        Sn14Length = Sn15Length.Length
+        Sn15Count = Sn15Length.Length
         strTemp = ""
-        If Sn14Length < 8 Then
-            Dim printspaceNumber As Integer = 8 - Sn14Length
+        If Sn15Count < 8 Then
+            Dim printspaceNumber As Integer = 8 - Sn15Count
             strTemp = InsertPrintSpace(printspaceNumber)
             Sn15Length = Sn15Length & strTemp
         End If
@@ -1009,10 +1008,10 @@ Partial Public Class PipieSizeCalc
             strTemp1 = InsertPrintSpace(s1LengthPrintSpace)
             s1Length = strTemp1 & s1Length
         End If
-        s8Length = s1Length.Length
+        s1Count = s1Length.Length
         strTemp = ""
-        If s8Length < 8 Then
-            Dim printspaceNumber As Integer = 8 - s8Length
+        If s1Count < 8 Then
+            Dim printspaceNumber As Integer = 8 - s1Count
             strTemp = InsertPrintSpace(printspaceNumber)
             s1Length = s1Length & strTemp
         End If
@@ -1023,10 +1022,10 @@ Partial Public Class PipieSizeCalc
             strTemp1 = InsertPrintSpace(Sn16LengthPrintSpace)
             Sn16Length = strTemp1 & Sn16Length
         End If
-        TotalMinCapacityTonsLength = Sn16Length.Length
+        Sn16Count = Sn16Length.Length
         strTemp = ""
-        If TotalMinCapacityTonsLength < 8 Then
-            Dim printspaceNumber As Integer = 8 - TotalMinCapacityTonsLength
+        If Sn16Count < 8 Then
+            Dim printspaceNumber As Integer = 8 - Sn16Count
             strTemp = InsertPrintSpace(printspaceNumber)
             Sn16Length = Sn16Length & strTemp
         End If
@@ -1173,16 +1172,16 @@ Partial Public Class PipieSizeCalc
             strTemp1 = InsertPrintSpace(LiqStaticPressureDropPsiLengthPrintSpace)
             LiqStaticPressureDropPsiLength = LiqStaticPressureDropPsiLength & strTemp1
         End If
-        LiqVelocityfpmocityfpmLength = txtLiqVelocityfpmocityfpm.Text
-        If LiqVelocityfpmocityfpmLength.Length < 5 Then
-            Dim LiqVelocityfpmocityfpmLengthPrintSpace As Integer = 5 - LiqVelocityfpmocityfpmLength.Length
-            strTemp1 = InsertPrintSpace(LiqVelocityfpmocityfpmLengthPrintSpace)
-            LiqVelocityfpmocityfpmLength = strTemp1 & LiqVelocityfpmocityfpmLength
+        LiqVelocityFpmLength = txtLiqVelocityfpmocityfpm.Text
+        If LiqVelocityFpmLength.Length < 5 Then
+            Dim LiqVelocityFpmLengthPrintSpace As Integer = 5 - LiqVelocityFpmLength.Length
+            strTemp1 = InsertPrintSpace(LiqVelocityFpmLengthPrintSpace)
+            LiqVelocityFpmLength = strTemp1 & LiqVelocityFpmLength
         End If
-        If LiqVelocityfpmocityfpmLength.Length < 11 Then
-            Dim LiqVelocityfpmocityfpmLengthPrintSpace As Integer = 11 - LiqVelocityfpmocityfpmLength.Length
-            strTemp1 = InsertPrintSpace(LiqVelocityfpmocityfpmLengthPrintSpace)
-            LiqVelocityfpmocityfpmLength = LiqVelocityfpmocityfpmLength & strTemp1
+        If LiqVelocityFpmLength.Length < 11 Then
+            Dim LiqVelocityFpmLengthPrintSpace As Integer = 11 - LiqVelocityFpmLength.Length
+            strTemp1 = InsertPrintSpace(LiqVelocityFpmLengthPrintSpace)
+            LiqVelocityFpmLength = LiqVelocityFpmLength & strTemp1
         End If
         LiqRefrigerantLineIbsLength = txtliqRefrigerantLineIbs.Text
         If LiqRefrigerantLineIbsLength.Length < 5 Then
@@ -1240,10 +1239,10 @@ Partial Public Class PipieSizeCalc
         & CustomerName & strContractorCompanyName & vbCrLf _
         & PrintName & strContractorName & vbCrLf _
         & TempAddresLine1 & strAddress1 & vbCrLf _
-        & TempAddressLine2 & CustAddressFound & vbCrLf _
+        & TempAddressLine2 & ContractorAddress2 & vbCrLf _
         & TempAddressLine3 & strCity & "," & strStateCountry & " " & strPostalCode & vbCrLf _
-        & CustomerSendMessageTo & CustomerPhoneEmail1 & vbCrLf _
-        & CustomerEmail & CustomerEmailFound & vbCrLf _
+        & CustomerPhoneFax & ContractorPhoneFax & vbCrLf _
+        & CustomerEmail & ContractorEmail & vbCrLf _
         & "_________________________________________________________________________________" & vbCrLf _
         & "                                           " & strSectionOne & vbCrLf
 
@@ -1302,7 +1301,7 @@ Partial Public Class PipieSizeCalc
         & LiqEquivFtLength _
         & LiqPipePressureDropPsiLength _
         & LiqStaticPressureDropPsiLength _
-        & LiqVelocityfpmocityfpmLength _
+        & LiqVelocityFpmLength _
         & LiqRefrigerantLineIbsLength & vbCrLf _
         & vbCrLf & "Total Liquid Line P/D = " & txtLiqTotalPressureDropPsi.Text & "   psi Minimum Subcooling Required = " & txtLiqMinSubcoolingDegF.Text & "  deg. F" & vbCrLf & vbCrLf _
         & strText _
