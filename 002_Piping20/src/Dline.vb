@@ -28,7 +28,7 @@ Public Class Dline
                                 ByVal DisPsia As Single) ' Test Conditions
 
         'Define Dummy Vareiables
-        Dim ir, jr, mr, lr, nr, LbTot, HLB, DeltaP, ReS3One, TotPrsDrp, VELL, pipei, FF As Single
+        Dim ir, jr, mr, lr, nr, Vol, HLB, DeltaP, NomCap, EqLen, VELL, pipei, FF As Single
         Dim PipeDen, ViSID As Single
 
         'Define BLANK row, segment 2 and segment 3 of Discharge Line array
@@ -54,7 +54,7 @@ Public Class Dline
                 Exit For
             Next
         Next
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             If sn3 = sn2 Then
                 HLB = sn26
@@ -68,15 +68,15 @@ Public Class Dline
                 End If
             End If
             pipei = DISAR(ir, 1)
-            ' LbTot is passed on every row but reset only before each pass. Each pass therefore
+            ' Vol is passed on every row but reset only before each pass. Each pass therefore
             ' starts from DVol.
-            Call R22Calc.CALCLB(pipei, HLB, LbTot) 'Calculates Rro.lbtot and Rro.eflag
+            Call R22Calc.CALCLB(pipei, HLB, Vol) 'Calculates Rro.lbtot and Rro.eflag
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
                 ' Velocity is read back from R22Calc only after eflag is checked, so a failed row
                 ' never writes columns 4 and 5.
-                Call R22Calc.CALCVEL(LbTot, LBMin) 'Calculates Rro.velftm, Rro.lbmin, Rro.eflag and Rro.Lbref
+                Call R22Calc.CALCVEL(Vol, LBMin) 'Calculates Rro.velftm, Rro.lbmin, Rro.eflag and Rro.Lbref
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else 'eflag = 0
@@ -93,10 +93,10 @@ Public Class Dline
             ' Column 4 holds a per-minute velocity, and the friction routine is given per-second.
             ' For example, 1200 becomes 20.
             VELL = DISAR(ir, 4) / 60
-            TotPrsDrp = DISAR(ir, 2)
+            EqLen = DISAR(ir, 2)
             ' The pressure drop is computed over column 2's equivalent length, so it depends on
             ' the first loop having run for every row.
-            Call R22Calc.CALCPLOSS(pipei, VELL, DVis, TotPrsDrp, PipeDen) 'Calculate Rro.frcloss and Rro.eflag
+            Call R22Calc.CALCPLOSS(pipei, VELL, DVis, EqLen, PipeDen) 'Calculate Rro.frcloss and Rro.eflag
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -112,7 +112,7 @@ Public Class Dline
         ' the LBMin argument, so it must stay after this call.
         Call R22Calc.CALCRE(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             ' A zero sn32 makes this pass use the full sn26 length. Otherwise it uses sn32 alone.
             If sn32 = 0 Then
@@ -121,11 +121,11 @@ Public Class Dline
                 HLB = sn32
             End If
             pipei = DISAR(ir, 1)
-            Call R22Calc.CALCLB(pipei, HLB, LbTot) 'Calculates Rro.lbtot and Rro.eflag
+            Call R22Calc.CALCLB(pipei, HLB, Vol) 'Calculates Rro.lbtot and Rro.eflag
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                Call R22Calc.CALCVEL(LbTot, R22Calc.LbMin) 'R22
+                Call R22Calc.CALCVEL(Vol, R22Calc.LbMin) 'R22
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else 'eflag = 0
@@ -141,14 +141,14 @@ Public Class Dline
             VELL = DISAR(ir, 8) / 60
             'sn32 means vapor return line passes through liquid line
             If sn32 > 0 Then
-                TotPrsDrp = sn32
+                EqLen = sn32
             Else
-                TotPrsDrp = sn26
+                EqLen = sn26
             End If
             ' PipeDen and ViSID still hold DDens and DVis from the earlier pressure-drop loop,
             ' since they are not set again in this method. Moving or dropping that loop changes
             ' what is passed here.
-            Call R22Calc.CALCPLOSS(pipei, VELL, ViSID, TotPrsDrp, PipeDen)
+            Call R22Calc.CALCPLOSS(pipei, VELL, ViSID, EqLen, PipeDen)
 
             If R22Calc.eflag = 1 Then
                 Exit Sub
@@ -161,16 +161,16 @@ Public Class Dline
         ' lr becomes sn2 - sn3 for the third pass. With sn2 = 10 and sn3 = 4 it is 6.
         Call R22Calc.CALCRE(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             ' Unlike the second pass, this uses sn32 even when it is zero.
             HLB = sn32
             pipei = DISAR(ir, 1)
-            Call R22Calc.CALCLB(pipei, HLB, LbTot) 'Calculates Rro.lbtot and Rro.eflag
+            Call R22Calc.CALCLB(pipei, HLB, Vol) 'Calculates Rro.lbtot and Rro.eflag
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                Call R22Calc.CALCVEL(LbTot, R22Calc.LbMin) 'Calculate Rro.velftm, Rro.lbmin, Rro.eflag and Rro.Lbref
+                Call R22Calc.CALCVEL(Vol, R22Calc.LbMin) 'Calculate Rro.velftm, Rro.lbmin, Rro.eflag and Rro.Lbref
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else 'eflag = 0
@@ -184,12 +184,12 @@ Public Class Dline
         ' Loss scales the first-segment drop by the fraction of discharge pressure it represents.
         ' With sn2 = 5, a drop of 2 and DisPsia = 250: 60000 * 0.008 = 480. A zero DisPsia gives
         ' an infinite or NaN result, not an exception, because these are Single values.
-        ReS3One = sn2 * 12000
+        NomCap = sn2 * 12000
 
         For ir = 0 To 16
             DeltaP = DISAR(ir, 3) / DisPsia
             ' Column 6 is overwritten here, so any earlier value in it is discarded.
-            DISAR(ir, 6) = ReS3One * DeltaP
+            DISAR(ir, 6) = NomCap * DeltaP
             ' Rounding happens on each sum. When sn32 is nonzero the second segment is added to an
             ' already rounded value and rounded again.
             DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
@@ -201,10 +201,10 @@ Public Class Dline
         Else
             ' The second segment uses sn3 rather than sn2 as its scale. With sn3 = 4, a column 7
             ' drop of 1 and DisPsia = 250 adds 48000 * 0.004 = 192.
-            ReS3One = sn3 * 12000
+            NomCap = sn3 * 12000
             For ir = 0 To 16
                 DeltaP = DISAR(ir, 7) / DisPsia
-                DISAR(ir, 6) = DISAR(ir, 6) + (ReS3One * DeltaP)
+                DISAR(ir, 6) = DISAR(ir, 6) + (NomCap * DeltaP)
                 DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
             Next ir
             Exit Sub
@@ -222,8 +222,8 @@ Public Class Dline
                                 ByVal DisPsia As Single) ' Test Conditions
 
         'Define Dummy Vareiables
-        Dim ir, jr, mr, lr, LbTot, HLB, DeltaP, ReS3One, TotPrsDrp, VELL, pipei, FF As Single
-        Dim LBTOTEST, LBMINEST, VELLEST, FRCLOSSEST, RESTEST As Single
+        Dim ir, jr, mr, lr, Vol, HLB, DeltaP, NomCap, EqLen, VELL, pipei, FF As Single
+        Dim LBTOTEST, VELFTMEST, VELLEST, FRCLOSSEST, RESTEST As Single
         Dim PipeDen, ViSID As Single
 
         'Define BLANK row, segment 2 and segment 3 of Discharge Line array
@@ -241,7 +241,7 @@ Public Class Dline
                 Exit For
             Next
         Next
-        LbTot = DVol
+        Vol = DVol
         ' Density and viscosity are set before any pressure-drop loop here, so every loop gets
         ' DDens and DVis regardless of order.
         PipeDen = DDens
@@ -259,20 +259,20 @@ Public Class Dline
                 End If
             End If
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBA(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBA(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                ' LbTot is the value after CALCLBA, which takes it by reference if that routine
+                ' Vol is the value after CALCLBA, which takes it by reference if that routine
                 ' changes it. The return values go into columns 5 and 4.
-                LBMINEST = R22Calc.CALCVELA(LbTot, LBMin)
+                VELFTMEST = R22Calc.CALCVELA(Vol, LBMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 5) = LBTOTEST
                     ' Column 4 is read as a per-minute velocity by the pressure-drop loop below,
                     ' which divides it by 60.
-                    DISAR(ir, 4) = LBMINEST
+                    DISAR(ir, 4) = VELFTMEST
                 End If
             End If
         Next
@@ -282,8 +282,8 @@ Public Class Dline
             ViSID = DVis
             pipei = DISAR(ir, 1)
             VELL = DISAR(ir, 4) / 60
-            TotPrsDrp = DISAR(ir, 2)
-            FRCLOSSEST = R22Calc.CALCPLOSSA(pipei, VELL, ViSID, TotPrsDrp, PipeDen)
+            EqLen = DISAR(ir, 2)
+            FRCLOSSEST = R22Calc.CALCPLOSSA(pipei, VELL, ViSID, EqLen, PipeDen)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -297,7 +297,7 @@ Public Class Dline
         ' first.
         Call R22Calc.CALCREA(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             If sn32 = 0 Then
                 HLB = sn26
@@ -305,16 +305,16 @@ Public Class Dline
                 HLB = sn32
             End If
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBA(pipei, HLB, LbTot) 'Calculates Rro.lbtot and Rro.eflag
+            LBTOTEST = R22Calc.CALCLBA(pipei, HLB, Vol) 'Calculates Rro.lbtot and Rro.eflag
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELA(LbTot, R22Calc.LbMin) 'R22
+                VELFTMEST = R22Calc.CALCVELA(Vol, R22Calc.LbMin) 'R22
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 9) = LBTOTEST
-                    DISAR(ir, 8) = LBMINEST
+                    DISAR(ir, 8) = VELFTMEST
                 End If
             End If
         Next
@@ -325,11 +325,11 @@ Public Class Dline
             pipei = DISAR(ir, 1)
             VELL = DISAR(ir, 8) / 60
             If sn32 > 0 Then
-                TotPrsDrp = sn32
+                EqLen = sn32
             Else
-                TotPrsDrp = sn26
+                EqLen = sn26
             End If
-            FRCLOSSEST = R22Calc.CALCPLOSSA(pipei, VELL, ViSID, TotPrsDrp, PipeDen)
+            FRCLOSSEST = R22Calc.CALCPLOSSA(pipei, VELL, ViSID, EqLen, PipeDen)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -341,38 +341,38 @@ Public Class Dline
         ' lr = sn2 - sn3 for the third pass.
         Call R22Calc.CALCREA(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             HLB = sn32
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBA(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBA(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELA(LbTot, R22Calc.LbMin)
+                VELFTMEST = R22Calc.CALCVELA(Vol, R22Calc.LbMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 11) = LBTOTEST
-                    DISAR(ir, 10) = LBMINEST
+                    DISAR(ir, 10) = VELFTMEST
                 End If
             End If
         Next
 
-        ReS3One = sn2 * 12000
+        NomCap = sn2 * 12000
 
         For ir = 0 To 16
             DeltaP = DISAR(ir, 3) / DisPsia
-            DISAR(ir, 6) = ReS3One * DeltaP
+            DISAR(ir, 6) = NomCap * DeltaP
             DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
         Next ir
         If sn32 = 0 Then
             Exit Sub
         Else
-            ReS3One = sn3 * 12000
+            NomCap = sn3 * 12000
             For ir = 0 To 16
                 DeltaP = DISAR(ir, 7) / DisPsia
-                DISAR(ir, 6) = DISAR(ir, 6) + (ReS3One * DeltaP)
+                DISAR(ir, 6) = DISAR(ir, 6) + (NomCap * DeltaP)
                 DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
             Next ir
             Exit Sub
@@ -389,8 +389,8 @@ Public Class Dline
                                 ByVal DisPsia As Single) ' Test Conditions
 
         'Define Dummy Vareiables
-        Dim ir, jr, mr, lr, LbTot, HLB, DeltaP, ReS3One, TotPrsDrp, VELL, pipei, FF As Single
-        Dim LBTOTEST, LBMINEST, VELLEST, FRCLOSSEST, RESTEST As Single
+        Dim ir, jr, mr, lr, Vol, HLB, DeltaP, NomCap, EqLen, VELL, pipei, FF As Single
+        Dim LBTOTEST, VELFTMEST, VELLEST, FRCLOSSEST, RESTEST As Single
         Dim PipeDen, ViSID As Single
 
         'Define BLANK row, segment 2 and segment 3 of Discharge Line array
@@ -408,7 +408,7 @@ Public Class Dline
                 Exit For
             Next
         Next
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             If sn3 = sn2 Then
                 HLB = sn26
@@ -423,16 +423,16 @@ Public Class Dline
             End If
             pipei = DISAR(ir, 1)
 
-            LBTOTEST = R22Calc.CALCLBB(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBB(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELB(LbTot, LBMin)
+                VELFTMEST = R22Calc.CALCVELB(Vol, LBMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 5) = LBTOTEST
-                    DISAR(ir, 4) = LBMINEST
+                    DISAR(ir, 4) = VELFTMEST
                 End If
             End If
         Next
@@ -442,9 +442,9 @@ Public Class Dline
             ViSID = DVis
             pipei = DISAR(ir, 1)
             VELL = DISAR(ir, 4) / 60
-            TotPrsDrp = DISAR(ir, 2)
+            EqLen = DISAR(ir, 2)
             ' DVis is passed directly here. ViSID holds the same value.
-            FRCLOSSEST = R22Calc.CALCPLOSSB(pipei, VELL, DVis, TotPrsDrp, PipeDen)
+            FRCLOSSEST = R22Calc.CALCPLOSSB(pipei, VELL, DVis, EqLen, PipeDen)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -456,7 +456,7 @@ Public Class Dline
         ' The next pass depends on R22Calc.LbMin after this call.
         Call R22Calc.CALCREB(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             If sn32 = 0 Then
                 HLB = sn26
@@ -464,16 +464,16 @@ Public Class Dline
                 HLB = sn32
             End If
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBB(pipei, HLB, LbTot) 'Calculates Rro.lbtot and Rro.eflag
+            LBTOTEST = R22Calc.CALCLBB(pipei, HLB, Vol) 'Calculates Rro.lbtot and Rro.eflag
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELB(LbTot, R22Calc.LbMin) 'R22
+                VELFTMEST = R22Calc.CALCVELB(Vol, R22Calc.LbMin) 'R22
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 9) = LBTOTEST
-                    DISAR(ir, 8) = LBMINEST
+                    DISAR(ir, 8) = VELFTMEST
                 End If
             End If
         Next
@@ -483,11 +483,11 @@ Public Class Dline
             pipei = DISAR(ir, 1)
             VELL = DISAR(ir, 8) / 60
             If sn32 > 0 Then
-                TotPrsDrp = sn32
+                EqLen = sn32
             Else
-                TotPrsDrp = sn26
+                EqLen = sn26
             End If
-            FRCLOSSEST = R22Calc.CALCPLOSSB(pipei, VELL, ViSID, TotPrsDrp, PipeDen)
+            FRCLOSSEST = R22Calc.CALCPLOSSB(pipei, VELL, ViSID, EqLen, PipeDen)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -497,39 +497,39 @@ Public Class Dline
         lr = sn2 - sn3
         Call R22Calc.CALCREB(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             HLB = sn32
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBB(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBB(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELB(LbTot, R22Calc.LbMin)
+                VELFTMEST = R22Calc.CALCVELB(Vol, R22Calc.LbMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 11) = LBTOTEST
-                    DISAR(ir, 10) = LBMINEST
+                    DISAR(ir, 10) = VELFTMEST
                 End If
             End If
         Next
 
-        ReS3One = sn2 * 12000
+        NomCap = sn2 * 12000
 
         For ir = 0 To 16
 
             DeltaP = DISAR(ir, 3) / DisPsia
-            DISAR(ir, 6) = ReS3One * DeltaP
+            DISAR(ir, 6) = NomCap * DeltaP
             DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
         Next ir
         If sn32 = 0 Then
             Exit Sub
         Else
-            ReS3One = sn3 * 12000
+            NomCap = sn3 * 12000
             For ir = 0 To 16
                 DeltaP = DISAR(ir, 7) / DisPsia
-                DISAR(ir, 6) = DISAR(ir, 6) + (ReS3One * DeltaP)
+                DISAR(ir, 6) = DISAR(ir, 6) + (NomCap * DeltaP)
                 DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
             Next ir
             Exit Sub
@@ -546,8 +546,8 @@ Public Class Dline
                                 ByVal DisPsia As Single) ' Test Conditions
 
         'Define Dummy Vareiables
-        Dim ir, jr, mr, lr, LbTot, HLB, DeltaP, ReS3One, TotPrsDrp, VELL, pipei, FF As Single
-        Dim LBTOTEST, LBMINEST, VELLEST, FRCLOSSEST, RESTEST As Single
+        Dim ir, jr, mr, lr, Vol, HLB, DeltaP, NomCap, EqLen, VELL, pipei, FF As Single
+        Dim LBTOTEST, VELFTMEST, VELLEST, FRCLOSSEST, RESTEST As Single
         Dim PipeDen, ViSID As Single
 
         'Define BLANK row, segment 2 and segment 3 of Discharge Line array
@@ -565,7 +565,7 @@ Public Class Dline
                 Exit For
             Next
         Next
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             If sn3 = sn2 Then
                 HLB = sn26
@@ -580,16 +580,16 @@ Public Class Dline
             End If
             pipei = DISAR(ir, 1)
 
-            LBTOTEST = R22Calc.CALCLBC(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBC(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELC(LbTot, LBMin)
+                VELFTMEST = R22Calc.CALCVELC(Vol, LBMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 5) = LBTOTEST
-                    DISAR(ir, 4) = LBMINEST
+                    DISAR(ir, 4) = VELFTMEST
                 End If
             End If
         Next
@@ -599,8 +599,8 @@ Public Class Dline
             ViSID = DVis
             pipei = DISAR(ir, 1)
             VELL = DISAR(ir, 4) / 60
-            TotPrsDrp = DISAR(ir, 2)
-            FRCLOSSEST = R22Calc.CALCPLOSSC(pipei, VELL, ViSID, TotPrsDrp, PipeDen)
+            EqLen = DISAR(ir, 2)
+            FRCLOSSEST = R22Calc.CALCPLOSSC(pipei, VELL, ViSID, EqLen, PipeDen)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -612,7 +612,7 @@ Public Class Dline
         ' The next pass depends on R22Calc.LbMin after this call.
         Call R22Calc.CALCREC(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             If sn32 = 0 Then
                 HLB = sn26
@@ -620,16 +620,16 @@ Public Class Dline
                 HLB = sn32
             End If
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBC(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBC(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELC(LbTot, R22Calc.LbMin)
+                VELFTMEST = R22Calc.CALCVELC(Vol, R22Calc.LbMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 9) = LBTOTEST
-                    DISAR(ir, 8) = LBMINEST
+                    DISAR(ir, 8) = VELFTMEST
                 End If
             End If
         Next
@@ -639,11 +639,11 @@ Public Class Dline
             pipei = DISAR(ir, 1)
             VELL = DISAR(ir, 8) / 60
             If sn32 > 0 Then
-                TotPrsDrp = sn32
+                EqLen = sn32
             Else
-                TotPrsDrp = sn26
+                EqLen = sn26
             End If
-            FRCLOSSEST = R22Calc.CALCPLOSSC(pipei, VELL, ViSID, TotPrsDrp, PipeDen)
+            FRCLOSSEST = R22Calc.CALCPLOSSC(pipei, VELL, ViSID, EqLen, PipeDen)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
@@ -653,41 +653,41 @@ Public Class Dline
         lr = sn2 - sn3
         Call R22Calc.CALCREC(HV, HL, lr)
 
-        LbTot = DVol
+        Vol = DVol
         For ir = 0 To 16
             HLB = sn32
             pipei = DISAR(ir, 1)
-            LBTOTEST = R22Calc.CALCLBC(pipei, HLB, LbTot)
+            LBTOTEST = R22Calc.CALCLBC(pipei, HLB, Vol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             Else
-                LBMINEST = R22Calc.CALCVELC(LbTot, R22Calc.LbMin)
+                VELFTMEST = R22Calc.CALCVELC(Vol, R22Calc.LbMin)
                 If R22Calc.eflag = 1 Then
                     Exit Sub
                 Else
                     DISAR(ir, 11) = LBTOTEST
-                    DISAR(ir, 10) = LBMINEST
+                    DISAR(ir, 10) = VELFTMEST
                 End If
             End If
         Next
 
         ' Capacity loss is built the same way as in DischargeLine: sn2 scales segment 1, and sn3
         ' scales segment 2 only when sn32 is nonzero.
-        ReS3One = sn2 * 12000
+        NomCap = sn2 * 12000
 
         For ir = 0 To 16
 
             DeltaP = DISAR(ir, 3) / DisPsia
-            DISAR(ir, 6) = ReS3One * DeltaP
+            DISAR(ir, 6) = NomCap * DeltaP
             DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
         Next ir
         If sn32 = 0 Then
             Exit Sub
         Else
-            ReS3One = sn3 * 12000
+            NomCap = sn3 * 12000
             For ir = 0 To 16
                 DeltaP = DISAR(ir, 7) / DisPsia
-                DISAR(ir, 6) = DISAR(ir, 6) + (ReS3One * DeltaP)
+                DISAR(ir, 6) = DISAR(ir, 6) + (NomCap * DeltaP)
                 DISAR(ir, 6) = RpFunc.RNDNBR(DISAR(ir, 6), 0)
             Next ir
             Exit Sub

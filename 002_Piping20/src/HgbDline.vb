@@ -66,7 +66,7 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   FLOW RATE FOR EACH DISCHARGE LINE SIZE
-        Dim SglNewQ, SglHeadLossFt, SglTankHead As Single
+        Dim SglNewQ, SglHeadLossFt, SglLength As Single
         Dim TotalFltNbr As Single
         Dim SglId, SglVol As Single
         ' SglVol is reloaded from DVol before each pass so every pass starts from the same
@@ -76,18 +76,18 @@ Public Class HgbDline
         For I = 0 To 16
             '    C36
             If sn3 = sn2 Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn26 = sn32) Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn32 > 0) Then
-                SglTankHead = sn26 - sn32
+                SglLength = sn26 - sn32
             Else
-                SglTankHead = sn26
+                SglLength = sn26
             End If
-            ' The head follows the same choice as the straight length in column 2, but without
+            ' SglLength follows the same choice as the straight length in column 2, but without
             ' fitting allowances.
             SglId = DISAR(I, 1)
-            R22Calc.CALCLB(SglId, SglTankHead, SglVol)
+            R22Calc.CALCLB(SglId, SglLength, SglVol)
             ' When R22Calc raises eflag the sub returns at once. Columns not yet filled in
             ' this call keep whatever the previous call left in DISAR, because the array is a
             ' field that lives across calls.
@@ -126,22 +126,22 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   RESERVE CAPACITY SECTION
-        Dim E33, SglHead As Single
-        SglHead = sn3
-        ' The head for the reduced-capacity pass is sn3 alone. The call must come before the
+        Dim E33, SglTons As Single
+        SglTons = sn3
+        ' The tonnage for the reduced-capacity pass is sn3 alone. The call must come before the
         ' loop below that reads R22Calc state.
-        R22Calc.CALCRE(HV, HL, SglHead)
+        R22Calc.CALCRE(HV, HL, SglTons)
         SglVol = DVol
         '  C44
         For I = 0 To 16
             '    C45b
             If sn32 = 0 Then
-                SglTankHead = sn26
+                SglLength = sn26
             Else
-                SglTankHead = sn32
+                SglLength = sn32
             End If
             SglId = DISAR(I, 1)
-            R22Calc.CALCLB(SglId, SglTankHead, SglVol)
+            R22Calc.CALCLB(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             End If
@@ -175,19 +175,19 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   C49
-        SglHead = sn2 - sn3
+        SglTons = sn2 - sn3
 
-        ' The head for this pass is the difference between the two capacities, for example 10
+        ' The tonnage for this pass is the difference between the two capacities, for example 10
         ' and 6 give 4.
-        R22Calc.CALCRE(HV, HL, SglHead)
+        R22Calc.CALCRE(HV, HL, SglTons)
         SglVol = DVol
         '   C51
         For I = 0 To 16
-            ' The head here is sn32 with no zero check, so columns 10 and 11 are filled even
+            ' The length here is sn32 with no zero check, so columns 10 and 11 are filled even
             ' when sn32 = 0. Nothing later in this sub reads them.
-            SglTankHead = sn32
+            SglLength = sn32
             SglId = DISAR(I, 1)
-            R22Calc.CALCLB(SglId, SglTankHead, SglVol)
+            R22Calc.CALCLB(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             End If
@@ -269,9 +269,9 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   FLOW RATE FOR EACH DISCHARGE LINE SIZE
-        Dim SglNewQ, SglHeadLossFt, SglTankHead As Single
+        Dim SglNewQ, SglHeadLossFt, SglLength As Single
         Dim TotalFltNbr, NewCalcLb, LbMinRef, NewLb, LbRef, NewVelFtm, VelFtsec, VelFtMin As Single
-        Dim HeadLossFt, SglHead, SglDens, SglVis As Single
+        Dim HeadLossFt, SglTons, SglDens, SglVis As Single
         Dim SglId, SglVol As Single
         SglVol = DVol
         SglDens = DDens
@@ -280,17 +280,17 @@ Public Class HgbDline
         For I = 0 To 16
             '    C36
             If sn3 = sn2 Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn26 = sn32) Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn32 > 0) Then
-                SglTankHead = sn26 - sn32
+                SglLength = sn26 - sn32
             Else
-                SglTankHead = sn26
+                SglLength = sn26
             End If
 
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBA(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBA(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
 
             NewVelFtm = R22Calc.CALCVELA(SglVol, LBMin)
@@ -319,20 +319,20 @@ Public Class HgbDline
         '   **************************************************
         '   RESERVE CAPACITY SECTION
         '   reverse flow
-        SglHead = sn3
-        ' The head is sn3 for the reduced-capacity pass, as in DischargeLine, but it goes
+        SglTons = sn3
+        ' The tonnage is sn3 for the reduced-capacity pass, as in DischargeLine, but it goes
         ' through CALCREA.
-        R22Calc.CALCREA(HV, HL, SglHead)
+        R22Calc.CALCREA(HV, HL, SglTons)
         SglVol = DVol
         '   C4
         For I = 0 To 16
             If sn32 = 0 Then
-                SglTankHead = sn26
+                SglLength = sn26
             Else
-                SglTankHead = sn32
+                SglLength = sn32
             End If
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBA(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBA(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
             ' Unlike DischargeLine, the reduced-capacity pass here passes the LBMin argument.
             NewVelFtm = R22Calc.CALCVELA(SglVol, LBMin)
@@ -358,14 +358,14 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   reverse friction losses
-        SglHead = sn2 - sn3
-        R22Calc.CALCREA(HV, HL, SglHead)
+        SglTons = sn2 - sn3
+        R22Calc.CALCREA(HV, HL, SglTons)
         SglVol = DVol
         '	    C51
         For I = 0 To 16
-            SglTankHead = sn32
+            SglLength = sn32
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBA(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBA(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
             NewVelFtm = R22Calc.CALCVELA(SglVol, LBMin)
             If R22Calc.eflag = 1 Then Exit Sub
@@ -432,25 +432,25 @@ Public Class HgbDline
 
         '   **************************************************
         '   FLOW RATE FOR EACH DISCHARGE LINE SIZE
-        Dim SglNewQ, SglHeadLossFt, SglTankHead, TotalFltNbr As Single
+        Dim SglNewQ, SglHeadLossFt, SglLength, TotalFltNbr As Single
         Dim NewCalcLb, LbMinRef, NewLb, LbRef, NewVelFtm, VelFtsec, VelFtMin As Single
-        Dim HeadLossFt, SglHead, SglDens, SglVis As Single
+        Dim HeadLossFt, SglTons, SglDens, SglVis As Single
         Dim SglId, SglVol As Single
         SglVol = DVol
         '  C35
         For I = 0 To 16
             '   C36
             If sn3 = sn2 Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn26 = sn32) Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn32 > 0) Then
-                SglTankHead = sn26 - sn32
+                SglLength = sn26 - sn32
             Else
-                SglTankHead = sn26
+                SglLength = sn26
             End If
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBB(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBB(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
 
             NewVelFtm = R22Calc.CALCVELB(SglVol, LBMin)
@@ -477,20 +477,20 @@ Public Class HgbDline
         '   **************************************************
         '   RESERVE CAPACITY SECTION
         '   reverse flow
-        SglHead = sn3
+        SglTons = sn3
 
-        R22Calc.CALCREB(HV, HL, SglHead)
+        R22Calc.CALCREB(HV, HL, SglTons)
         SglVol = DVol
         '   C44
         For I = 0 To 16
             '    C45b
             If sn32 = 0 Then
-                SglTankHead = sn26
+                SglLength = sn26
             Else
-                SglTankHead = sn32
+                SglLength = sn32
             End If
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBB(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBB(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
             ' The reduced-capacity pass uses the LBMin argument, as in DischargeLineA.
             NewVelFtm = R22Calc.CALCVELB(SglVol, LBMin)
@@ -516,14 +516,14 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   reverse friction losses
-        SglHead = sn2 - sn3
-        R22Calc.CALCREB(HV, HL, SglHead)
+        SglTons = sn2 - sn3
+        R22Calc.CALCREB(HV, HL, SglTons)
         SglVol = DVol
         '   C51
         For I = 0 To 16
-            SglTankHead = sn32
+            SglLength = sn32
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBB(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBB(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
             NewVelFtm = R22Calc.CALCVELB(SglVol, LBMin)
             If R22Calc.eflag = 1 Then Exit Sub
@@ -588,25 +588,25 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   FLOW RATE FOR EACH DISCHARGE LINE SIZE
-        Dim SglNewQ, SglHeadLossFt, SglTankHead, TotalFltNbr As Single
+        Dim SglNewQ, SglHeadLossFt, SglLength, TotalFltNbr As Single
         Dim NewCalcLb, LbMinRef, NewLb, LbRef, NewVelFtm, VelFtsec, VelFtMin As Single
-        Dim HeadLossFt, SglHead, SglDens, SglVis As Single
+        Dim HeadLossFt, SglTons, SglDens, SglVis As Single
         Dim SglId, SglVol As Single
         SglVol = DVol
         '  C35
         For I = 0 To 16
             '    C36
             If sn3 = sn2 Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn26 = sn32) Then
-                SglTankHead = sn26
+                SglLength = sn26
             ElseIf (sn3 <> sn2) And (sn32 > 0) Then
-                SglTankHead = sn26 - sn32
+                SglLength = sn26 - sn32
             Else
-                SglTankHead = sn26
+                SglLength = sn26
             End If
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBC(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBC(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
 
             NewVelFtm = R22Calc.CALCVELC(SglVol, LBMin)
@@ -632,20 +632,20 @@ Public Class HgbDline
         '   **************************************************
         '   RESERVE CAPACITY SECTION
         '   reverse flow
-        SglHead = sn3
+        SglTons = sn3
 
-        R22Calc.CALCREC(HV, HL, SglHead)
+        R22Calc.CALCREC(HV, HL, SglTons)
         SglVol = DVol
         '   C4
         For I = 0 To 16
             '    C45b
             If sn32 = 0 Then
-                SglTankHead = sn26
+                SglLength = sn26
             Else
-                SglTankHead = sn32
+                SglLength = sn32
             End If
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBC(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBC(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
             ' The reduced-capacity pass uses the LBMin argument, as in DischargeLineA.
             NewVelFtm = R22Calc.CALCVELC(SglVol, LBMin)
@@ -671,14 +671,14 @@ Public Class HgbDline
         Next I
         '   **************************************************
         '   reverse friction losses
-        SglHead = sn2 - sn3
-        R22Calc.CALCREC(HV, HL, SglHead)
+        SglTons = sn2 - sn3
+        R22Calc.CALCREC(HV, HL, SglTons)
         SglVol = DVol
         '   C51
         For I = 0 To 16
-            SglTankHead = sn32
+            SglLength = sn32
             SglId = DISAR(I, 1)
-            NewCalcLb = R22Calc.CALCLBC(SglId, SglTankHead, SglVol)
+            NewCalcLb = R22Calc.CALCLBC(SglId, SglLength, SglVol)
             If R22Calc.eflag = 1 Then Exit Sub
             NewVelFtm = R22Calc.CALCVELC(SglVol, LBMin)
             If R22Calc.eflag = 1 Then Exit Sub

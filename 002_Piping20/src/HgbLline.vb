@@ -17,7 +17,7 @@ Public Class HgbLline
     Sub LiquidLine(ByVal sn4 As Single, ByVal sn8 As Single, ByVal sn9 As Single, ByVal sn10 As Single, ByVal sn11 As Single, ByVal sn12 As Single, ByVal sn13 As Single, _
     ByVal sn14 As Single, ByVal sn16 As Single, ByVal LVol As Single, ByVal LbMin As Single, ByVal LDens As Single, ByVal LVis As Single, ByVal SatPsia As Single)
         Dim INX As Single
-        Dim LID, Ieq, LAF, LVolR, Vel, LPress, LPgR As Single
+        Dim LID, Ieq, LDensR, LVolR, Vel, LVisR, LPgR As Single
 
         'CALCULATE PRESSURE LOSS AND TEMPERATURE
 
@@ -53,16 +53,16 @@ Public Class HgbLline
             LIQAR(INX, 5) = R22Calc.VelFtm
         Next INX    '# 350 Current
 
-        ' LAF holds the density and LPress the viscosity, despite their names. CALCPLOSS takes
-        ' them in this argument order, so swapping either assignment changes every loss.
-        LAF = LDens
-        LPress = LVis
+        ' CALCPLOSS takes the density and the viscosity in this argument order, so swapping
+        ' either assignment changes every loss.
+        LDensR = LDens
+        LVisR = LVis
         For INX = 0 To 16 Step 1    '# DO 400
             LID = LIQAR(INX, 1)
             ' Column 5 divided by 60. For example, 300 becomes 5.
             Vel = LIQAR(INX, 5) / 60
             Ieq = LIQAR(INX, 2)
-            R22Calc.CALCPLOSS(LID, Vel, LPress, Ieq, LAF)
+            R22Calc.CALCPLOSS(LID, Vel, LVisR, Ieq, LDensR)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             End If
@@ -98,7 +98,7 @@ Lab200:     '#this is the label reference to the above condition
     Sub LiquidLineA(ByVal sn4 As Single, ByVal sn8 As Single, ByVal sn9 As Single, ByVal sn10 As Single, ByVal sn11 As Single, ByVal sn12 As Single, ByVal sn13 As Single, _
     ByVal sn14 As Single, ByVal sn16 As Single, ByVal LVol As Single, ByVal LbMin As Single, ByVal LDens As Single, ByVal LVis As Single, ByVal SatPsia As Single)
         Dim INX As Single
-        Dim LID, Ieq, LAF, LVolR, Vel, LPress, LPgR, Temp As Single
+        Dim LID, Ieq, LDensR, LVolR, Vel, LVisR, LPgR, Temp As Single
 
         'CALCULATE PRESSURE LOSS AND TEMPERATURE
 
@@ -129,13 +129,13 @@ Lab200:     '#this is the label reference to the above condition
             LIQAR(INX, 5) = R22Calc.VelFtm
         Next INX    '# 350 Current
 
-        LAF = LDens
-        LPress = LVis
+        LDensR = LDens
+        LVisR = LVis
         For INX = 0 To 16 Step 1    '# DO 400
             LID = LIQAR(INX, 1)
             Vel = LIQAR(INX, 5) / 60
             Ieq = LIQAR(INX, 2)
-            R22Calc.CALCPLOSSA(LID, Vel, LPress, Ieq, LAF)
+            R22Calc.CALCPLOSSA(LID, Vel, LVisR, Ieq, LDensR)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             End If
@@ -164,7 +164,7 @@ Lab210:     '#this is the label reference to the above condition
     Sub LiquidLineB(ByVal sn4 As Single, ByVal sn8 As Single, ByVal sn9 As Single, ByVal sn10 As Single, ByVal sn11 As Single, ByVal sn12 As Single, ByVal sn13 As Single, _
     ByVal sn14 As Single, ByVal sn16 As Single, ByVal LVol As Single, ByVal LbMin As Single, ByVal LDens As Single, ByVal LVis As Single, ByVal SatPsia As Single)
         Dim INX As Single
-        Dim LID, Ieq, LAF, LVolR, Vel, LPress, LPgR, Temp As Single
+        Dim LID, Ieq, LDensR, LVolR, Vel, LVisR, LPgR, Temp As Single
 
         'CALCULATE PRESSURE LOSS AND TEMPERATURE
 
@@ -195,13 +195,13 @@ Lab210:     '#this is the label reference to the above condition
             LIQAR(INX, 5) = R22Calc.VelFtm
         Next INX    '# 350 Current
 
-        LAF = LDens
-        LPress = LVis
+        LDensR = LDens
+        LVisR = LVis
         For INX = 0 To 16 Step 1    '# DO 400
             LID = LIQAR(INX, 1)
             Vel = LIQAR(INX, 5) / 60
             Ieq = LIQAR(INX, 2)
-            R22Calc.CALCPLOSSB(LID, Vel, LPress, Ieq, LAF)
+            R22Calc.CALCPLOSSB(LID, Vel, LVisR, Ieq, LDensR)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             End If
@@ -230,7 +230,7 @@ Lab220:     '#this is the label reference to the above condition
     Sub LiquidLineC(ByVal sn4 As Single, ByVal sn8 As Single, ByVal sn9 As Single, ByVal sn10 As Single, ByVal sn11 As Single, ByVal sn12 As Single, ByVal sn13 As Single, _
     ByVal sn14 As Single, ByVal sn16 As Single, ByVal LVol As Single, ByVal LbMin As Single, ByVal LDens As Single, ByVal LVis As Single, ByVal SatPsia As Single)
         Dim INX As Single
-        Dim LID, Ieq, LAF, LVolR, Vel, LPress, LPgR, Temp As Single
+        Dim LID, Ieq, LDensR, LVolR, Vel, LVisR, LPgR, Temp As Single
 
         'CALCULATE PRESSURE LOSS AND TEMPERATURE
 
@@ -261,13 +261,13 @@ Lab220:     '#this is the label reference to the above condition
             LIQAR(INX, 5) = R22Calc.VelFtm
         Next INX    '# 350 Current
 
-        LAF = LDens
-        LPress = LVis
+        LDensR = LDens
+        LVisR = LVis
         For INX = 0 To 16 Step 1    '# DO 400
             LID = LIQAR(INX, 1)
             Vel = LIQAR(INX, 5) / 60
             Ieq = LIQAR(INX, 2)
-            R22Calc.CALCPLOSSC(LID, Vel, LPress, Ieq, LAF)
+            R22Calc.CALCPLOSSC(LID, Vel, LVisR, Ieq, LDensR)
             If R22Calc.eflag = 1 Then
                 Exit Sub
             End If

@@ -18,7 +18,7 @@ Public Class HgbSline
     Public eflag As Byte
 
     Dim R22Calc As New R22Calc
-    Dim R222Sub As New R22Sub
+    Dim R22Sub As New R22Sub
     Dim RpFunc As New RpFunc
     Dim RPCalcXmlDataSet As New RPCalcXmlDataSet
 
@@ -30,7 +30,7 @@ Public Class HgbSline
 
         Dim T001 As Single
         Dim BufN1 As Single
-        Dim RefPd As Single
+        Dim RefLen As Single
         Dim BufN2 As Single
         Dim BufN3 As Single
         Dim BufN4, T10, GTN4 As Single
@@ -80,19 +80,19 @@ Public Class HgbSline
             BufN1 = SUCAR(T001, 1)  'Col 1 ID
             ' Same length choice as col 2, without the fittings.
             If sn3 = sn2 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
                 If (sn3 <> sn2) And sn17 = sn23 Then
-                    RefPd = sn17
+                    RefLen = sn17
                 Else
                     If (sn3 <> sn2) And sn23 > 0 Then
-                        RefPd = sn17 - sn23
+                        RefLen = sn17 - sn23
                     Else
-                        RefPd = sn17
+                        RefLen = sn17
                     End If
                 End If
             End If
-            Call R22Calc.CALCLB(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLB(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 ' Any eflag = 1 jumps to the end. Rows and columns not yet reached keep whatever
                 ' an earlier call left in SUCAR, so R22Calc.eflag has to be checked before the
@@ -115,7 +115,7 @@ Public Class HgbSline
             ' Velocity is divided by 60 before the loss call, so 1800 becomes 30.
             BufN4 = SUCAR(T001, 4) / 60
             BufN5 = SUCAR(T001, 2)
-            Call R22Calc.CalcPloss(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSS(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -129,18 +129,18 @@ Public Class HgbSline
         BufN5 = sn3
         Call R22Calc.CALCRE(HV, HL, BufN5)
         ' BufN5 is reloaded with SVol before every CALCLB loop, because the same variable also
-        ' carries capacity to CALCRE and length to CalcPloss.
+        ' carries capacity to CALCRE and length to CALCPLOSS.
         BufN5 = SVol
         T001 = 0
         Do
             ' Length for this part is sn23 when nonzero, otherwise the full sn17.
             If sn23 = 0 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
-                RefPd = sn23
+                RefLen = sn23
             End If
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLB(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLB(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -167,7 +167,7 @@ Public Class HgbSline
                 BufN5 = sn17
             End If
 
-            Call R22Calc.CalcPloss(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSS(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -181,9 +181,9 @@ Public Class HgbSline
         T001 = 0
         Do
             ' sn23 is used as it stands, including zero.
-            RefPd = sn23
+            RefLen = sn23
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLB(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLB(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -234,7 +234,7 @@ P0000:
 
         Dim T001 As Single
         Dim BufN1 As Single
-        Dim RefPd As Single
+        Dim RefLen As Single
         Dim BufN2 As Single
         Dim BufN3 As Single
         Dim BufN4, T10, GTN4 As Single
@@ -275,19 +275,19 @@ P0000:
         Do
             BufN1 = SUCAR(T001, 1)  'Col 1 ID
             If sn3 = sn2 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
                 If (sn3 <> sn2) And sn17 = sn23 Then
-                    RefPd = sn17
+                    RefLen = sn17
                 Else
                     If (sn3 <> sn2) And sn23 > 0 Then
-                        RefPd = sn17 - sn23
+                        RefLen = sn17 - sn23
                     Else
-                        RefPd = sn17
+                        RefLen = sn17
                     End If
                 End If
             End If
-            Call R22Calc.CALCLBA(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBA(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 ' An error leaves SUCAR partly updated, as in SuctionLine.
                 GoTo P0000
@@ -305,10 +305,10 @@ P0000:
         T001 = 0
         Do
             BufN1 = SUCAR(T001, 1)
-            ' Per-minute figure divided by 60 for CalcPlosSA.
+            ' Per-minute figure divided by 60 for CALCPLOSSA.
             BufN4 = SUCAR(T001, 4) / 60
             BufN5 = SUCAR(T001, 2)
-            Call R22Calc.CalcPlosSA(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSSA(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -323,12 +323,12 @@ P0000:
         T001 = 0
         Do
             If sn23 = 0 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
-                RefPd = sn23
+                RefLen = sn23
             End If
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLBA(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBA(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -349,7 +349,7 @@ P0000:
             Else
                 BufN5 = sn17
             End If
-            Call R22Calc.CalcPlosSA(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSSA(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -362,9 +362,9 @@ P0000:
         BufN5 = SVol
         T001 = 0
         Do
-            RefPd = sn23
+            RefLen = sn23
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLBA(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBA(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -409,7 +409,7 @@ P0000:
 
         Dim T001 As Integer
         Dim BufN1 As Single
-        Dim RefPd As Single
+        Dim RefLen As Single
         Dim BufN2 As Single
         Dim BufN3 As Single
         Dim BufN4, T10, GTN4 As Single
@@ -450,19 +450,19 @@ P0000:
         Do
             BufN1 = SUCAR(T001, 1)  'Col 1 ID
             If sn3 = sn2 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
                 If (sn3 <> sn2) And sn17 = sn23 Then
-                    RefPd = sn17
+                    RefLen = sn17
                 Else
                     If (sn3 <> sn2) And sn23 > 0 Then
-                        RefPd = sn17 - sn23
+                        RefLen = sn17 - sn23
                     Else
-                        RefPd = sn17
+                        RefLen = sn17
                     End If
                 End If
             End If
-            Call R22Calc.CALCLBB(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBB(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 ' An error leaves SUCAR partly updated, as in SuctionLine.
                 GoTo P0000
@@ -482,7 +482,7 @@ P0000:
             BufN1 = SUCAR(T001, 1)
             BufN4 = SUCAR(T001, 4) / 60
             BufN5 = SUCAR(T001, 2)
-            Call R22Calc.CalcPlosSB(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSSB(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -496,12 +496,12 @@ P0000:
         T001 = 0
         Do
             If sn23 = 0 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
-                RefPd = sn23
+                RefLen = sn23
             End If
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLBB(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBB(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -523,7 +523,7 @@ P0000:
             Else
                 BufN5 = sn17
             End If
-            Call R22Calc.CalcPlosSB(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSSB(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -536,9 +536,9 @@ P0000:
         BufN5 = SVol
         T001 = 0
         Do
-            RefPd = sn23
+            RefLen = sn23
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLBB(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBB(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -583,7 +583,7 @@ P0000:
 
         Dim T001 As Single
         Dim BufN1 As Single
-        Dim RefPd As Single
+        Dim RefLen As Single
         Dim BufN2 As Single
         Dim BufN3 As Single
         Dim BufN4, T10, GTN4 As Single
@@ -624,19 +624,19 @@ P0000:
         Do
             BufN1 = SUCAR(T001, 1)  'Col 1 ID
             If sn3 = sn2 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
                 If (sn3 <> sn2) And sn17 = sn23 Then
-                    RefPd = sn17
+                    RefLen = sn17
                 Else
                     If (sn3 <> sn2) And sn23 > 0 Then
-                        RefPd = sn17 - sn23
+                        RefLen = sn17 - sn23
                     Else
-                        RefPd = sn17
+                        RefLen = sn17
                     End If
                 End If
             End If
-            Call R22Calc.CALCLBC(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBC(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 ' An error leaves SUCAR partly updated, as in SuctionLine.
                 GoTo P0000
@@ -656,7 +656,7 @@ P0000:
             BufN1 = SUCAR(T001, 1)
             BufN4 = SUCAR(T001, 4) / 60
             BufN5 = SUCAR(T001, 2)
-            Call R22Calc.CalcPlosSC(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSSC(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -671,12 +671,12 @@ P0000:
         T001 = 0
         Do
             If sn23 = 0 Then
-                RefPd = sn17
+                RefLen = sn17
             Else
-                RefPd = sn23
+                RefLen = sn23
             End If
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLBC(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBC(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -698,7 +698,7 @@ P0000:
             Else
                 BufN5 = sn17
             End If
-            Call R22Calc.CalcPlosSC(BufN1, BufN4, BufN3, BufN5, BufN2)
+            Call R22Calc.CALCPLOSSC(BufN1, BufN4, BufN3, BufN5, BufN2)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If
@@ -711,9 +711,9 @@ P0000:
         BufN5 = SVol
         T001 = 0
         Do
-            RefPd = sn23
+            RefLen = sn23
             BufN1 = SUCAR(T001, 1)
-            Call R22Calc.CALCLBC(BufN1, RefPd, BufN5)
+            Call R22Calc.CALCLBC(BufN1, RefLen, BufN5)
             If R22Calc.eflag = 1 Then
                 GoTo P0000
             End If

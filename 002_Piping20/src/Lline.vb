@@ -36,7 +36,7 @@ Public Class Lline
         Dim k As Single
         Dim LRL As Double
         Dim TMEquiv As Single
-        Dim SatTempX As Single
+        Dim SatPsiaX As Single
         Dim ID As Single
         Dim Vel As Single
         Dim LbVol As Single
@@ -104,11 +104,11 @@ Public Class Lline
 
 
         'Determine Pressure Drop of Receiver plus Subcooling
-        SatTempX = SatPsia
+        SatPsiaX = SatPsia
         For z = 0 To 16
             ' This is the pressure left after the pipe loss and the receiver adder. For example,
             ' 200 - (6 + 5) = 189.
-            k = SatTempX - (LIQAR(z, 3) + LIQAR(z, 4))
+            k = SatPsiaX - (LIQAR(z, 3) + LIQAR(z, 4))
             ' Below 11.6 no temperature lookup is made. Instead, -999 marks the size as having no
             ' result, so callers must not read it as a real subcooling value.
             If k < 11.6 Then
@@ -136,7 +136,7 @@ EndProg:
         Dim k As Single
         Dim LRL As Double
         Dim TMEquiv As Single
-        Dim SatTempX As Single
+        Dim SatPsiaX As Single
         Dim ID As Single
         Dim Vel As Single
         Dim LbVol As Single
@@ -192,9 +192,9 @@ EndProg:
 
 
         'Determine Pressure Drop of Receiver plus Subcooling
-        SatTempX = SatPsia
+        SatPsiaX = SatPsia
         For z = 0 To 16
-            k = SatTempX - (LIQAR(z, 3) + LIQAR(z, 4))
+            k = SatPsiaX - (LIQAR(z, 3) + LIQAR(z, 4))
             If k < 11.6 Then
                 LIQAR(z, 7) = -999
             Else
@@ -220,7 +220,7 @@ EndProg:
         Dim k As Single
         Dim LRL As Double
         Dim TMEquiv As Single
-        Dim SatTempX As Single
+        Dim SatPsiaX As Single
         Dim ID As Single
         Dim Vel As Single
         Dim LbVol As Single
@@ -276,9 +276,9 @@ EndProg:
 
 
         'Determine Pressure Drop of Receiver plus Subcooling
-        SatTempX = SatPsia
+        SatPsiaX = SatPsia
         For z = 0 To 16
-            k = SatTempX - (LIQAR(z, 3) + LIQAR(z, 4))
+            k = SatPsiaX - (LIQAR(z, 3) + LIQAR(z, 4))
             If k < 11.6 Then
                 LIQAR(z, 7) = -999
             Else
@@ -304,7 +304,7 @@ EndProg:
         Dim k As Single
         Dim LRL As Double
         Dim TMEquiv As Single
-        Dim SatTempX As Single
+        Dim SatPsiaX As Single
         Dim ID As Single
         Dim Vel As Single
         Dim LbVol As Single
@@ -361,9 +361,9 @@ EndProg:
 
 
         'Determine Pressure Drop of Receiver plus Subcooling
-        SatTempX = SatPsia
+        SatPsiaX = SatPsia
         For z = 0 To 16
-            k = SatTempX - (LIQAR(z, 3) + LIQAR(z, 4))
+            k = SatPsiaX - (LIQAR(z, 3) + LIQAR(z, 4))
             If k < 11.6 Then
                 LIQAR(z, 7) = -999
             Else

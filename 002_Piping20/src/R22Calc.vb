@@ -180,10 +180,10 @@ Public Class R22Calc
         If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
         ' x is the key returned by GETVISC. An exact TempF row is used when one matches; otherwise
         ' the row picked by the LessThan lookup is used.
-        If RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "TempF", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") = x Then
-            Visc = RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "ViscosityL", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
+        If RPCalcXmlDataSet.RefrigCalc("TempF", x, "TempF", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") = x Then
+            Visc = RPCalcXmlDataSet.RefrigCalc("TempF", x, "ViscosityL", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
         Else
-            Visc = RPCalcXmlDataSet.RefrigCalc("LessThan", "TempF", x.ToString, "ViscosityL", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
+            Visc = RPCalcXmlDataSet.RefrigCalc("LessThan", "TempF", x, "ViscosityL", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
         End If
         If Dens = 0 Then
             eflag = 1
@@ -203,10 +203,10 @@ Public Class R22Calc
         Dim Kine1 As Single
         x = R22Sub.GETVISC(T)
         If R22Sub.eflag = 1 Then eflag = 1 : Exit Sub
-        If RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "TempF", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") = x Then
-            Visc = RPCalcXmlDataSet.RefrigCalc("TempF", x.ToString, "ViscosityV", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
+        If RPCalcXmlDataSet.RefrigCalc("TempF", x, "TempF", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") = x Then
+            Visc = RPCalcXmlDataSet.RefrigCalc("TempF", x, "ViscosityV", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
         Else
-            Visc = RPCalcXmlDataSet.RefrigCalc("LessThan", "TempF", x.ToString, "ViscosityV", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
+            Visc = RPCalcXmlDataSet.RefrigCalc("LessThan", "TempF", x, "ViscosityV", "PropR22Visc", "ViscR22.xml", "ViscR22.xsd") * 0.41338
         End If
         If Dens = 0 Then
             eflag = 1

@@ -20,7 +20,7 @@ Public Class Sline
     Dim NomCap As Single
     Public eflag As Byte
     Dim R22Calc As R22Calc = New R22Calc
-    Dim R222Sub As R22Sub = New R22Sub
+    Dim R22Sub As R22Sub = New R22Sub
     Dim RpFunc As RpFunc = New RpFunc
     Dim RPCalcXmlDataSet As RPCalcXmlDataSet = New RPCalcXmlDataSet
     ''' <summary>
@@ -32,9 +32,9 @@ Public Class Sline
     Public Sub SuctionLine(ByVal sn2 As Single, ByVal sn3 As Single, ByRef sn17 As Single, ByVal sn18 As Single, ByVal sn19 As Single, ByVal sn20 As Single, ByVal sn21 As Single, _
                            ByVal sn22 As Single, ByVal sn23 As Single, ByVal sn25 As Single, _
                            ByVal SVol As Single, ByVal LbMin As Single, ByVal SDens As Single, ByVal SVis As Single, ByVal SucPsia As Single, ByVal HV As Single, ByVal HL As Single)
-        Dim CLen As Single
-        Dim Quantity As Single
-        Dim SGmin As Single
+        Dim PipeID As Single
+        Dim Vel As Single
+        Dim EqLen As Single
         Dim S1 As Single
         Dim Dg As Single
         Dim VisGas As Single
@@ -62,11 +62,11 @@ Public Class Sline
         Vol = SVol
         zind = 0
 SUCTIONLOOP:
-        ' CLen gets the inside diameter from column 1, not a length. Every CALC call in this
-        ' method receives it in that slot.
-        CLen = SUCAR(zind, 1)
+        ' PipeID gets the inside diameter from column 1. Every CALC call in this method receives
+        ' it in that slot.
+        PipeID = SUCAR(zind, 1)
         S1 = sn17 - Math.Abs(sn23)
-3:      R22Calc.CALCLB(CLen, S1, Vol)
+3:      R22Calc.CALCLB(PipeID, S1, Vol)
         ' Any eflag of 1 ends the call at once. Cells written before the failure keep their new
         ' values, and the rest keep the previous call's values.
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -77,7 +77,7 @@ SUCTIONLOOP:
         ' The explicit zero stops column 16 from keeping a previous call's value when there is no
         ' second section.
         If sn23 <> 0 Then
-5:          R22Calc.CALCLB(CLen, Math.Abs(sn23), Vol)
+5:          R22Calc.CALCLB(PipeID, Math.Abs(sn23), Vol)
             If R22Calc.eflag = 1 Then GoTo ExitP
             SUCAR(zind, 16) = R22Calc.LbRef
         Else
@@ -91,16 +91,16 @@ SUCTIONLOOP:
         VisGas = SVis
         zind = 0
 SUCTIONLOOP2:
-        CLen = SUCAR(zind, 1)
+        PipeID = SUCAR(zind, 1)
         ' Column 4 is divided by 60 before the loss calculation, so 1500 becomes 25.
-        Quantity = SUCAR(zind, 4) / 60
-        SGmin = SUCAR(zind, 2)
-7:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, SGmin, Dg)
+        Vel = SUCAR(zind, 4) / 60
+        EqLen = SUCAR(zind, 2)
+7:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         ' sn25 is added to the main-line loss only. Column 15 holds the sn23 section loss without
         ' it.
         SUCAR(zind, 3) = R22Calc.FrcLoss + sn25
-8:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, Math.Abs(sn23), Dg)
+8:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 15) = R22Calc.FrcLoss
 9:      zind = zind + 1
@@ -118,8 +118,8 @@ SUCTIONLOOP3:
         Else
             S1 = sn17 - Math.Abs(sn23)
         End If
-        CLen = SUCAR(zind, 1)
-10:      R22Calc.CALCLB(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+10:      R22Calc.CALCLB(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 11:      R22Calc.CALCVEL(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -129,17 +129,17 @@ SUCTIONLOOP3:
         If zind < 17 Then GoTo SUCTIONLOOP3
         zind = 0
 SUCTIONLOOP4:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 8) / 60
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 8) / 60
         If sn23 > 0 Then
-            SGmin = sn23
+            EqLen = sn23
         Else
-            SGmin = sn17
+            EqLen = sn17
         End If
-13:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, Math.Abs(sn23), Dg)
+13:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 7) = R22Calc.FrcLoss
-14:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, sn17 - Math.Abs(sn23), Dg)
+14:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, sn17 - Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         ' In this method column 14 includes sn25, as column 3 does. The lettered variants leave it
         ' out of column 14.
@@ -155,8 +155,8 @@ SUCTIONLOOP4:
         zind = 0
 SUCTIONLOOP5:
         S1 = sn23
-        CLen = SUCAR(zind, 1)
-17:      R22Calc.CALCLB(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+17:      R22Calc.CALCLB(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 18:      R22Calc.CALCVEL(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -205,9 +205,9 @@ ExitP:
     Public Sub SuctionLineA(ByVal sn2 As Single, ByVal sn3 As Single, ByVal sn17 As Single, ByVal sn18 As Single, ByVal sn19 As Single, ByVal sn20 As Single, ByVal sn21 As Single, _
                            ByVal sn22 As Single, ByVal sn23 As Single, ByVal sn25 As Single, _
                            ByVal SVol As Single, ByVal LbMin As Single, ByVal SDens As Single, ByVal SVis As Single, ByVal SucPsia As Single, ByVal HV As Single, ByVal HL As Single)
-        Dim CLen As Single
-        Dim Quantity As Single
-        Dim SGmin As Single
+        Dim PipeID As Single
+        Dim Vel As Single
+        Dim EqLen As Single
         Dim S1 As Single
         Dim Dg As Single
         Dim VisGas As Single
@@ -230,7 +230,7 @@ ExitP:
         Vol = SVol
         zind = 0
 SUCTIONLOOP:
-        CLen = SUCAR(zind, 1)
+        PipeID = SUCAR(zind, 1)
         ' The branches are tested in order. Equal sn3 and sn2 use all of sn17 before sn23 is
         ' looked at. With a split and sn23 > 0, only the part without sn23 goes to CALCLBA.
         If sn3 = sn2 Then
@@ -242,7 +242,7 @@ SUCTIONLOOP:
         Else
             S1 = sn17
         End If
-3:      R22Calc.CALCLBA(CLen, S1, Vol)
+3:      R22Calc.CALCLBA(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 4:      R22Calc.CALCVELA(Vol, LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -254,13 +254,13 @@ SUCTIONLOOP:
         VisGas = SVis
         zind = 0
 SUCTIONLOOP2:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 4) / 60
-        SGmin = SUCAR(zind, 2)
-7:      R22Calc.CALCPLOSSA(CLen, Quantity, VisGas, SGmin, Dg)
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 4) / 60
+        EqLen = SUCAR(zind, 2)
+7:      R22Calc.CALCPLOSSA(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 3) = R22Calc.FrcLoss + sn25
-8:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, Math.Abs(sn23), Dg)
+8:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 15) = R22Calc.FrcLoss
 9:      zind = zind + 1
@@ -277,8 +277,8 @@ SUCTIONLOOP3:
         Else
             S1 = sn23
         End If
-        CLen = SUCAR(zind, 1)
-10:      R22Calc.CALCLBA(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+10:      R22Calc.CALCLBA(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 11:      R22Calc.CALCVELA(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -288,17 +288,17 @@ SUCTIONLOOP3:
         If zind < 17 Then GoTo SUCTIONLOOP3
         zind = 0
 SUCTIONLOOP4:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 8) / 60
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 8) / 60
         If sn23 > 0 Then
-            SGmin = sn23
+            EqLen = sn23
         Else
-            SGmin = sn17
+            EqLen = sn17
         End If
-13:      R22Calc.CALCPLOSSA(CLen, Quantity, VisGas, SGmin, Dg)
+13:      R22Calc.CALCPLOSSA(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 7) = R22Calc.FrcLoss
-14:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, sn17 - Math.Abs(sn23), Dg)
+14:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, sn17 - Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 14) = R22Calc.FrcLoss
 15:     zind = zind + 1
@@ -310,8 +310,8 @@ SUCTIONLOOP4:
         zind = 0
 SUCTIONLOOP5:
         S1 = sn23
-        CLen = SUCAR(zind, 1)
-17:      R22Calc.CALCLBA(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+17:      R22Calc.CALCLBA(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 18:      R22Calc.CALCVELA(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -351,9 +351,9 @@ End Sub
     Public Sub SuctionLineB(ByVal sn2 As Single, ByVal sn3 As Single, ByVal sn17 As Single, ByVal sn18 As Single, ByVal sn19 As Single, ByVal sn20 As Single, ByVal sn21 As Single, _
                            ByVal sn22 As Single, ByVal sn23 As Single, ByVal sn25 As Single, _
                            ByVal SVol As Single, ByVal LbMin As Single, ByVal SDens As Single, ByVal SVis As Single, ByVal SucPsia As Single, ByVal HV As Single, ByVal HL As Single)
-        Dim CLen As Single
-        Dim Quantity As Single
-        Dim SGmin As Single
+        Dim PipeID As Single
+        Dim Vel As Single
+        Dim EqLen As Single
         Dim S1 As Single
         Dim Dg As Single
         Dim VisGas As Single
@@ -376,7 +376,7 @@ End Sub
         Vol = SVol
         zind = 0
 SUCTIONLOOP:
-        CLen = SUCAR(zind, 1)
+        PipeID = SUCAR(zind, 1)
         If sn3 = sn2 Then
             S1 = sn17
         ElseIf sn3 <> sn2 And sn17 = sn23 Then
@@ -386,7 +386,7 @@ SUCTIONLOOP:
         Else
             S1 = sn17
         End If
-3:      R22Calc.CALCLBB(CLen, S1, Vol)
+3:      R22Calc.CALCLBB(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 4:      R22Calc.CALCVELB(Vol, LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -398,13 +398,13 @@ SUCTIONLOOP:
         VisGas = SVis
         zind = 0
 SUCTIONLOOP2:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 4) / 60
-        SGmin = SUCAR(zind, 2)
-7:      R22Calc.CALCPLOSSB(CLen, Quantity, VisGas, SGmin, Dg)
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 4) / 60
+        EqLen = SUCAR(zind, 2)
+7:      R22Calc.CALCPLOSSB(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 3) = R22Calc.FrcLoss + sn25
-8:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, Math.Abs(sn23), Dg)
+8:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 15) = R22Calc.FrcLoss
 9:      zind = zind + 1
@@ -419,8 +419,8 @@ SUCTIONLOOP3:
         Else
             S1 = sn23
         End If
-        CLen = SUCAR(zind, 1)
-10:      R22Calc.CALCLBB(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+10:      R22Calc.CALCLBB(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 11:      R22Calc.CALCVELB(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -430,17 +430,17 @@ SUCTIONLOOP3:
         If zind < 17 Then GoTo SUCTIONLOOP3
         zind = 0
 SUCTIONLOOP4:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 8) / 60
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 8) / 60
         If sn23 > 0 Then
-            SGmin = sn23
+            EqLen = sn23
         Else
-            SGmin = sn17
+            EqLen = sn17
         End If
-13:      R22Calc.CALCPLOSSB(CLen, Quantity, VisGas, SGmin, Dg)
+13:      R22Calc.CALCPLOSSB(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 7) = R22Calc.FrcLoss
-14:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, sn17 - Math.Abs(sn23), Dg)
+14:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, sn17 - Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 14) = R22Calc.FrcLoss
 15:      zind = zind + 1
@@ -452,8 +452,8 @@ SUCTIONLOOP4:
         zind = 0
 SUCTIONLOOP5:
         S1 = sn23
-        CLen = SUCAR(zind, 1)
-17:      R22Calc.CALCLBB(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+17:      R22Calc.CALCLBB(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 18:      R22Calc.CALCVELB(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -493,9 +493,9 @@ ExitP:
     Public Sub SuctionLineC(ByVal sn2 As Single, ByVal sn3 As Single, ByVal sn17 As Single, ByVal sn18 As Single, ByVal sn19 As Single, ByVal sn20 As Single, ByVal sn21 As Single, _
                            ByVal sn22 As Single, ByVal sn23 As Single, ByVal sn25 As Single, _
                            ByVal SVol As Single, ByVal LbMin As Single, ByVal SDens As Single, ByVal SVis As Single, ByVal SucPsia As Single, ByVal HV As Single, ByVal HL As Single)
-        Dim CLen As Single
-        Dim Quantity As Single
-        Dim SGmin As Single
+        Dim PipeID As Single
+        Dim Vel As Single
+        Dim EqLen As Single
         Dim S1 As Single
         Dim Dg As Single
         Dim VisGas As Single
@@ -518,16 +518,16 @@ ExitP:
         Vol = SVol
         zind = 0
 SUCTIONLOOP:
-        CLen = SUCAR(zind, 1)
+        PipeID = SUCAR(zind, 1)
         S1 = sn17 - Math.Abs(sn23)
-3:      R22Calc.CALCLBC(CLen, S1, Vol)
+3:      R22Calc.CALCLBC(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 4:      R22Calc.CALCVELC(Vol, LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 5) = R22Calc.LbRef
         SUCAR(zind, 4) = R22Calc.VelFtm
         If sn23 <> 0 Then
-5:          R22Calc.CALCLB(CLen, Math.Abs(sn23), Vol)
+5:          R22Calc.CALCLB(PipeID, Math.Abs(sn23), Vol)
             If R22Calc.eflag = 1 Then GoTo ExitP
             SUCAR(zind, 16) = R22Calc.LbRef
         Else
@@ -539,13 +539,13 @@ SUCTIONLOOP:
         VisGas = SVis
         zind = 0
 SUCTIONLOOP2:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 4) / 60
-        SGmin = SUCAR(zind, 2)
-7:      R22Calc.CALCPLOSSC(CLen, Quantity, VisGas, SGmin, Dg)
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 4) / 60
+        EqLen = SUCAR(zind, 2)
+7:      R22Calc.CALCPLOSSC(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 3) = R22Calc.FrcLoss + sn25
-8:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, Math.Abs(sn23), Dg)
+8:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 15) = R22Calc.FrcLoss
 9:      zind = zind + 1
@@ -560,8 +560,8 @@ SUCTIONLOOP3:
         Else
             S1 = sn23
         End If
-        CLen = SUCAR(zind, 1)
-10:      R22Calc.CALCLBC(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+10:      R22Calc.CALCLBC(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 11:      R22Calc.CALCVELC(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
@@ -571,17 +571,17 @@ SUCTIONLOOP3:
         If zind < 17 Then GoTo SUCTIONLOOP3
         zind = 0
 SUCTIONLOOP4:
-        CLen = SUCAR(zind, 1)
-        Quantity = SUCAR(zind, 8) / 60
+        PipeID = SUCAR(zind, 1)
+        Vel = SUCAR(zind, 8) / 60
         If sn23 > 0 Then
-            SGmin = sn23
+            EqLen = sn23
         Else
-            SGmin = sn17
+            EqLen = sn17
         End If
-13:      R22Calc.CALCPLOSSC(CLen, Quantity, VisGas, SGmin, Dg)
+13:      R22Calc.CALCPLOSSC(PipeID, Vel, VisGas, EqLen, Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 7) = R22Calc.FrcLoss
-14:      R22Calc.CALCPLOSS(CLen, Quantity, VisGas, sn17 - Math.Abs(sn23), Dg)
+14:      R22Calc.CALCPLOSS(PipeID, Vel, VisGas, sn17 - Math.Abs(sn23), Dg)
         If R22Calc.eflag = 1 Then GoTo ExitP
         SUCAR(zind, 14) = R22Calc.FrcLoss
 15:      zind = zind + 1
@@ -593,8 +593,8 @@ SUCTIONLOOP4:
         zind = 0
 SUCTIONLOOP5:
         S1 = sn23
-        CLen = SUCAR(zind, 1)
-17:      R22Calc.CALCLBC(CLen, S1, Vol)
+        PipeID = SUCAR(zind, 1)
+17:      R22Calc.CALCLBC(PipeID, S1, Vol)
         If R22Calc.eflag = 1 Then GoTo ExitP
 18:      R22Calc.CALCVELC(Vol, R22Calc.LbMin)
         If R22Calc.eflag = 1 Then GoTo ExitP
